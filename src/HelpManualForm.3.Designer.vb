@@ -1,0 +1,4 @@
+Partial Class HelpManualForm
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class HomeManualForm
+    Inherits System.Windows.Forms.Form
+
+End Class

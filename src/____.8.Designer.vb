@@ -1,0 +1,4 @@
+Partial Class 設計各種
+    Inherits System.Windows.Forms.Form
+
+End Class
