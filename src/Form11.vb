@@ -73,8 +73,8 @@ Partial Public Class 設計基本諸元設計
 
         ' Each section needs a particular set of three ticked boxes. The pairs are tested in this
         ' order, so with four or five boxes ticked the first match wins. Boxes 1, 2 and 3, and any
-        ' set that matches no line here (fewer than three ticked, or 3, 4 and 5), fall through to
-        ' the first section below.
+        ' set that matches no line here (fewer than three ticked), fall through to the first
+        ' section below.
         If CheckBox1.Checked And CheckBox2.Checked And CheckBox3.Checked Then
 
         ElseIf CheckBox1.Checked And CheckBox2.Checked And CheckBox4.Checked Then
@@ -93,7 +93,7 @@ Partial Public Class 設計基本諸元設計
             GoTo 選択京βαindexのとき基本諸元設計Ⅷ
         ElseIf CheckBox2.Checked And CheckBox4.Checked And CheckBox5.Checked Then
             GoTo 選択京αindexD1D2aαで基本諸元設計Ⅸ
-        ElseIf CheckBox2.Checked And CheckBox4.Checked And CheckBox5.Checked Then
+        ElseIf CheckBox3.Checked And CheckBox4.Checked And CheckBox5.Checked Then
             GoTo 基本諸元設計Ⅹ:
         End If
         ''''''''''''選択京ⅠD1inβ''''''''''''''

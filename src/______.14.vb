@@ -275,15 +275,15 @@ Partial Public Class 設計諸元設計
         If 解析 = 24 Then
             図解析図.TextBox2.Text = 図解析図.TextBox2.Text & vbCrLf & "【詳細設定】"
 
-            If DetailSettingsFormII.RadioButton6.Checked = True Then
+            If DetailSettingsFormII.RadioButton17.Checked = True Then
                 図解析図.TextBox2.Text = 図解析図.TextBox2.Text & vbCrLf & "　選択歯面　： 　歯面１ "
             End If
 
-            If DetailSettingsFormII.RadioButton6.Checked = True Then
+            If DetailSettingsFormII.RadioButton18.Checked = True Then
                 図解析図.TextBox2.Text = 図解析図.TextBox2.Text & vbCrLf & "　選択歯面　： 　歯面２"
             End If
 
-            If DetailSettingsFormII.RadioButton6.Checked = True Then
+            If DetailSettingsFormII.RadioButton15.Checked = True Then
                 図解析図.TextBox2.Text = 図解析図.TextBox2.Text & vbCrLf & "　選択場所　： 　設計基準点 "
             End If
             If DetailSettingsFormII.RadioButton16.Checked = True Then

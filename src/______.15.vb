@@ -254,15 +254,15 @@ Partial Public Class 設計諸元設計
             Dim SUU1 As Double '表示数
             Dim SUU8 As Double
             図解析図.Instance.TextBox6.Text &= vbCrLf & "【詳細設定】"
-            If DetailSettingsFormII.Instance.RadioButton6.Checked = True Then
+            If DetailSettingsFormII.Instance.RadioButton17.Checked = True Then
                 図解析図.Instance.TextBox6.Text &= vbCrLf & "　選択歯面　： 　歯面１ "
             End If
 
-            If DetailSettingsFormII.Instance.RadioButton6.Checked = True Then
+            If DetailSettingsFormII.Instance.RadioButton18.Checked = True Then
                 図解析図.Instance.TextBox6.Text &= vbCrLf & "　選択歯面　： 　歯面２"
             End If
 
-            If DetailSettingsFormII.Instance.RadioButton6.Checked = True Then
+            If DetailSettingsFormII.Instance.RadioButton15.Checked = True Then
                 図解析図.Instance.TextBox6.Text &= vbCrLf & "　選択場所　： 　設計基準点 "
             End If
             If DetailSettingsFormII.Instance.RadioButton16.Checked = True Then

@@ -202,13 +202,13 @@ Partial Public Class 設計諸元設計
             '歯あたり
             If 項目番号 = 24.0# Then ' （目的：歯あたり）
                 .TextBox8.Text &= vbCrLf & "【詳細設定】"
-                If DetailSettingsFormII.Instance.RadioButton6.Checked = True Then ' （目的：歯面１）
+                If DetailSettingsFormII.Instance.RadioButton17.Checked = True Then ' （目的：歯面１）
                     .TextBox8.Text &= vbCrLf & "　選択歯面　： 　歯面１ "
                 End If
-                If DetailSettingsFormII.Instance.RadioButton6.Checked = True Then ' （目的：歯面２）
+                If DetailSettingsFormII.Instance.RadioButton18.Checked = True Then ' （目的：歯面２）
                     .TextBox8.Text &= vbCrLf & "　選択歯面　： 　歯面２"
                 End If
-                If DetailSettingsFormII.Instance.RadioButton6.Checked = True Then ' （目的：設計基準点）
+                If DetailSettingsFormII.Instance.RadioButton15.Checked = True Then ' （目的：設計基準点）
                     .TextBox8.Text &= vbCrLf & "　選択場所　： 　設計基準点 "
                 End If
                 If DetailSettingsFormII.Instance.RadioButton16.Checked = True Then

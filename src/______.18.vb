@@ -227,13 +227,13 @@ Partial Public Class 設計諸元設計
 
         If i = 24 Then
             図解析図.Instance.TextBox4.Text += vbCrLf & "【詳細設定】"
-            If DetailSettingsFormII.Instance.RadioButton6.Checked = True Then  ''歯面１
+            If DetailSettingsFormII.Instance.RadioButton17.Checked = True Then  ''歯面１
                 図解析図.Instance.TextBox4.Text += vbCrLf & "　選択歯面　： 　歯面１ "
             End If
-            If DetailSettingsFormII.Instance.RadioButton6.Checked = True Then  ''歯面２
+            If DetailSettingsFormII.Instance.RadioButton18.Checked = True Then  ''歯面２
                 図解析図.Instance.TextBox4.Text += vbCrLf & "　選択歯面　： 　歯面２"
             End If
-            If DetailSettingsFormII.Instance.RadioButton6.Checked = True Then  ''設計基準　選択
+            If DetailSettingsFormII.Instance.RadioButton15.Checked = True Then  ''設計基準　選択
                 図解析図.Instance.TextBox4.Text += vbCrLf & "　選択場所　： 　設計基準点 "
             End If
             If DetailSettingsFormII.Instance.RadioButton16.Checked = True Then  ''会線　選択

@@ -526,7 +526,7 @@ Partial Public Class 設計基本諸元設計
         設計基本諸元設計.Instance.TextBox77.Text &= vbCrLf
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         設計基本諸元設計.Instance.基本諸元設計コントロール()
     End Sub
 

@@ -10,7 +10,7 @@ Partial Public Class 設計基本諸元設計
   Friend WithEvents TextBox45 As System.Windows.Forms.TextBox
 
   '***************************************************************************************
-  Private Sub Button26_Click(sender As System.Object, e As System.EventArgs)
+  Private Sub Button26_Click(sender As System.Object, e As System.EventArgs) Handles Button26.Click
     Dim p3 As Double
     Dim 軸間距離例示 As String
 
@@ -166,7 +166,7 @@ Partial Public Class 設計基本諸元設計
     Instance.基本諸元設計コントロール()
   End Sub
   '***************************************************************************************
-  Private Sub Button20_Click(sender As System.Object, e As System.EventArgs)
+  Private Sub Button20_Click(sender As System.Object, e As System.EventArgs) Handles Button20.Click
     Dim d例示 As String
     Dim d変換 As Double
     Dim 度, 分, 秒 As Double
@@ -191,7 +191,7 @@ Partial Public Class 設計基本諸元設計
     Instance.TextBox51.Text = CStr(秒)
   End Sub
   '***************************************************************************************
-  Private Sub Button18_Click(sender As System.Object, e As System.EventArgs)
+  Private Sub Button18_Click(sender As System.Object, e As System.EventArgs) Handles Button18.Click
     Dim 度, 分, 秒 As Double
     Dim 度例示, 分例示, 秒例示 As String
     Dim c, a, b As Double
@@ -241,7 +241,7 @@ Partial Public Class 設計基本諸元設計
     Instance.TextBox36.Text = CStr(c)
   End Sub
   '***************************************************************************************
-  Private Sub Button29_Click(sender As System.Object, e As System.EventArgs)
+  Private Sub Button29_Click(sender As System.Object, e As System.EventArgs) Handles Button29.Click
     ' Each help button starts by assigning rather than appending, so only one topic's text is
     ' shown at a time.
     Instance.TextBox45.Text = vbCrLf
@@ -258,7 +258,7 @@ Partial Public Class 設計基本諸元設計
     Dim img1 As Image = Image.FromFile(DSPPath1)
     Instance.PictureBox2.Image = img1
   End Sub
-  Private Sub Button28_Click(sender As System.Object, e As System.EventArgs)
+  Private Sub Button28_Click(sender As System.Object, e As System.EventArgs) Handles Button28.Click
     Instance.TextBox45.Text = vbCrLf
     Instance.TextBox45.Text += vbCrLf & "　－条数設計法１－　　"
     Instance.TextBox45.Text += vbCrLf
@@ -278,7 +278,7 @@ Partial Public Class 設計基本諸元設計
     Dim img2 As Image = Image.FromFile(DSPPath2)
     Instance.PictureBox2.Image = img2
   End Sub
-  Private Sub Button27_Click(sender As System.Object, e As System.EventArgs)
+  Private Sub Button27_Click(sender As System.Object, e As System.EventArgs) Handles Button27.Click
     Instance.TextBox45.Text = vbCrLf
     Instance.TextBox45.Text += vbCrLf & "　－条数設計法２－　　"
     Instance.TextBox45.Text += vbCrLf
@@ -299,7 +299,7 @@ Partial Public Class 設計基本諸元設計
     Dim img3 As Image = Image.FromFile(DSPPath3)
     Instance.PictureBox2.Image = img3
   End Sub
-  Private Sub Button25_Click(sender As System.Object, e As System.EventArgs)
+  Private Sub Button25_Click(sender As System.Object, e As System.EventArgs) Handles Button25.Click
     Instance.TextBox45.Text = vbCrLf
     Instance.TextBox45.Text += vbCrLf & "　－条数設計法３－　　"
     Instance.TextBox45.Text += vbCrLf
@@ -321,7 +321,7 @@ Partial Public Class 設計基本諸元設計
     Dim img4 As Image = Image.FromFile(DSPPath4)
     Instance.PictureBox2.Image = img4
   End Sub
-  Private Sub Button21_Click(sender As System.Object, e As System.EventArgs)
+  Private Sub Button21_Click(sender As System.Object, e As System.EventArgs) Handles Button21.Click
     Instance.TextBox45.Text = vbCrLf
     Instance.TextBox45.Text += vbCrLf & "　　　　　　　　　　　　　　　　　　　　　　　　　　　　　　　　　　　　　　"
     Instance.TextBox45.Text += vbCrLf & "　　　　　　　　　　　　　　　　　　　　　　　　　　　　　　　　　　　　　　"
@@ -348,7 +348,7 @@ Partial Public Class 設計基本諸元設計
     Dim img5 As Image = Image.FromFile(DSPPath5)
     Instance.PictureBox2.Image = img5
   End Sub
-  Private Sub Button32_Click(sender As System.Object, e As System.EventArgs)
+  Private Sub Button32_Click(sender As System.Object, e As System.EventArgs) Handles Button32.Click
     Instance.TextBox45.Text = vbCrLf
     Instance.TextBox45.Text += vbCrLf & "　－諸元の性質を利用する方法－　　"
     Instance.TextBox45.Text += vbCrLf
@@ -366,7 +366,7 @@ Partial Public Class 設計基本諸元設計
     Dim img6 As Image = Image.FromFile(DSPPath6)
     Instance.PictureBox2.Image = img6
   End Sub
-  Private Sub Button33_Click(sender As System.Object, e As System.EventArgs)
+  Private Sub Button33_Click(sender As System.Object, e As System.EventArgs) Handles Button33.Click
     Instance.TextBox45.Text = vbCrLf
     Instance.TextBox45.Text += vbCrLf & "　－スケーリング法－　　"
     Instance.TextBox45.Text += vbCrLf
@@ -384,7 +384,7 @@ Partial Public Class 設計基本諸元設計
     Dim img7 As Image = Image.FromFile(DSPPath7)
     Instance.PictureBox2.Image = img7
   End Sub
-  Private Sub Button34_Click(sender As System.Object, e As System.EventArgs)
+  Private Sub Button34_Click(sender As System.Object, e As System.EventArgs) Handles Button34.Click
     Instance.TextBox45.Text = vbCrLf
     Instance.TextBox45.Text += vbCrLf & "　－バランス設計方法－　　"
     Instance.TextBox45.Text += vbCrLf

@@ -78,17 +78,23 @@ Partial Public Class 設計諸元設計
     Private StrPrint As String
     Private PageSetting As System.Drawing.Printing.PageSettings   'ページ設定項目(1)
 
+    Public Sub New()
+        'デザイナでフォームを作成する場合、この呼び出しは 
+        '省略できません
+        InitializeComponent()
+    End Sub
+
     Public Shared ReadOnly Property Instance() As 設計諸元設計
         Get
             ' A new form is created only when none exists yet or the old one was closed and
             ' disposed, so the screen always reopens inside the MDI parent.
             If _instance Is Nothing OrElse _instance.IsDisposed Then
                 _instance = New 設計諸元設計()
-                Instance.MdiParent = MDIParent1
+                _instance.MdiParent = MDIParent1
                 Dim On_edition As Single = 21
 
-                Instance.Text = "設計諸元設計 " & On_edition
-                Instance.Show()
+                _instance.Text = "設計諸元設計 " & On_edition
+                _instance.Show()
             End If
             Return _instance
         End Get
@@ -103,12 +109,12 @@ Partial Public Class 設計諸元設計
         End If
     End Function
 
-    Private Sub Button6_Click(sender As Object, e As EventArgs)
+    Private Sub Button6_Click(sender As Object, e As EventArgs) Handles Button6.Click
         ホーム.Instance.Show()
         ホーム.Instance.BringToFront()
     End Sub
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs)     '保存
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click     '保存
         Dim path_Folder As String
         Dim obj As New SaveFileDialog()
 
@@ -135,7 +141,7 @@ Partial Public Class 設計諸元設計
 
     End Sub
 
-    Private Sub Button4_Click(sender As Object, e As EventArgs)
+    Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
         ' TextBox51 holds the key 図, 元 or 量 of the report being printed. PrintPage reads it again
         ' to reload the text after the last page.
         Instance.TextBox51.Text = "図"
@@ -148,7 +154,7 @@ Partial Public Class 設計諸元設計
         PrintDocument4.Print()
     End Sub
 
-    Private Sub Button2_Click(sender As Object, e As EventArgs)
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         Instance.TextBox51.Text = "元"
 
         If Instance.TextBox51.Text = "図" Then StrPrint = Instance.TextBox77.Text
@@ -158,7 +164,7 @@ Partial Public Class 設計諸元設計
         PrintDocument4.Print()
     End Sub
 
-    Private Sub Button9_Click(sender As Object, e As EventArgs)
+    Private Sub Button9_Click(sender As Object, e As EventArgs) Handles Button9.Click
         Instance.TextBox51.Text = "量"
 
         If Instance.TextBox51.Text = "図" Then StrPrint = Instance.TextBox77.Text
@@ -176,7 +182,7 @@ Partial Public Class 設計諸元設計
     ''' </summary>
     Private Sub PrintDocument4_PrintPage _
    (ByVal sender As Object, _
-    ByVal e As System.Drawing.Printing.PrintPageEventArgs)
+    ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument4.PrintPage
 
         Dim fn As New Font("MS UI Gothic", 11)
         Dim RectF As RectangleF = New RectangleF( _
@@ -213,8 +219,8 @@ Partial Public Class 設計諸元設計
 
     End Sub
 
-    Private Sub Button74_Click(sender As Object, e As EventArgs)
-        Instance.TextBox11.Text = "図"
+    Private Sub Button74_Click(sender As Object, e As EventArgs) Handles Button74.Click
+        Instance.TextBox51.Text = "図"
 
         PrintDocument4.DefaultPageSettings = PageSetting
 
@@ -227,8 +233,8 @@ Partial Public Class 設計諸元設計
 
     End Sub
 
-    Private Sub Button5_Click(sender As Object, e As EventArgs)
-        Instance.TextBox11.Text = "元"
+    Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
+        Instance.TextBox51.Text = "元"
 
         PrintDocument4.DefaultPageSettings = PageSetting
 
@@ -240,8 +246,8 @@ Partial Public Class 設計諸元設計
 
     End Sub
 
-    Private Sub Button11_Click(sender As Object, e As EventArgs)
-        Instance.TextBox11.Text = "量"
+    Private Sub Button11_Click(sender As Object, e As EventArgs) Handles Button11.Click
+        Instance.TextBox51.Text = "量"
 
         PrintDocument4.DefaultPageSettings = PageSetting
 
@@ -253,19 +259,19 @@ Partial Public Class 設計諸元設計
 
     End Sub
 
-    Private Sub Button7_Click(sender As Object, e As EventArgs)
+    Private Sub Button7_Click(sender As Object, e As EventArgs) Handles Button7.Click
         '図クリップボードコピー
         Clipboard.SetDataObject(Instance.TextBox77.Text, True)
 
     End Sub
 
-    Private Sub Button3_Click(sender As Object, e As EventArgs)
+    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
         '元クリップボードコピー
         Clipboard.SetDataObject(Instance.TextBox78.Text, True)
 
     End Sub
 
-    Private Sub Button8_Click(sender As Object, e As EventArgs)
+    Private Sub Button8_Click(sender As Object, e As EventArgs) Handles Button8.Click
         '量クリップボードコピー
         Clipboard.SetDataObject(Instance.TextBox76.Text, True)
 

@@ -60,6 +60,174 @@ Partial Public Class 設計基本諸元設計
     Friend WithEvents Label106 As System.Windows.Forms.Label
     Friend WithEvents Label100 As System.Windows.Forms.Label
     Friend WithEvents Label84 As System.Windows.Forms.Label
+    Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
+    Friend WithEvents Panel6 As System.Windows.Forms.Panel
+    Friend WithEvents Button22 As System.Windows.Forms.Button
+    Friend WithEvents Panel17 As System.Windows.Forms.Panel
+    Friend WithEvents TextBox41 As System.Windows.Forms.TextBox
+    Friend WithEvents Label55 As System.Windows.Forms.Label
+    Friend WithEvents Label56 As System.Windows.Forms.Label
+    Friend WithEvents Label57 As System.Windows.Forms.Label
+    Friend WithEvents Panel37 As System.Windows.Forms.Panel
+    Friend WithEvents Label135 As System.Windows.Forms.Label
+    Friend WithEvents Label58 As System.Windows.Forms.Label
+    Friend WithEvents Label136 As System.Windows.Forms.Label
+    Friend WithEvents Label71 As System.Windows.Forms.Label
+    Friend WithEvents Label137 As System.Windows.Forms.Label
+    Friend WithEvents Label76 As System.Windows.Forms.Label
+    Friend WithEvents Panel23 As System.Windows.Forms.Panel
+    Friend WithEvents Label75 As System.Windows.Forms.Label
+    Friend WithEvents Label88 As System.Windows.Forms.Label
+    Friend WithEvents TextBox40 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox37 As System.Windows.Forms.TextBox
+    Friend WithEvents Label34 As System.Windows.Forms.Label
+    Friend WithEvents Label47 As System.Windows.Forms.Label
+    Friend WithEvents Label60 As System.Windows.Forms.Label
+    Friend WithEvents Label89 As System.Windows.Forms.Label
+    Friend WithEvents Label70 As System.Windows.Forms.Label
+    Friend WithEvents Label87 As System.Windows.Forms.Label
+    Friend WithEvents Panel4 As System.Windows.Forms.Panel
+    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents TextBox38 As System.Windows.Forms.TextBox
+    Friend WithEvents Panel12 As System.Windows.Forms.Panel
+    Friend WithEvents Label138 As System.Windows.Forms.Label
+    Friend WithEvents Label139 As System.Windows.Forms.Label
+    Friend WithEvents Label140 As System.Windows.Forms.Label
+    Friend WithEvents Panel28 As System.Windows.Forms.Panel
+    Friend WithEvents TextBox39 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox42 As System.Windows.Forms.TextBox
+    Friend WithEvents Label90 As System.Windows.Forms.Label
+    Friend WithEvents Label99 As System.Windows.Forms.Label
+    Friend WithEvents Label130 As System.Windows.Forms.Label
+    Friend WithEvents Label132 As System.Windows.Forms.Label
+    Friend WithEvents Label97 As System.Windows.Forms.Label
+    Friend WithEvents Label133 As System.Windows.Forms.Label
+    Friend WithEvents Label134 As System.Windows.Forms.Label
+    Friend WithEvents Label101 As System.Windows.Forms.Label
+    Friend WithEvents Panel10 As System.Windows.Forms.Panel
+    Friend WithEvents Button19 As System.Windows.Forms.Button
+    Friend WithEvents Label37 As System.Windows.Forms.Label
+    Friend WithEvents Panel5 As System.Windows.Forms.Panel
+    Friend WithEvents Panel21 As System.Windows.Forms.Panel
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents Label104 As System.Windows.Forms.Label
+    Friend WithEvents Label102 As System.Windows.Forms.Label
+    Friend WithEvents Panel18 As System.Windows.Forms.Panel
+    Friend WithEvents Label61 As System.Windows.Forms.Label
+    Friend WithEvents Label69 As System.Windows.Forms.Label
+    Friend WithEvents Label68 As System.Windows.Forms.Label
+    Friend WithEvents Label67 As System.Windows.Forms.Label
+    Friend WithEvents Label66 As System.Windows.Forms.Label
+    Friend WithEvents Label65 As System.Windows.Forms.Label
+    Friend WithEvents Label82 As System.Windows.Forms.Label
+    Friend WithEvents Label64 As System.Windows.Forms.Label
+    Friend WithEvents Button10 As System.Windows.Forms.Button
+    Friend WithEvents Button4 As System.Windows.Forms.Button
+    Friend WithEvents Label81 As System.Windows.Forms.Label
+    Friend WithEvents Label80 As System.Windows.Forms.Label
+    Friend WithEvents Label79 As System.Windows.Forms.Label
+    Friend WithEvents Label78 As System.Windows.Forms.Label
+    Friend WithEvents Label77 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label49 As System.Windows.Forms.Label
+    Friend WithEvents Label48 As System.Windows.Forms.Label
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents Button12 As System.Windows.Forms.Button
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents Button11 As System.Windows.Forms.Button
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+    Friend WithEvents Panel8 As System.Windows.Forms.Panel
+    Friend WithEvents Label27 As System.Windows.Forms.Label
+    Friend WithEvents Panel7 As System.Windows.Forms.Panel
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents Label125 As System.Windows.Forms.Label
+    Friend WithEvents Button6 As System.Windows.Forms.Button
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents Label53 As System.Windows.Forms.Label
+    Friend WithEvents Label41 As System.Windows.Forms.Label
+    Friend WithEvents Label43 As System.Windows.Forms.Label
+    Friend WithEvents Label42 As System.Windows.Forms.Label
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
+    Friend WithEvents Panel32 As System.Windows.Forms.Panel
+    Friend WithEvents Panel34 As System.Windows.Forms.Panel
+    Friend WithEvents Button74 As System.Windows.Forms.Button
+    Friend WithEvents Button38 As System.Windows.Forms.Button
+    Friend WithEvents Button16 As System.Windows.Forms.Button
+    Friend WithEvents Button36 As System.Windows.Forms.Button
+    Friend WithEvents Label129 As System.Windows.Forms.Label
+    Friend WithEvents Panel35 As System.Windows.Forms.Panel
+    Friend WithEvents Panel36 As System.Windows.Forms.Panel
+    Friend WithEvents Label85 As System.Windows.Forms.Label
+    Friend WithEvents Button43 As System.Windows.Forms.Button
+    Friend WithEvents Label131 As System.Windows.Forms.Label
+    Friend WithEvents TabPage4 As System.Windows.Forms.TabPage
+    Friend WithEvents Panel22 As System.Windows.Forms.Panel
+    Friend WithEvents Panel29 As System.Windows.Forms.Panel
+    Friend WithEvents Panel27 As System.Windows.Forms.Panel
+    Friend WithEvents Label119 As System.Windows.Forms.Label
+    Friend WithEvents Button18 As System.Windows.Forms.Button
+    Friend WithEvents Label36 As System.Windows.Forms.Label
+    Friend WithEvents Button20 As System.Windows.Forms.Button
+    Friend WithEvents Label118 As System.Windows.Forms.Label
+    Friend WithEvents Label117 As System.Windows.Forms.Label
+    Friend WithEvents Label121 As System.Windows.Forms.Label
+    Friend WithEvents Panel26 As System.Windows.Forms.Panel
+    Friend WithEvents Panel24 As System.Windows.Forms.Panel
+    Friend WithEvents Label35 As System.Windows.Forms.Label
+    Friend WithEvents Label115 As System.Windows.Forms.Label
+    Friend WithEvents Label116 As System.Windows.Forms.Label
+    Friend WithEvents Button26 As System.Windows.Forms.Button
+    Friend WithEvents Label122 As System.Windows.Forms.Label
+    Friend WithEvents Panel25 As System.Windows.Forms.Panel
+    Friend WithEvents Button31 As System.Windows.Forms.Button
+    Friend WithEvents Label128 As System.Windows.Forms.Label
+    Friend WithEvents TabPage5 As System.Windows.Forms.TabPage
+    Friend WithEvents Panel30 As System.Windows.Forms.Panel
+    Friend WithEvents Panel47 As System.Windows.Forms.Panel
+    Friend WithEvents Panel55 As System.Windows.Forms.Panel
+    Friend WithEvents Button35 As System.Windows.Forms.Button
+    Friend WithEvents Button34 As System.Windows.Forms.Button
+    Friend WithEvents Button33 As System.Windows.Forms.Button
+    Friend WithEvents Button32 As System.Windows.Forms.Button
+    Friend WithEvents Button21 As System.Windows.Forms.Button
+    Friend WithEvents Label120 As System.Windows.Forms.Label
+    Friend WithEvents Panel50 As System.Windows.Forms.Panel
+    Friend WithEvents Label123 As System.Windows.Forms.Label
+    Friend WithEvents Button25 As System.Windows.Forms.Button
+    Friend WithEvents Button28 As System.Windows.Forms.Button
+    Friend WithEvents Button27 As System.Windows.Forms.Button
+    Friend WithEvents Button29 As System.Windows.Forms.Button
+    Friend WithEvents Panel31 As System.Windows.Forms.Panel
+    Friend WithEvents ButtonAS As System.Windows.Forms.Button
+    Friend WithEvents Label124 As System.Windows.Forms.Label
+    Friend WithEvents PrintDocument1 As System.Drawing.Printing.PrintDocument
+    Friend WithEvents PrintPreviewDialog1 As System.Windows.Forms.PrintPreviewDialog
+
+    Private Shared _instance As 設計基本諸元設計
+    Private StrPrint As String
+    Private PageSetting As System.Drawing.Printing.PageSettings   'ページ設定項目(1)
+
+    Public Sub New()
+        'デザイナでフォームを作成する場合、この呼び出しは 
+        '省略できません
+        InitializeComponent()
+    End Sub
 
     ' 使用する時にインスタンスを生成する（遅延生成）
     ' 生成自体は最初の一度のみ
@@ -69,11 +237,11 @@ Partial Public Class 設計基本諸元設計
             ' creation, and callers bring an existing form forward themselves.
             If _instance Is Nothing OrElse _instance.IsDisposed Then
                 _instance = New 設計基本諸元設計()
-                Instance.MdiParent = MDIParent1    'MDI枠内に変更する設定
+                _instance.MdiParent = MDIParent1    'MDI枠内に変更する設定
                 Dim i As Single
                 i = 19
-                Instance.Text = "設計基本諸元設計 " & i
-                Instance.Show()
+                _instance.Text = "設計基本諸元設計 " & i
+                _instance.Show()
             End If
             Return _instance
         End Get
@@ -96,7 +264,7 @@ Partial Public Class 設計基本諸元設計
     End Function
 
 
-    Private Sub 設計基本諸元設計_Load(sender As Object, e As EventArgs)
+    Private Sub 設計基本諸元設計_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         Instance.TextBox45.Text = vbCrLf
         Instance.TextBox45.Text += vbCrLf & "　－概要－　　"
@@ -115,28 +283,28 @@ Partial Public Class 設計基本諸元設計
         Instance.PictureBox2.Image = img
 
     End Sub
-    Private Sub Button6_Click_1(sender As Object, e As EventArgs)
+    Private Sub Button6_Click_1(sender As Object, e As EventArgs) Handles Button6.Click
 
         ホーム.Instance.Show()
         ホーム.Instance.BringToFront()
 
     End Sub
 
-    Private Sub Button43_Click(sender As Object, e As EventArgs)
+    Private Sub Button43_Click(sender As Object, e As EventArgs) Handles Button43.Click
 
         ホーム.Instance.Show()
         ホーム.Instance.BringToFront()
 
     End Sub
 
-    Private Sub Button31_Click(sender As Object, e As EventArgs)
+    Private Sub Button31_Click(sender As Object, e As EventArgs) Handles Button31.Click
 
         ホーム.Instance.Show()
         ホーム.Instance.BringToFront()
 
     End Sub
 
-    Private Sub ButtonAS_Click(sender As Object, e As EventArgs)
+    Private Sub ButtonAS_Click(sender As Object, e As EventArgs) Handles ButtonAS.Click
         ホーム.Instance.Show()
         ホーム.Instance.BringToFront()
 
@@ -150,7 +318,7 @@ Partial Public Class 設計基本諸元設計
     End Sub
 
     'ウォーム２歯数
-    Private Sub Button11_Click(sender As Object, e As EventArgs)
+    Private Sub Button11_Click(sender As Object, e As EventArgs) Handles Button11.Click
         Dim N1, m1, N As Double
 
         ' Each input is checked in turn. The first bad one is cleared, the caution window is
@@ -176,7 +344,7 @@ Partial Public Class 設計基本諸元設計
         Instance.TextBox19.Text = N
     End Sub
     'ギヤ回転比
-    Private Sub Button4_Click(sender As Object, e As EventArgs)
+    Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
         Dim N1, m1, N As Double
 
         If Double.TryParse(Instance.TextBox3.Text, N1) Then
@@ -200,7 +368,7 @@ Partial Public Class 設計基本諸元設計
         Instance.TextBox5.Text = m1
     End Sub
     'リード角
-    Private Sub Button12_Click(sender As Object, e As EventArgs)
+    Private Sub Button12_Click(sender As Object, e As EventArgs) Handles Button12.Click
 
         Dim B, B1, d As Double
 
@@ -226,7 +394,7 @@ Partial Public Class 設計基本諸元設計
     End Sub
 
     'ゲート角
-    Private Sub Button10_Click(sender As Object, e As EventArgs)
+    Private Sub Button10_Click(sender As Object, e As EventArgs) Handles Button10.Click
         Dim b, b1, d, BC As Double
 
         If Double.TryParse(Instance.TextBox20.Text, BC) Then
@@ -248,7 +416,7 @@ Partial Public Class 設計基本諸元設計
     End Sub
 
     'ウォーム頂隙，歯元隙 入れ替え
-    Private Sub Button19_Click(sender As Object, e As EventArgs)
+    Private Sub Button19_Click(sender As Object, e As EventArgs) Handles Button19.Click
 
         Dim a1, a2, b1, b2 As Double
 
@@ -276,7 +444,7 @@ Partial Public Class 設計基本諸元設計
         Instance.TextBox15.Text = 0
 
     End Sub
-    Private Sub Button22_Click(sender As Object, e As EventArgs)
+    Private Sub Button22_Click(sender As Object, e As EventArgs) Handles Button22.Click
 
         Dim a1, a2, a3, a4 As Double
         Dim b1, b2, b3, b4 As Double
@@ -311,7 +479,7 @@ Partial Public Class 設計基本諸元設計
     End Sub
 
     'ファイル保存
-    Private Sub Button38_Click(sender As Object, e As EventArgs)
+    Private Sub Button38_Click(sender As Object, e As EventArgs) Handles Button38.Click
 
         Dim app1, app2, app3 As String
         Dim test_sfd As SaveFileDialog
@@ -340,13 +508,13 @@ Partial Public Class 設計基本諸元設計
     End Sub
 
     'ブリント
-    Private Sub Button16_Click(sender As Object, e As EventArgs)
+    Private Sub Button16_Click(sender As Object, e As EventArgs) Handles Button16.Click
         ' PrintPage consumes StrPrint page by page, so it must hold the full sheet before printing
         ' starts.
         StrPrint = Instance.TextBox77.Text
         PrintDocument1.Print()
     End Sub
-    Private Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
+    Private Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
         Dim printFont As New Font("MS UI Gothic", 11)
 
         Dim intCntChr As Integer
@@ -391,7 +559,7 @@ Partial Public Class 設計基本諸元設計
         End If
     End Sub
 
-    Private Sub Button74_Click(sender As Object, e As EventArgs)
+    Private Sub Button74_Click(sender As Object, e As EventArgs) Handles Button74.Click
         ' Page settings are applied before the preview so it paginates with the same margins
         ' PrintPage measures against.
         PrintDocument1.DefaultPageSettings = PageSetting
@@ -401,7 +569,7 @@ Partial Public Class 設計基本諸元設計
     End Sub
 
     'クリップボードに保存(テキストのみ)
-    Private Sub Button36_Click(sender As Object, e As EventArgs)
+    Private Sub Button36_Click(sender As Object, e As EventArgs) Handles Button36.Click
         ' True keeps the text on the clipboard after the application exits.
         Clipboard.SetDataObject(Instance.TextBox77.Text, True)
     End Sub

@@ -10,7 +10,7 @@ Partial Public Class 設計基本諸元設計
     ''' fields are not read at all. The design is computed only when the check-box count and all
     ''' sixteen values pass.
     ''' </summary>
-    Private Sub Button2_Click(sender As Object, e As EventArgs)
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
 
         Dim count As Double
 

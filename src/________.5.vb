@@ -257,7 +257,7 @@ Partial Public Class 設計基本諸元設計
                                         If (Instance.CheckBox2.Checked = True And Instance.CheckBox4.Checked = True And Instance.CheckBox5.Checked = True) Then
                                             GoTo 8000
                                         Else
-                                            If (Instance.CheckBox2.Checked = True And Instance.CheckBox4.Checked = True And Instance.CheckBox5.Checked = True) Then
+                                            If (Instance.CheckBox3.Checked = True And Instance.CheckBox4.Checked = True And Instance.CheckBox5.Checked = True) Then
                                                 GoTo 9000
                                             End If
                                         End If

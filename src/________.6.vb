@@ -6,7 +6,7 @@ Partial Public Class 設計基本諸元設計
     ''' Fills the guide text box with steps for designing around an existing worm, wheel or both,
     ''' then shows the matching illustration. Controls are reached through Instance, not Me.
     ''' </summary>
-    Private Sub Button35_Click(sender As Object, e As EventArgs)
+    Private Sub Button35_Click(sender As Object, e As EventArgs) Handles Button35.Click
         ' Assigns rather than appends, so repeated clicks rebuild the text instead of duplicating
         ' it.
         Instance.TextBox45.Text = vbNewLine
