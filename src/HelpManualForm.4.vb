@@ -147,7 +147,7 @@ Partial Public Class HelpManualForm
 
     End Sub
 
-    Private Sub ButtonC10_Click(sender As Object, e As EventArgs) Handles ButtonC10.Click
+    Private Sub ButtonC10_Click(sender As Object, e As EventArgs) Handles CategoryButton10.Click
 
         Instance.TextBox2.Text = vbCrLf
 

@@ -256,7 +256,7 @@ Partial Public Class HomeManualForm
     ''' This page covers the surface generator, the line where the surface meets the base plane, of
     ''' which the helicoid is the ruled surface.
     ''' </summary>
-    Private Sub ButtonC10_Click(sender As System.Object, e As System.EventArgs) Handles ButtonC10.Click
+    Private Sub ButtonC10_Click(sender As System.Object, e As System.EventArgs) Handles SectionCButton10.Click
         Instance.TextBox3.Text = vbCrLf
 
         Instance.TextBox3.Text += vbCrLf + "　－歯面母線－"
@@ -279,7 +279,7 @@ Partial Public Class HomeManualForm
     ''' This page covers the involute profile, the section of the helicoid cut by a plane normal to
     ''' the axis.
     ''' </summary>
-    Private Sub ButtonC11_Click(sender As System.Object, e As System.EventArgs) Handles ButtonC11.Click
+    Private Sub ButtonC11_Click(sender As System.Object, e As System.EventArgs) Handles SectionCButton11.Click
         Instance.TextBox3.Text = vbCrLf
 
         Instance.TextBox3.Text += vbCrLf + "　－インボリュート歯形－"
@@ -301,7 +301,7 @@ Partial Public Class HomeManualForm
     ''' This page covers helices on cylinders coaxial with the gear. It defines the helix angle on
     ''' the pitch cylinder and on the base cylinder.
     ''' </summary>
-    Private Sub ButtonC12_Click(sender As System.Object, e As System.EventArgs) Handles ButtonC12.Click
+    Private Sub ButtonC12_Click(sender As System.Object, e As System.EventArgs) Handles SectionCButton12.Click
         Instance.TextBox3.Text = vbCrLf
 
         Instance.TextBox3.Text += vbCrLf + "　－つる巻き線－"
@@ -327,7 +327,7 @@ Partial Public Class HomeManualForm
     ''' <summary>
     ''' This page covers contact lines drawn on the helicoid and on the worm and wheel surfaces.
     ''' </summary>
-    Private Sub ButtonC13_Click(sender As System.Object, e As System.EventArgs) Handles ButtonC13.Click
+    Private Sub ButtonC13_Click(sender As System.Object, e As System.EventArgs) Handles SectionCButton13.Click
         Instance.TextBox3.Text = vbCrLf
 
         Instance.TextBox3.Text += vbCrLf + "　－触線－"
@@ -348,7 +348,7 @@ Partial Public Class HomeManualForm
     ''' This page covers left and right hand with left and right flanks for the worm. The wheel
     ''' version below has the same layout and uses its own image.
     ''' </summary>
-    Private Sub ButtonC14_Click(sender As System.Object, e As System.EventArgs) Handles ButtonC14.Click
+    Private Sub ButtonC14_Click(sender As System.Object, e As System.EventArgs) Handles SectionCButton14.Click
         Instance.TextBox3.Text = vbCrLf
 
         Instance.TextBox3.Text += vbCrLf + "　－左右のねじれと歯面（ウォームの場合）－"
@@ -363,7 +363,7 @@ Partial Public Class HomeManualForm
         Instance.PictureBox4.Image = image4
     End Sub
 
-    Private Sub ButtonC15_Click(sender As System.Object, e As System.EventArgs) Handles ButtonC15.Click
+    Private Sub ButtonC15_Click(sender As System.Object, e As System.EventArgs) Handles SectionCButton15.Click
         Instance.TextBox3.Text = vbCrLf
 
         Instance.TextBox3.Text += vbCrLf + "　－左右のねじれと歯面（ホイールの場合）－"

@@ -79,7 +79,7 @@ Partial Public Class HomeManualForm
     ''' Shows the profile-shift topic in the same TextBox3 and PictureBox4 panel as ButtonC5, again
     ''' replacing both the text and the picture.
     ''' </summary>
-    Private Sub ButtonC16_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonC16.Click
+    Private Sub ButtonC16_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SectionCButton16.Click
         Instance.TextBox3.Text = Chr(13) + Chr(10)
 
         Instance.TextBox3.Text &= Chr(13) + Chr(10) & "　　　"
@@ -100,7 +100,7 @@ Partial Public Class HomeManualForm
     ''' <summary>
     ''' Shows the multi-start worm topic in the TextBox3 and PictureBox4 panel.
     ''' </summary>
-    Private Sub ButtonC17_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonC17.Click
+    Private Sub ButtonC17_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SectionCButton17.Click
         Instance.TextBox3.Text = Chr(13) + Chr(10)
 
         Instance.TextBox3.Text &= Chr(13) + Chr(10) & "　　　"

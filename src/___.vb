@@ -1,6 +1,87 @@
 Partial Public Class 図取説
     Inherits System.Windows.Forms.Form
 
+    Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
+    Friend WithEvents Panel6 As System.Windows.Forms.Panel
+    Friend WithEvents Panel9 As System.Windows.Forms.Panel
+    Friend WithEvents Panel24 As System.Windows.Forms.Panel
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents ButtonA2 As System.Windows.Forms.Button
+    Friend WithEvents ButtonA1 As System.Windows.Forms.Button
+    Friend WithEvents Panel25 As System.Windows.Forms.Panel
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents ButtonA3 As System.Windows.Forms.Button
+    Friend WithEvents Panel7 As System.Windows.Forms.Panel
+    Friend WithEvents ButtonAK As System.Windows.Forms.Button
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox3 As System.Windows.Forms.PictureBox
+    Friend WithEvents TextBox3 As System.Windows.Forms.TextBox
+    Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
+    Friend WithEvents Panel10 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents Panel5 As System.Windows.Forms.Panel
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents ButtonB2 As System.Windows.Forms.Button
+    Friend WithEvents ButtonB1 As System.Windows.Forms.Button
+    Friend WithEvents Panel12 As System.Windows.Forms.Panel
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents ButtonB3 As System.Windows.Forms.Button
+    Friend WithEvents Panel11 As System.Windows.Forms.Panel
+    Friend WithEvents ButtonBK As System.Windows.Forms.Button
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents TabPage3 As System.Windows.Forms.TabPage
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents Panel15 As System.Windows.Forms.Panel
+    Friend WithEvents Panel16 As System.Windows.Forms.Panel
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents ButtonC2 As System.Windows.Forms.Button
+    Friend WithEvents ButtonC1 As System.Windows.Forms.Button
+    Friend WithEvents Panel17 As System.Windows.Forms.Panel
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents ButtonC3 As System.Windows.Forms.Button
+    Friend WithEvents Panel4 As System.Windows.Forms.Panel
+    Friend WithEvents ButtonCK As System.Windows.Forms.Button
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents TabPage4 As System.Windows.Forms.TabPage
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents Panel18 As System.Windows.Forms.Panel
+    Friend WithEvents Panel19 As System.Windows.Forms.Panel
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents ButtonD2 As System.Windows.Forms.Button
+    Friend WithEvents ButtonD1 As System.Windows.Forms.Button
+    Friend WithEvents Panel22 As System.Windows.Forms.Panel
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents ButtonD3 As System.Windows.Forms.Button
+    Friend WithEvents Panel8 As System.Windows.Forms.Panel
+    Friend WithEvents ButtonDK As System.Windows.Forms.Button
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents TabPage5 As System.Windows.Forms.TabPage
+    Friend WithEvents Panel13 As System.Windows.Forms.Panel
+    Friend WithEvents Panel23 As System.Windows.Forms.Panel
+    Friend WithEvents Panel26 As System.Windows.Forms.Panel
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents ButtonE2 As System.Windows.Forms.Button
+    Friend WithEvents ButtonE1 As System.Windows.Forms.Button
+    Friend WithEvents Panel27 As System.Windows.Forms.Panel
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents ButtonE3 As System.Windows.Forms.Button
+    Friend WithEvents Panel14 As System.Windows.Forms.Panel
+    Friend WithEvents ButtonEK As System.Windows.Forms.Button
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents TabPage6 As System.Windows.Forms.TabPage
+    Friend WithEvents Panel20 As System.Windows.Forms.Panel
+    Friend WithEvents Panel28 As System.Windows.Forms.Panel
+    Friend WithEvents Panel29 As System.Windows.Forms.Panel
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents ButtonF2 As System.Windows.Forms.Button
+    Friend WithEvents ButtonF1 As System.Windows.Forms.Button
+    Friend WithEvents Panel30 As System.Windows.Forms.Panel
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents ButtonF3 As System.Windows.Forms.Button
+    Friend WithEvents Panel21 As System.Windows.Forms.Panel
+    Friend WithEvents ButtonFK As System.Windows.Forms.Button
+    Friend WithEvents Label9 As System.Windows.Forms.Label
     Friend WithEvents TabPage7 As System.Windows.Forms.TabPage
     Friend WithEvents Panel31 As System.Windows.Forms.Panel
     Friend WithEvents Panel32 As System.Windows.Forms.Panel
@@ -39,15 +120,12 @@ Partial Public Class 図取説
             ' disposal. Later calls return the existing form without showing it again.
             If _instance Is Nothing OrElse _instance.IsDisposed Then
                 _instance = New 図取説()
-                ' Instance is read again here but returns the new form, because _instance is
-                ' already assigned. If that assignment moved below these lines, the getter would
-                ' call itself without end.
-                Instance.MdiParent = My.Forms.MDIParent1
+                _instance.MdiParent = My.Forms.MDIParent1
                 ' The title becomes "図取説 14", since CStr of the Single 14 gives "14".
                 Dim ver As Single = 14
-                Instance.Text = "図取説 " & CStr(ver)
+                _instance.Text = "図取説 " & CStr(ver)
                 ' Callers that only read Instance still get a visible window.
-                Instance.Show()
+                _instance.Show()
             End If
             Return _instance
         End Get

@@ -1,5 +1,27 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class 設定表示設定
     Inherits System.Windows.Forms.Form
+
+    Private Shared _instance As 設定表示設定
+
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
+    'フォームがコンポーネントの一覧をクリーンアップするために dispose をオーバーライドします。
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Windows フォーム デザイナーで必要です。
+    Private components As System.ComponentModel.IContainer
 
     'メモ: 以下のプロシージャは Windows フォーム デザイナーで必要です。
     'Windows フォーム デザイナーを使用して変更できます。  
@@ -1049,6 +1071,10 @@ Partial Class 設定表示設定
         InitializeComponentPart2()
         InitializeComponentPart3()
         InitializeComponentPart4()
+    End Sub
+
+    Private Sub InitializeComponentPart2()
+        Throw New NotImplementedException("InitializeComponentPart2: filled by issue 3")
     End Sub
 
 End Class

@@ -60,15 +60,13 @@ Partial Public Class 設定表示設定
             ' closed, not only on first use.
             If _instance Is Nothing OrElse _instance.IsDisposed Then
                 _instance = New 設定表示設定
-                ' _instance is already set, so reading Instance here returns it without creating
-                ' another form.
-                Instance.MdiParent = MDIParent1
+                _instance.MdiParent = MDIParent1
                 Dim i As Single = 24
                 ' The title becomes "設定表示設定 24".
-                Instance.Text = "設定表示設定 " & i
+                _instance.Text = "設定表示設定 " & i
                 ' The form is shown as soon as it is created, so any first access to Instance
                 ' makes it visible.
-                Instance.Show()
+                _instance.Show()
             End If
             Return _instance
         End Get
