@@ -1,6 +1,6 @@
 Imports System.Math
 
-Partial Public Class ConeDiagramForm
+Partial Public Class AnalysisDrawingFormB
     Inherits Form
     '
     '２．座標系 描画ルーチン
@@ -517,8 +517,8 @@ Partial Public Class ConeDiagramForm
         KB(2) = Xzyo3
         KB(3) = "Ｐ"
         KB(8) = 1 '大小指定
-        DrawLabels(KB)
-        ' This restore must come after DrawCircles and DrawLabels, which run while the
+        文字Ｂ(KB)
+        ' This restore must come after DrawCircles and 文字Ｂ, which run while the
         ' RadioButton35/36 selection is swapped.
         If iRAD = 1 And RAD = 1 Then
             設定歯車設定.Instance.RadioButton36.Checked = True

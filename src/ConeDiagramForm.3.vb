@@ -1,4 +1,4 @@
-Partial Public Class ConeDiagramForm
+Partial Public Class AnalysisDrawingFormB
     Inherits Form
 
     ''' <summary>
@@ -7,7 +7,7 @@ Partial Public Class ConeDiagramForm
     ''' origins and scales, then mirrored onto the mating gear with and without the CX/CW/CY
     ''' rotation. XjikuEN(0) is not read.
     ''' </summary>
-    Public Sub DrawShaftCircle(XjikuEN() As Double)
+    Public Sub 軸円Ｂ(XjikuEN() As Double)
 
         ' These are narrowed to Single, as are the chord points Cx1 to Cz2.
         Dim Xjiku As Single = XjikuEN(1)

@@ -1,9 +1,9 @@
-Partial Public Class ConeDiagramForm
+Partial Public Class AnalysisDrawingFormB
     Inherits Form
 
     '文字
     '********************************************
-    Public Sub DrawLabels(ByVal XMOJI() As Object)
+    Public Sub 文字Ｂ(ByVal XMOJI() As Object)
         ' XMOJI holds the x, y and third coordinate of the point, the label text, and a view
         ' selector given as numeric text. Item 4 "0" draws on every view of a group, and "1", "2"
         ' or "3" draw on one view only.

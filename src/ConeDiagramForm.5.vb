@@ -1,6 +1,6 @@
 Imports System.Math
 
-Partial Public Class ConeDiagramForm
+Partial Public Class AnalysisDrawingFormB
     Inherits Form
 
     ''' <summary>

@@ -6,7 +6,7 @@ Imports System.Drawing.Printing
 Imports System.Drawing.Text
 
 
-Partial Public Class ConeDiagramForm
+Partial Public Class AnalysisDrawingFormB
     Inherits Form
 
     ''' <summary>
@@ -15,7 +15,7 @@ Partial Public Class ConeDiagramForm
     ''' as built, set 3 after the mirror and the TH1–TH3 matrix, and set 4 after the mirror only.
     ''' XENSUI must hold at least ten entries; entries 0 to 6 and 9 are read and narrowed to Single.
     ''' </summary>
-    Public Sub DrawCone(ByVal XENSUI() As Double)
+    Public Sub 円錐Ｂ(ByVal XENSUI() As Double)
 
         Dim SYURUIKEISUU As Single
 

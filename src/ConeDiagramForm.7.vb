@@ -3,7 +3,7 @@ Option Explicit On
 
 Imports System.Math
 
-Partial Public Class ConeDiagramForm
+Partial Public Class AnalysisDrawingFormB
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
@@ -12,7 +12,7 @@ Partial Public Class ConeDiagramForm
     ''' zoom. The third shows it after the Pmax/STC map and the AngA/AngB/AngC transform, and the
     ''' fourth after the Pmax/STC map alone.
     ''' </summary>
-    Sub DrawCylinderView(ByVal XENTOU() As Double)
+    Sub 円筒Ｂ(ByVal XENTOU() As Double)
         Dim gX, gY, WA0, WA1, PoX As Double
         Dim SNa, SNb, SNc, XG, SZx As Double
         Dim fontP_8 As Font

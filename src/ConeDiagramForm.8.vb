@@ -1,4 +1,4 @@
-Partial Public Class ConeDiagramForm
+Partial Public Class AnalysisDrawingFormB
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
@@ -6,7 +6,7 @@ Partial Public Class ConeDiagramForm
     ''' gnano) of four views each. XENBAN must reach index 9: (1) is the X position, (3) the Z of
     ''' the disc plane, and (4) and (5) the inner and outer radius.
     ''' </summary>
-    Public Sub DrawDiscView(ByVal XENBAN() As Double)
+    Public Sub 円板Ｂ(ByVal XENBAN() As Double)
 
         'XENBAN(9): 色
 

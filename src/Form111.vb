@@ -4,6 +4,38 @@ Partial Public Class 解析立体
     Friend WithEvents PictureBox3 As PictureBox
     Friend WithEvents PictureBox4 As PictureBox
 
+    ' インスタンス作成
+    Private Shared _instance As 解析立体
+    Public Shared ReadOnly Property Instance() As 解析立体
+        Get
+            ' A disposed form cannot be shown again, so a closed window is rebuilt here on next
+            ' access.
+            If (_instance Is Nothing) OrElse (_instance.IsDisposed) Then
+
+                _instance = New 解析立体() ' フォームの再表示処理をここ一か所にする
+
+                _instance.MdiParent = MDIParent1
+
+                Dim 解析立体のバージョン As Single = 11
+                _instance.Text = "解析立体 " & 解析立体のバージョン
+
+                _instance.Show()
+
+            End If
+            Return _instance
+        End Get
+    End Property
+
+    Public Shared Function GetExeAppPath() As String
+        Dim asm As System.Reflection.Assembly = System.Reflection.Assembly.GetEntryAssembly()
+        ' Returns an empty string when there is no entry assembly, instead of failing on
+        ' asm.Location.
+        If asm Is Nothing Then
+            Return ""
+        End If
+        Return System.IO.Path.GetDirectoryName(asm.Location)
+    End Function
+
     ''' <summary>
     ''' Draws one blue line on PictureBox4 from the point in XSEN(0..2) toward the point in
     ''' XSEN(3..5). It uses the same THS turn and PHIS/DS projection as the surface views. XSEN

@@ -2,6 +2,10 @@ Partial Public Class 解析動画
     Inherits System.Windows.Forms.Form
 
     Friend WithEvents TextBox5 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox3 As System.Windows.Forms.TextBox
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents Button6 As System.Windows.Forms.Button
 
     ' インスタンス作成
     Private Shared _instance As 解析動画
@@ -13,18 +17,18 @@ Partial Public Class 解析動画
 
                 _instance = New 解析動画() ' フォームの再表示処理をここ一か所にする
 
-                Instance.MdiParent = MDIParent1
+                _instance.MdiParent = MDIParent1
 
                 Dim myBitmap As Bitmap
                 Dim kaiseki_kakudo As Single
                 kaiseki_kakudo = 10
-                Instance.Text = "解析動画 " & kaiseki_kakudo
+                _instance.Text = "解析動画 " & kaiseki_kakudo
 
-                Instance.Show()
+                _instance.Show()
 
                 ' The bitmap is created after Show, sized to PictureBox4 as it is at that moment.
-                myBitmap = New Bitmap(Instance.PictureBox4.Width, Instance.PictureBox4.Height)
-                Instance.PictureBox4.Image = myBitmap
+                myBitmap = New Bitmap(_instance.PictureBox4.Width, _instance.PictureBox4.Height)
+                _instance.PictureBox4.Image = myBitmap
             End If
             Return _instance
         End Get
@@ -193,7 +197,7 @@ Partial Public Class 解析動画
             歯車方向 = -1
         End If
         ' ********************************************************************************************単位変換の為設定初期化
-        If ホーム詳細設定Ⅰ.RadioButton5.Checked = True Then
+        If HomeDetailSettingsForm.Instance.RadioButton5.Checked = True Then
             ' The current TextBox11 value is saved in mm and temporarily replaced by the degree
             ' value. It is written back after the flank routine, and only under the same
             ' RadioButton5 condition.
@@ -247,7 +251,7 @@ Partial Public Class 解析動画
         ElseIf 歯車方向 = -1 Then
             設定歯車設定.Instance.RadioButton35.Checked = True
         End If
-        If ホーム詳細設定Ⅰ.RadioButton5.Checked = True Then
+        If HomeDetailSettingsForm.Instance.RadioButton5.Checked = True Then
             設計基本諸元設計.Instance.TextBox11.Text = mm
         End If
         If 制御１ = 1 Then
@@ -342,7 +346,7 @@ Partial Public Class 解析動画
         ElseIf 設定歯車設定.Instance.RadioButton35.Checked = True Then
             歯車方向 = -1
         End If
-        If ホーム詳細設定Ⅰ.RadioButton5.Checked = True Then
+        If HomeDetailSettingsForm.Instance.RadioButton5.Checked = True Then
             mm = 設計基本諸元設計.Instance.TextBox11.Text
             deg = 設計各種.Instance.TextBox1.Text
             設計基本諸元設計.Instance.TextBox11.Text = deg
@@ -388,7 +392,7 @@ Partial Public Class 解析動画
         ElseIf 歯車方向 = -1 Then
             設定歯車設定.Instance.RadioButton35.Checked = True
         End If
-        If ホーム詳細設定Ⅰ.RadioButton5.Checked = True Then
+        If HomeDetailSettingsForm.Instance.RadioButton5.Checked = True Then
             設計基本諸元設計.Instance.TextBox11.Text = mm
         End If
         If 制御１ = 1 Then

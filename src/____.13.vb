@@ -2,9 +2,9 @@ Partial Public Class 解析動画
     Inherits Form
 
     ''' <summary>
-    ''' Plays the 60-frame tooth surface animation of the selected data set in Form1.PictureBox4.
-    ''' The repeat count comes from Form1.TextBox3 and must be 1 to 5. The speed factor comes from
-    ''' Form1.TextBox4 and must be 0.2 to 5. The count is checked before the speed, and playback
+    ''' Plays the 60-frame tooth surface animation of the selected data set in PictureBox4.
+    ''' The repeat count comes from TextBox3 and must be 1 to 5. The speed factor comes from
+    ''' TextBox4 and must be 0.2 to 5. The count is checked before the speed, and playback
     ''' runs only if both pass. The method returns only after all passes, because every frame is
     ''' loaded and waited for on the calling thread.
     ''' </summary>
@@ -460,7 +460,7 @@ Partial Public Class 解析動画
 
         Dim 上限エラー値回数 As Double = 5
 
-        エラーチェック回数 = Form1.TextBox3.Text
+        エラーチェック回数 = Instance.TextBox3.Text
 
         '再生回数（表示回数)のエラートラップ
         If System.Double.TryParse(エラーチェック回数, 下限エラー住回数) = False Then
@@ -468,7 +468,7 @@ Partial Public Class 解析動画
             ' Text that does not parse as a number in the current culture clears TextBox3 and
             ' shows the caution. The speed is not checked in this case, so TextBox4 keeps whatever
             ' it holds.
-            Form1.TextBox3.Text = ""
+            Instance.TextBox3.Text = ""
             各種コーション表示.Show()
             各種コーション表示.Label1.Text = "再生回数を半角の数値で入力してください．"
 
@@ -478,15 +478,15 @@ Partial Public Class 解析動画
             ' the range, such as 2.5, is accepted.
             If 下限エラー住回数 < 下限エラー値回数 Then
 
-                Form1.Show()
-                Form1.TextBox3.Text = ""
+                Instance.Show()
+                Instance.TextBox3.Text = ""
                 各種コーション表示.Show()
                 各種コーション表示.Label1.Text = "再生回数を有効範囲内で入力してください．"
 
             ElseIf 上限エラー値回数 < 下限エラー住回数 Then
 
-                Form1.Show()
-                Form1.TextBox3.Text = ""
+                Instance.Show()
+                Instance.TextBox3.Text = ""
                 各種コーション表示.Show()
                 各種コーション表示.Label1.Text = "再生回数を有効範囲内で入力してください．"
 
@@ -507,14 +507,14 @@ Partial Public Class 解析動画
 
                 Dim 上限エラー値再生回数 As Double = 5
 
-                エラーチェック再生回数 = Form1.TextBox4.Text
+                エラーチェック再生回数 = Instance.TextBox4.Text
 
                 '再生スピードのエラートラップ
                 If System.Double.TryParse(エラーチェック再生回数, 下限エラー再生回数) = False Then
 
                     ' A non-numeric speed clears only TextBox4. The valid count in TextBox3 is
                     ' kept.
-                    Form1.TextBox4.Text = ""
+                    Instance.TextBox4.Text = ""
                     各種コーション表示.Show()
                     各種コーション表示.Label1.Text = "再生スピードを半角の数値で入力してください．"
 
@@ -524,20 +524,20 @@ Partial Public Class 解析動画
                     ' the division in the frame delay.
                     If 下限エラー再生回数 < 下限エラー値再生回数 Then
 
-                        Form1.Show()
-                        Form1.TextBox4.Text = ""
+                        Instance.Show()
+                        Instance.TextBox4.Text = ""
                         各種コーション表示.Show()
                         各種コーション表示.Label1.Text = "再生スピードを有効範囲内で入力してください．"
 
                     ElseIf 上限エラー値再生回数 < 下限エラー再生回数 Then
 
-                        Form1.Show()
-                        Form1.TextBox4.Text = ""
+                        Instance.Show()
+                        Instance.TextBox4.Text = ""
                         各種コーション表示.Show()
                         各種コーション表示.Label1.Text = "再生スピードを有効範囲内で入力してください．"
 
                     Else
-                        上限エラー住回数 = CDbl(Form1.TextBox3.Text)
+                        上限エラー住回数 = CDbl(Instance.TextBox3.Text)
                         ' The start value equals the lower limit of the count check, so a count of
                         ' 1 plays exactly one pass.
                         Dim 開始回数 As Double = 1
@@ -554,7 +554,7 @@ Partial Public Class 解析動画
                             ' converted back to a number in each Sleep below. It is read again on
                             ' every pass, so the text in TextBox4 at the start of a pass sets that
                             ' pass's delay.
-                            Dim 再生速度 = CStr(20 * Form1.TextBox4.Text)
+                            Dim 再生速度 = CStr(20 * Instance.TextBox4.Text)
 
 
                             ' Frame 1. Image.FromFile throws if the file is absent or is not a
@@ -565,7 +565,7 @@ Partial Public Class 解析動画
 
                             ' Each new frame replaces the previous one in PictureBox4. After the
                             ' last pass, frame 60 stays on screen.
-                            Form1.PictureBox4.Image = myPicture
+                            Instance.PictureBox4.Image = myPicture
                             ' The whole animation runs on the UI thread. DoEvents lets queued
                             ' messages, such as input and paints for other windows, run between
                             ' frames so the forms keep responding.
@@ -573,7 +573,7 @@ Partial Public Class 解析動画
                             ' Assigning Image only marks the box for repainting. Refresh paints it
                             ' at once, so the new frame is on screen before the Sleep, and the UI
                             ' thread paints nothing while it sleeps.
-                            Form1.PictureBox4.Refresh()
+                            Instance.PictureBox4.Refresh()
                             ' Each frame waits 1000 / (20 × speed) milliseconds. Speed 1 gives 50
                             ' ms, so one pass of 60 frames sleeps 3 s, and a count of 3 sleeps 9 s
                             ' in all. Speed 0.2 gives 250 ms (15 s a pass) and speed 5 gives 10 ms
@@ -590,448 +590,448 @@ Partial Public Class 解析動画
                             ' at 60, whatever other files are in the folder.
                             myPicture = Image.FromFile(filepath2)
 
-                            Form1.PictureBox4.Image = myPicture
+                            Instance.PictureBox4.Image = myPicture
                             My.Application.DoEvents()
-                            Form1.PictureBox4.Refresh()
+                            Instance.PictureBox4.Refresh()
                             System.Threading.Thread.Sleep(1000 / 再生速度)
 
 
                             myPicture = Image.FromFile(filepath3)
 
-                            Form1.PictureBox4.Image = myPicture
+                            Instance.PictureBox4.Image = myPicture
                             My.Application.DoEvents()
-                            Form1.PictureBox4.Refresh()
+                            Instance.PictureBox4.Refresh()
                             System.Threading.Thread.Sleep(1000 / 再生速度)
 
 
                             myPicture = Image.FromFile(filepath4)
 
-                            Form1.PictureBox4.Image = myPicture
+                            Instance.PictureBox4.Image = myPicture
                             My.Application.DoEvents()
-                            Form1.PictureBox4.Refresh()
+                            Instance.PictureBox4.Refresh()
                             System.Threading.Thread.Sleep(1000 / 再生速度)
 
 
                             myPicture = Image.FromFile(filepath5)
 
-                            Form1.PictureBox4.Image = myPicture
+                            Instance.PictureBox4.Image = myPicture
                             My.Application.DoEvents()
-                            Form1.PictureBox4.Refresh()
+                            Instance.PictureBox4.Refresh()
                             System.Threading.Thread.Sleep(1000 / 再生速度)
 
 
                             myPicture = Image.FromFile(filepath6)
 
-                            Form1.PictureBox4.Image = myPicture
+                            Instance.PictureBox4.Image = myPicture
                             My.Application.DoEvents()
-                            Form1.PictureBox4.Refresh()
+                            Instance.PictureBox4.Refresh()
                             System.Threading.Thread.Sleep(1000 / 再生速度)
 
 
                             myPicture = Image.FromFile(filepath7)
 
-                            Form1.PictureBox4.Image = myPicture
+                            Instance.PictureBox4.Image = myPicture
                             My.Application.DoEvents()
-                            Form1.PictureBox4.Refresh()
+                            Instance.PictureBox4.Refresh()
                             System.Threading.Thread.Sleep(1000 / 再生速度)
 
                             myPicture = Image.FromFile(filepath8)
 
-                            Form1.PictureBox4.Image = myPicture
+                            Instance.PictureBox4.Image = myPicture
                             My.Application.DoEvents()
-                            Form1.PictureBox4.Refresh()
+                            Instance.PictureBox4.Refresh()
                             System.Threading.Thread.Sleep(1000 / 再生速度)
 
 
                             myPicture = Image.FromFile(filepath9)
 
-                            Form1.PictureBox4.Image = myPicture
+                            Instance.PictureBox4.Image = myPicture
                             My.Application.DoEvents()
-                            Form1.PictureBox4.Refresh()
+                            Instance.PictureBox4.Refresh()
                             System.Threading.Thread.Sleep(1000 / 再生速度)
 
                             myPicture = Image.FromFile(filepath10)
 
-                            Form1.PictureBox4.Image = myPicture
+                            Instance.PictureBox4.Image = myPicture
                             My.Application.DoEvents()
-                            Form1.PictureBox4.Refresh()
+                            Instance.PictureBox4.Refresh()
                             System.Threading.Thread.Sleep(1000 / 再生速度)
 
 
                             myPicture = Image.FromFile(filepath11)
 
-                            Form1.PictureBox4.Image = myPicture
+                            Instance.PictureBox4.Image = myPicture
                             My.Application.DoEvents()
-                            Form1.PictureBox4.Refresh()
+                            Instance.PictureBox4.Refresh()
                             System.Threading.Thread.Sleep(1000 / 再生速度)
 
 
                             myPicture = Image.FromFile(filepath12)
 
-                            Form1.PictureBox4.Image = myPicture
+                            Instance.PictureBox4.Image = myPicture
                             My.Application.DoEvents()
-                            Form1.PictureBox4.Refresh()
+                            Instance.PictureBox4.Refresh()
                             System.Threading.Thread.Sleep(1000 / 再生速度)
 
 
                             myPicture = Image.FromFile(filepath13)
 
-                            Form1.PictureBox4.Image = myPicture
+                            Instance.PictureBox4.Image = myPicture
                             My.Application.DoEvents()
-                            Form1.PictureBox4.Refresh()
+                            Instance.PictureBox4.Refresh()
                             System.Threading.Thread.Sleep(1000 / 再生速度)
 
 
                             myPicture = Image.FromFile(filepath14)
 
-                            Form1.PictureBox4.Image = myPicture
+                            Instance.PictureBox4.Image = myPicture
                             My.Application.DoEvents()
-                            Form1.PictureBox4.Refresh()
+                            Instance.PictureBox4.Refresh()
                             System.Threading.Thread.Sleep(1000 / 再生速度)
 
 
                             myPicture = Image.FromFile(filepath15)
 
-                            Form1.PictureBox4.Image = myPicture
+                            Instance.PictureBox4.Image = myPicture
                             My.Application.DoEvents()
-                            Form1.PictureBox4.Refresh()
+                            Instance.PictureBox4.Refresh()
                             System.Threading.Thread.Sleep(1000 / 再生速度)
 
 
                             myPicture = Image.FromFile(filepath16)
 
-                            Form1.PictureBox4.Image = myPicture
+                            Instance.PictureBox4.Image = myPicture
                             My.Application.DoEvents()
-                            Form1.PictureBox4.Refresh()
+                            Instance.PictureBox4.Refresh()
                             System.Threading.Thread.Sleep(1000 / 再生速度)
 
                             myPicture = Image.FromFile(filepath17)
 
-                            Form1.PictureBox4.Image = myPicture
+                            Instance.PictureBox4.Image = myPicture
                             My.Application.DoEvents()
-                            Form1.PictureBox4.Refresh()
+                            Instance.PictureBox4.Refresh()
                             System.Threading.Thread.Sleep(1000 / 再生速度)
 
 
                             myPicture = Image.FromFile(filepath18)
 
-                            Form1.PictureBox4.Image = myPicture
+                            Instance.PictureBox4.Image = myPicture
                             My.Application.DoEvents()
-                            Form1.PictureBox4.Refresh()
+                            Instance.PictureBox4.Refresh()
                             System.Threading.Thread.Sleep(1000 / 再生速度)
 
 
                             myPicture = Image.FromFile(filepath19)
 
-                            Form1.PictureBox4.Image = myPicture
+                            Instance.PictureBox4.Image = myPicture
                             My.Application.DoEvents()
-                            Form1.PictureBox4.Refresh()
+                            Instance.PictureBox4.Refresh()
                             System.Threading.Thread.Sleep(1000 / 再生速度)
 
 
                             myPicture = Image.FromFile(filepath20)
 
-                            Form1.PictureBox4.Image = myPicture
+                            Instance.PictureBox4.Image = myPicture
                             My.Application.DoEvents()
-                            Form1.PictureBox4.Refresh()
+                            Instance.PictureBox4.Refresh()
                             System.Threading.Thread.Sleep(1000 / 再生速度)
 
 
                             myPicture = Image.FromFile(filepath21)
 
-                            Form1.PictureBox4.Image = myPicture
+                            Instance.PictureBox4.Image = myPicture
                             My.Application.DoEvents()
-                            Form1.PictureBox4.Refresh()
+                            Instance.PictureBox4.Refresh()
                             System.Threading.Thread.Sleep(1000 / 再生速度)
 
 
                             myPicture = Image.FromFile(filepath22)
 
-                            Form1.PictureBox4.Image = myPicture
+                            Instance.PictureBox4.Image = myPicture
                             My.Application.DoEvents()
-                            Form1.PictureBox4.Refresh()
+                            Instance.PictureBox4.Refresh()
                             System.Threading.Thread.Sleep(1000 / 再生速度)
 
 
                             myPicture = Image.FromFile(filepath23)
 
-                            Form1.PictureBox4.Image = myPicture
+                            Instance.PictureBox4.Image = myPicture
                             My.Application.DoEvents()
-                            Form1.PictureBox4.Refresh()
+                            Instance.PictureBox4.Refresh()
                             System.Threading.Thread.Sleep(1000 / 再生速度)
 
                             myPicture = Image.FromFile(filepath24)
 
-                            Form1.PictureBox4.Image = myPicture
+                            Instance.PictureBox4.Image = myPicture
                             My.Application.DoEvents()
-                            Form1.PictureBox4.Refresh()
+                            Instance.PictureBox4.Refresh()
                             System.Threading.Thread.Sleep(1000 / 再生速度)
 
 
                             myPicture = Image.FromFile(filepath25)
 
-                            Form1.PictureBox4.Image = myPicture
+                            Instance.PictureBox4.Image = myPicture
                             My.Application.DoEvents()
-                            Form1.PictureBox4.Refresh()
+                            Instance.PictureBox4.Refresh()
                             System.Threading.Thread.Sleep(1000 / 再生速度)
 
 
                             myPicture = Image.FromFile(filepath26)
 
-                            Form1.PictureBox4.Image = myPicture
+                            Instance.PictureBox4.Image = myPicture
                             My.Application.DoEvents()
-                            Form1.PictureBox4.Refresh()
+                            Instance.PictureBox4.Refresh()
                             System.Threading.Thread.Sleep(1000 / 再生速度)
 
 
                             myPicture = Image.FromFile(filepath27)
 
-                            Form1.PictureBox4.Image = myPicture
+                            Instance.PictureBox4.Image = myPicture
                             My.Application.DoEvents()
-                            Form1.PictureBox4.Refresh()
+                            Instance.PictureBox4.Refresh()
                             System.Threading.Thread.Sleep(1000 / 再生速度)
 
 
                             myPicture = Image.FromFile(filepath28)
 
-                            Form1.PictureBox4.Image = myPicture
+                            Instance.PictureBox4.Image = myPicture
                             My.Application.DoEvents()
-                            Form1.PictureBox4.Refresh()
+                            Instance.PictureBox4.Refresh()
                             System.Threading.Thread.Sleep(1000 / 再生速度)
 
 
                             myPicture = Image.FromFile(filepath29)
 
-                            Form1.PictureBox4.Image = myPicture
+                            Instance.PictureBox4.Image = myPicture
                             My.Application.DoEvents()
-                            Form1.PictureBox4.Refresh()
+                            Instance.PictureBox4.Refresh()
                             System.Threading.Thread.Sleep(1000 / 再生速度)
 
                             myPicture = Image.FromFile(filepath30)
 
-                            Form1.PictureBox4.Image = myPicture
+                            Instance.PictureBox4.Image = myPicture
                             My.Application.DoEvents()
-                            Form1.PictureBox4.Refresh()
+                            Instance.PictureBox4.Refresh()
                             System.Threading.Thread.Sleep(1000 / 再生速度)
 
 
                             myPicture = Image.FromFile(filepath31)
 
-                            Form1.PictureBox4.Image = myPicture
+                            Instance.PictureBox4.Image = myPicture
                             My.Application.DoEvents()
-                            Form1.PictureBox4.Refresh()
+                            Instance.PictureBox4.Refresh()
                             System.Threading.Thread.Sleep(1000 / 再生速度)
 
 
                             myPicture = Image.FromFile(filepath32)
 
-                            Form1.PictureBox4.Image = myPicture
+                            Instance.PictureBox4.Image = myPicture
                             My.Application.DoEvents()
-                            Form1.PictureBox4.Refresh()
+                            Instance.PictureBox4.Refresh()
                             System.Threading.Thread.Sleep(1000 / 再生速度)
 
 
                             myPicture = Image.FromFile(filepath33)
 
-                            Form1.PictureBox4.Image = myPicture
+                            Instance.PictureBox4.Image = myPicture
                             My.Application.DoEvents()
-                            Form1.PictureBox4.Refresh()
+                            Instance.PictureBox4.Refresh()
                             System.Threading.Thread.Sleep(1000 / 再生速度)
 
 
                             myPicture = Image.FromFile(filepath34)
 
-                            Form1.PictureBox4.Image = myPicture
+                            Instance.PictureBox4.Image = myPicture
                             My.Application.DoEvents()
-                            Form1.PictureBox4.Refresh()
+                            Instance.PictureBox4.Refresh()
                             System.Threading.Thread.Sleep(1000 / 再生速度)
 
 
                             myPicture = Image.FromFile(filepath35)
 
-                            Form1.PictureBox4.Image = myPicture
+                            Instance.PictureBox4.Image = myPicture
                             My.Application.DoEvents()
-                            Form1.PictureBox4.Refresh()
+                            Instance.PictureBox4.Refresh()
                             System.Threading.Thread.Sleep(1000 / 再生速度)
 
                             myPicture = Image.FromFile(filepath36)
 
-                            Form1.PictureBox4.Image = myPicture
+                            Instance.PictureBox4.Image = myPicture
                             My.Application.DoEvents()
-                            Form1.PictureBox4.Refresh()
+                            Instance.PictureBox4.Refresh()
                             System.Threading.Thread.Sleep(1000 / 再生速度)
 
 
                             myPicture = Image.FromFile(filepath37)
 
-                            Form1.PictureBox4.Image = myPicture
+                            Instance.PictureBox4.Image = myPicture
                             My.Application.DoEvents()
-                            Form1.PictureBox4.Refresh()
+                            Instance.PictureBox4.Refresh()
                             System.Threading.Thread.Sleep(1000 / 再生速度)
 
 
                             myPicture = Image.FromFile(filepath38)
 
-                            Form1.PictureBox4.Image = myPicture
+                            Instance.PictureBox4.Image = myPicture
                             My.Application.DoEvents()
-                            Form1.PictureBox4.Refresh()
+                            Instance.PictureBox4.Refresh()
                             System.Threading.Thread.Sleep(1000 / 再生速度)
 
 
                             myPicture = Image.FromFile(filepath39)
 
-                            Form1.PictureBox4.Image = myPicture
+                            Instance.PictureBox4.Image = myPicture
                             My.Application.DoEvents()
-                            Form1.PictureBox4.Refresh()
+                            Instance.PictureBox4.Refresh()
                             System.Threading.Thread.Sleep(1000 / 再生速度)
 
                             myPicture = Image.FromFile(filepath40)
 
-                            Form1.PictureBox4.Image = myPicture
+                            Instance.PictureBox4.Image = myPicture
                             My.Application.DoEvents()
-                            Form1.PictureBox4.Refresh()
+                            Instance.PictureBox4.Refresh()
                             System.Threading.Thread.Sleep(1000 / 再生速度)
 
                             myPicture = Image.FromFile(filepath41)
 
-                            Form1.PictureBox4.Image = myPicture
+                            Instance.PictureBox4.Image = myPicture
                             My.Application.DoEvents()
-                            Form1.PictureBox4.Refresh()
+                            Instance.PictureBox4.Refresh()
                             System.Threading.Thread.Sleep(1000 / 再生速度)
 
                             myPicture = Image.FromFile(filepath42)
 
-                            Form1.PictureBox4.Image = myPicture
+                            Instance.PictureBox4.Image = myPicture
                             My.Application.DoEvents()
-                            Form1.PictureBox4.Refresh()
+                            Instance.PictureBox4.Refresh()
                             System.Threading.Thread.Sleep(1000 / 再生速度)
 
                             myPicture = Image.FromFile(filepath43)
 
-                            Form1.PictureBox4.Image = myPicture
+                            Instance.PictureBox4.Image = myPicture
                             My.Application.DoEvents()
-                            Form1.PictureBox4.Refresh()
+                            Instance.PictureBox4.Refresh()
                             System.Threading.Thread.Sleep(1000 / 再生速度)
 
                             myPicture = Image.FromFile(filepath44)
 
-                            Form1.PictureBox4.Image = myPicture
+                            Instance.PictureBox4.Image = myPicture
                             My.Application.DoEvents()
-                            Form1.PictureBox4.Refresh()
+                            Instance.PictureBox4.Refresh()
                             System.Threading.Thread.Sleep(1000 / 再生速度)
 
                             myPicture = Image.FromFile(filepath45)
 
-                            Form1.PictureBox4.Image = myPicture
+                            Instance.PictureBox4.Image = myPicture
                             My.Application.DoEvents()
-                            Form1.PictureBox4.Refresh()
+                            Instance.PictureBox4.Refresh()
                             System.Threading.Thread.Sleep(1000 / 再生速度)
 
                             myPicture = Image.FromFile(filepath46)
 
-                            Form1.PictureBox4.Image = myPicture
+                            Instance.PictureBox4.Image = myPicture
                             My.Application.DoEvents()
-                            Form1.PictureBox4.Refresh()
+                            Instance.PictureBox4.Refresh()
                             System.Threading.Thread.Sleep(1000 / 再生速度)
 
                             myPicture = Image.FromFile(filepath47)
 
-                            Form1.PictureBox4.Image = myPicture
+                            Instance.PictureBox4.Image = myPicture
                             My.Application.DoEvents()
-                            Form1.PictureBox4.Refresh()
+                            Instance.PictureBox4.Refresh()
                             System.Threading.Thread.Sleep(1000 / 再生速度)
 
                             myPicture = Image.FromFile(filepath48)
 
-                            Form1.PictureBox4.Image = myPicture
+                            Instance.PictureBox4.Image = myPicture
                             My.Application.DoEvents()
-                            Form1.PictureBox4.Refresh()
+                            Instance.PictureBox4.Refresh()
                             System.Threading.Thread.Sleep(1000 / 再生速度)
 
                             myPicture = Image.FromFile(filepath49)
 
-                            Form1.PictureBox4.Image = myPicture
+                            Instance.PictureBox4.Image = myPicture
                             My.Application.DoEvents()
-                            Form1.PictureBox4.Refresh()
+                            Instance.PictureBox4.Refresh()
                             System.Threading.Thread.Sleep(1000 / 再生速度)
 
                             myPicture = Image.FromFile(filepath50)
 
-                            Form1.PictureBox4.Image = myPicture
+                            Instance.PictureBox4.Image = myPicture
                             My.Application.DoEvents()
-                            Form1.PictureBox4.Refresh()
+                            Instance.PictureBox4.Refresh()
                             System.Threading.Thread.Sleep(1000 / 再生速度)
 
                             myPicture = Image.FromFile(filepath51)
 
-                            Form1.PictureBox4.Image = myPicture
+                            Instance.PictureBox4.Image = myPicture
                             My.Application.DoEvents()
-                            Form1.PictureBox4.Refresh()
+                            Instance.PictureBox4.Refresh()
                             System.Threading.Thread.Sleep(1000 / 再生速度)
 
                             myPicture = Image.FromFile(filepath52)
 
-                            Form1.PictureBox4.Image = myPicture
+                            Instance.PictureBox4.Image = myPicture
                             My.Application.DoEvents()
-                            Form1.PictureBox4.Refresh()
+                            Instance.PictureBox4.Refresh()
                             System.Threading.Thread.Sleep(1000 / 再生速度)
 
                             myPicture = Image.FromFile(filepath53)
 
-                            Form1.PictureBox4.Image = myPicture
+                            Instance.PictureBox4.Image = myPicture
                             My.Application.DoEvents()
-                            Form1.PictureBox4.Refresh()
+                            Instance.PictureBox4.Refresh()
                             System.Threading.Thread.Sleep(1000 / 再生速度)
 
                             myPicture = Image.FromFile(filepath54)
 
-                            Form1.PictureBox4.Image = myPicture
+                            Instance.PictureBox4.Image = myPicture
                             My.Application.DoEvents()
-                            Form1.PictureBox4.Refresh()
+                            Instance.PictureBox4.Refresh()
                             System.Threading.Thread.Sleep(1000 / 再生速度)
 
                             myPicture = Image.FromFile(filepath55)
 
-                            Form1.PictureBox4.Image = myPicture
+                            Instance.PictureBox4.Image = myPicture
                             My.Application.DoEvents()
-                            Form1.PictureBox4.Refresh()
+                            Instance.PictureBox4.Refresh()
                             System.Threading.Thread.Sleep(1000 / 再生速度)
 
                             myPicture = Image.FromFile(filepath56)
 
-                            Form1.PictureBox4.Image = myPicture
+                            Instance.PictureBox4.Image = myPicture
                             My.Application.DoEvents()
-                            Form1.PictureBox4.Refresh()
+                            Instance.PictureBox4.Refresh()
                             System.Threading.Thread.Sleep(1000 / 再生速度)
 
                             myPicture = Image.FromFile(filepath57)
 
-                            Form1.PictureBox4.Image = myPicture
+                            Instance.PictureBox4.Image = myPicture
                             My.Application.DoEvents()
-                            Form1.PictureBox4.Refresh()
+                            Instance.PictureBox4.Refresh()
                             System.Threading.Thread.Sleep(1000 / 再生速度)
 
                             myPicture = Image.FromFile(filepath58)
 
-                            Form1.PictureBox4.Image = myPicture
+                            Instance.PictureBox4.Image = myPicture
                             My.Application.DoEvents()
-                            Form1.PictureBox4.Refresh()
+                            Instance.PictureBox4.Refresh()
                             System.Threading.Thread.Sleep(1000 / 再生速度)
 
                             myPicture = Image.FromFile(filepath59)
 
-                            Form1.PictureBox4.Image = myPicture
+                            Instance.PictureBox4.Image = myPicture
                             My.Application.DoEvents()
-                            Form1.PictureBox4.Refresh()
+                            Instance.PictureBox4.Refresh()
                             System.Threading.Thread.Sleep(1000 / 再生速度)
 
                             ' Last frame of a pass. The next pass starts again at frame 1 with no
                             ' pause beyond this frame's Sleep.
                             myPicture = Image.FromFile(filepath60)
 
-                            Form1.PictureBox4.Image = myPicture
+                            Instance.PictureBox4.Image = myPicture
                             My.Application.DoEvents()
-                            Form1.PictureBox4.Refresh()
+                            Instance.PictureBox4.Refresh()
                             System.Threading.Thread.Sleep(1000 / 再生速度)
 
                         Next

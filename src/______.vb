@@ -2169,7 +2169,7 @@ Public Class 解析切り下げ
 
                 Dim KAＰ数(45) As Object
 
-                解析歯面１Ｂ.歯面１コントロールＢ()
+                ToothSurfaceAnalysisForm.ControlToothSurface()
 
                 Dim JA数(12) As Object
                 ' The caption is placed on a circle of radius M底隙間 - C歯数 + J表面粗さ + 2, shifted 3 to

@@ -4,6 +4,37 @@ Partial Public Class ホームソフト解説
     Friend WithEvents PictureBox3 As System.Windows.Forms.PictureBox
     Friend WithEvents TextBox2 As System.Windows.Forms.TextBox
 
+    ' インスタンス作成
+    Private Shared _instance As ホームソフト解説
+
+    ' このフォームは唯一のインスタンスです
+    Public Shared ReadOnly Property Instance() As ホームソフト解説
+        Get
+            ' A closed form is disposed and cannot be shown again, so a fresh one is built in its
+            ' place; a live instance is reused.
+            If _instance Is Nothing OrElse _instance.IsDisposed Then
+                _instance = New ホームソフト解説()
+                _instance.MdiParent = MDIParent1
+                Dim myver As Single
+                myver = 2
+                _instance.Text = "ホームソフト解説 " & myver
+                _instance.Show()
+            End If
+            Return _instance
+        End Get
+    End Property
+
+    'アプリケーションの実行しているパスを取得する
+    Public Shared Function GetExeAppPath() As String
+        Dim asm As System.Reflection.Assembly = System.Reflection.Assembly.GetEntryAssembly()
+        ' Returns an empty string when there is no entry assembly, instead of failing on
+        ' asm.Location.
+        If asm Is Nothing Then
+            Return ""
+        End If
+        Return System.IO.Path.GetDirectoryName(asm.Location)
+    End Function
+
     ''' <summary>
     ''' Fills both panels when the form opens: the overview page goes into TextBox77 and
     ''' PictureBox1, and the notes summary goes into TextBox2 and PictureBox3. The buttons later
