@@ -7,21 +7,18 @@ Partial Public Class HelpManualForm
             'まだフォームが生成されていない、
             'またはすでに破棄されている場合は、インスタンスを再生成する
             If _instance Is Nothing OrElse _instance.IsDisposed Then
-                ' _instance must be assigned before Instance is read on the following lines. The
-                ' nested reads then return this object instead of entering this branch again and
-                ' recursing without end.
                 _instance = New HelpManualForm()
                 ' The parent is set before Show so the form first appears inside the MDI parent
                 ' window.
-                Instance.MdiParent = MDIParent1
+                _instance.MdiParent = MDIParent1
                 ' Single 5.0 converts to "5" when concatenated, so the title reads "ホーム取説Ⅱ 5". A
                 ' fractional value would be formatted with the current culture's decimal
                 ' separator.
                 Dim m_verup As Single = 5.0
-                Instance.Text = "ホーム取説Ⅱ " & m_verup
+                _instance.Text = "ホーム取説Ⅱ " & m_verup
                 ' Show raises Load, and the Load handler reads Instance. That works only because
                 ' _instance is already set at this point.
-                Instance.Show()
+                _instance.Show()
             End If
 
             ' An existing form is returned without calling Show again. A form that was hidden but

@@ -11,18 +11,16 @@ Partial Public Class HomeManualForm2
     Public Shared ReadOnly Property Instance As HomeManualForm2
         Get
             If _instance Is Nothing OrElse _instance.IsDisposed Then
-                ' _instance must be set before the Instance reads below, or each read would find
-                ' it Nothing and recurse without end.
                 _instance = New HomeManualForm2()
                 ' The parent is set before Show so the window opens inside MDIParent1 and not as a
                 ' top-level form.
-                Instance.MdiParent = MDIParent1
+                _instance.MdiParent = MDIParent1
                 Dim Version As Single = 6
                 ' CStr of the Single 6 gives "6", so the title ends in " 6".
-                Instance.Text = "ホーム取説Ⅲ " & CStr(Version)
+                _instance.Text = "ホーム取説Ⅲ " & CStr(Version)
                 ' Show runs only when a window is created; later reads return the existing window
                 ' without showing or activating it again.
-                Instance.Show()
+                _instance.Show()
             End If
             Return _instance
         End Get

@@ -5,15 +5,14 @@ Partial Public Class 設計各種
 
     Public Shared ReadOnly Property Instance() As 設計各種
         Get
-            ' A missing or disposed form is replaced, so callers never get a disposed one. Because
-            ' _instance is assigned first, the Instance calls below return it without looping.
+            ' A missing or disposed form is replaced, so callers never get a disposed one.
             ' Show and MdiParent happen only on creation; later callers must call Show themselves.
             If _instance Is Nothing OrElse _instance.IsDisposed Then
                 _instance = New 設計各種()
-                Instance.MdiParent = My.Forms.MDIParent1
+                _instance.MdiParent = My.Forms.MDIParent1
                 Dim 版 As Single = 18
-                Instance.Text = "設計各種 " & 版
-                Instance.Show()
+                _instance.Text = "設計各種 " & 版
+                _instance.Show()
             End If
             Return _instance
         End Get

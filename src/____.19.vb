@@ -16,23 +16,19 @@ Public Class 設定取説
             'まだ作成されていないか調べ、
             'されていないときは、つくる
             If _instance Is Nothing OrElse _instance.IsDisposed Then
-                ' _instance must be assigned before the Instance calls below. Each of those
-                ' re-enters this getter, which then returns _instance at once because it is set
-                ' and not disposed. With the order swapped, the getter would keep creating new
-                ' forms without end.
                 _instance = New 設定取説()
                 'MDI親子関係とする
-                Instance.MdiParent = MDIParent1
+                _instance.MdiParent = MDIParent1
                 Dim className As String = "設定取説 "
                 ' The caption is the class name joined to this number. For example, "設定取説 " & 23
                 ' gives "設定取説 23".
                 Dim ver As Single = 23
-                Instance.Text = className & ver
+                _instance.Text = className & ver
                 ' Show raises Load before this getter returns. Load can still use Instance because
                 ' _instance is already set above. The window only appears when it is first created
                 ' or re-created after being closed; on later calls the getter just returns the
                 ' existing form.
-                Instance.Show()
+                _instance.Show()
             End If
             Return _instance
 

@@ -16,12 +16,10 @@ Public Class 設定歯車設定
 
             If _instance Is Nothing OrElse _instance.IsDisposed Then
                 _instance = New 設定歯車設定()
-                ' Instance already returns the new form here, because _instance was set on the
-                ' line above.
-                Instance.MdiParent = MDIParent1
+                _instance.MdiParent = MDIParent1
                 Dim Version As Single = 22.0
-                Instance.Text = "設定歯車設定 " & Version
-                Instance.Show()
+                _instance.Text = "設定歯車設定 " & Version
+                _instance.Show()
             End If
 
             Return _instance
