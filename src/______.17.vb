@@ -442,17 +442,17 @@ Partial Public Class 設計諸元設計
             With 図解析図.Instance
                 .TextBox10.Text = .TextBox10.Text + vbNewLine + "【詳細設定】"
             End With
-            If DetailSettingsFormII.Instance.RadioButton6.Checked = True Then
+            If DetailSettingsFormII.Instance.RadioButton17.Checked = True Then
                 With 図解析図.Instance
                     .TextBox10.Text = .TextBox10.Text + vbNewLine + "　選択歯面　： 　歯面１ "
                 End With
             End If
-            If DetailSettingsFormII.Instance.RadioButton6.Checked = True Then
+            If DetailSettingsFormII.Instance.RadioButton18.Checked = True Then
                 With 図解析図.Instance
                     .TextBox10.Text = .TextBox10.Text + vbNewLine + "　選択歯面　： 　歯面２"
                 End With
             End If
-            If DetailSettingsFormII.Instance.RadioButton6.Checked = True Then
+            If DetailSettingsFormII.Instance.RadioButton15.Checked = True Then
                 With 図解析図.Instance
                     .TextBox10.Text = .TextBox10.Text + vbNewLine + "　選択場所　： 　設計基準点 "
                 End With
