@@ -1,42 +1,32 @@
-' Stand-in until issue 3: only the declarations its callers need; issue 3 writes this form.
+''' <summary>
+''' ホーム詳細設定Ⅲ: the detail settings that ホーム Button40 opens for data output (TabPage1), data
+''' input (TabPage2), animation (TabPage3), DXF conversion (TabPage4) and 3D (TabPage5). The
+''' analyses read its buttons and boxes through Instance and through the default instance, which
+''' are one form.
+''' </summary>
 Public Class DetailSettingsForm
-    Inherits System.Windows.Forms.Form
+    Private Shared _instance As DetailSettingsForm
 
-    Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
-    Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
-    Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
-    Friend WithEvents TabPage3 As System.Windows.Forms.TabPage
-    Friend WithEvents TabPage4 As System.Windows.Forms.TabPage
-    Friend WithEvents TabPage5 As System.Windows.Forms.TabPage
-    Friend WithEvents RadioButton1 As System.Windows.Forms.RadioButton
-    Friend WithEvents RadioButton2 As System.Windows.Forms.RadioButton
-    Friend WithEvents RadioButton3 As System.Windows.Forms.RadioButton
-    Friend WithEvents RadioButton4 As System.Windows.Forms.RadioButton
-    Friend WithEvents RadioButton5 As System.Windows.Forms.RadioButton
-    Friend WithEvents RadioButton6 As System.Windows.Forms.RadioButton
-    Friend WithEvents RadioButton7 As System.Windows.Forms.RadioButton
-    Friend WithEvents RadioButton8 As System.Windows.Forms.RadioButton
-    Friend WithEvents RadioButton9 As System.Windows.Forms.RadioButton
-    Friend WithEvents RadioButton10 As System.Windows.Forms.RadioButton
-    Friend WithEvents RadioButton11 As System.Windows.Forms.RadioButton
-    Friend WithEvents RadioButton12 As System.Windows.Forms.RadioButton
-    Friend WithEvents RadioButton13 As System.Windows.Forms.RadioButton
-    Friend WithEvents RadioButton14 As System.Windows.Forms.RadioButton
-    Friend WithEvents RadioButton15 As System.Windows.Forms.RadioButton
-    Friend WithEvents RadioButton16 As System.Windows.Forms.RadioButton
-    Friend WithEvents RadioButton17 As System.Windows.Forms.RadioButton
-    Friend WithEvents RadioButton18 As System.Windows.Forms.RadioButton
-    Friend WithEvents RadioButton21 As System.Windows.Forms.RadioButton
-    Friend WithEvents RadioButton25 As System.Windows.Forms.RadioButton
-    Friend WithEvents RadioButton26 As System.Windows.Forms.RadioButton
-    Friend WithEvents TextBox11 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox12 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox13 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox14 As System.Windows.Forms.TextBox
+    Public Sub New()
+        'デザイナでフォームを作成する場合、この呼び出しは 
+        '省略できません
+        InitializeComponent()
+    End Sub
 
+    ''' <summary>
+    ''' Creates the form, attaches it to MDIParent1 and shows it only when none exists or the last
+    ''' one was disposed; later reads return the same window without showing it again.
+    ''' </summary>
     Public Shared ReadOnly Property Instance() As DetailSettingsForm
         Get
-            Throw New NotImplementedException("DetailSettingsForm.Instance: filled by issue 3")
+            If _instance Is Nothing OrElse _instance.IsDisposed Then
+                _instance = My.Forms.DetailSettingsForm
+                _instance.MdiParent = My.Forms.MDIParent1
+                Dim Version As Single = 9
+                _instance.Text = "ホーム詳細設定Ⅲ " & Version
+                _instance.Show()
+            End If
+            Return _instance
         End Get
     End Property
 

@@ -1,39 +1,28 @@
-' Stand-in until issue 3: only the declarations its callers need; issue 3 writes this form.
 Public Class DetailSettingsFormII
-    Inherits System.Windows.Forms.Form
+    Private Shared _instance As DetailSettingsFormII
 
-    Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
-    Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
-    Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
-    Friend WithEvents TabPage3 As System.Windows.Forms.TabPage
-    Friend WithEvents TabPage4 As System.Windows.Forms.TabPage
-    Friend WithEvents RadioButton1 As System.Windows.Forms.RadioButton
-    Friend WithEvents RadioButton2 As System.Windows.Forms.RadioButton
-    Friend WithEvents RadioButton3 As System.Windows.Forms.RadioButton
-    Friend WithEvents RadioButton4 As System.Windows.Forms.RadioButton
-    Friend WithEvents RadioButton5 As System.Windows.Forms.RadioButton
-    Friend WithEvents RadioButton6 As System.Windows.Forms.RadioButton
-    Friend WithEvents RadioButton7 As System.Windows.Forms.RadioButton
-    Friend WithEvents RadioButton8 As System.Windows.Forms.RadioButton
-    Friend WithEvents RadioButton9 As System.Windows.Forms.RadioButton
-    Friend WithEvents RadioButton10 As System.Windows.Forms.RadioButton
-    Friend WithEvents RadioButton11 As System.Windows.Forms.RadioButton
-    Friend WithEvents RadioButton12 As System.Windows.Forms.RadioButton
-    Friend WithEvents RadioButton15 As System.Windows.Forms.RadioButton
-    Friend WithEvents RadioButton16 As System.Windows.Forms.RadioButton
-    Friend WithEvents RadioButton17 As System.Windows.Forms.RadioButton
-    Friend WithEvents RadioButton18 As System.Windows.Forms.RadioButton
-    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox2 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox3 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox4 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox5 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox6 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox8 As System.Windows.Forms.TextBox
+    Public Sub New()
+        'デザイナでフォームを作成する場合、この呼び出しは 
+        '省略できません
+        InitializeComponent()
+    End Sub
 
+    ''' <summary>
+    ''' Takes the default instance (My.Forms), so code that reads DetailSettingsFormII.TextBox1
+    ''' and code that reads Instance see the same window; attaches it to MDIParent1 and shows it
+    ''' only when none exists or the last one was disposed.
+    ''' </summary>
     Public Shared ReadOnly Property Instance() As DetailSettingsFormII
         Get
-            Throw New NotImplementedException("DetailSettingsFormII.Instance: filled by issue 3")
+
+            If _instance Is Nothing OrElse _instance.IsDisposed Then
+                _instance = My.Forms.DetailSettingsFormII
+                _instance.MdiParent = My.Forms.MDIParent1
+                _instance.Text = "ホーム詳細設定Ⅱ"
+                _instance.Show()
+            End If
+
+            Return _instance
         End Get
     End Property
 

@@ -1073,8 +1073,974 @@ Partial Class 設定表示設定
         InitializeComponentPart4()
     End Sub
 
+    <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponentPart2()
-        Throw New NotImplementedException("InitializeComponentPart2: filled by issue 3")
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(設定表示設定))
+        Me.Label21.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 9.0!, System.Drawing.FontStyle.Bold)
+        Me.Label21.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Label21.ImeMode = System.Windows.Forms.ImeMode.NoControl
+        Me.Label21.Location = New System.Drawing.Point(7, 6)
+        Me.Label21.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label21.Name = "Label21"
+        Me.Label21.Size = New System.Drawing.Size(301, 19)
+        Me.Label21.TabIndex = 26
+        Me.Label21.Text = "ウォームの表示精度（変数分割数の倍率）"
+        '
+        'Label54
+        '
+        Me.Label54.BackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label54.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label54.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Label54.ImeMode = System.Windows.Forms.ImeMode.NoControl
+        Me.Label54.Location = New System.Drawing.Point(44, 71)
+        Me.Label54.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label54.Name = "Label54"
+        Me.Label54.Size = New System.Drawing.Size(62, 19)
+        Me.Label54.TabIndex = 29
+        Me.Label54.Text = "第2変数"
+        '
+        'TextBox3
+        '
+        Me.TextBox3.Location = New System.Drawing.Point(139, 68)
+        Me.TextBox3.Name = "TextBox3"
+        Me.TextBox3.Size = New System.Drawing.Size(44, 19)
+        Me.TextBox3.TabIndex = 23
+        Me.TextBox3.Text = "1"
+        '
+        'Label53
+        '
+        Me.Label53.BackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label53.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label53.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Label53.ImeMode = System.Windows.Forms.ImeMode.NoControl
+        Me.Label53.Location = New System.Drawing.Point(193, 72)
+        Me.Label53.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label53.Name = "Label53"
+        Me.Label53.Size = New System.Drawing.Size(63, 17)
+        Me.Label53.TabIndex = 28
+        Me.Label53.Text = "(0.１～100)"
+        '
+        'TextBox2
+        '
+        Me.TextBox2.Location = New System.Drawing.Point(139, 45)
+        Me.TextBox2.Name = "TextBox2"
+        Me.TextBox2.Size = New System.Drawing.Size(44, 19)
+        Me.TextBox2.TabIndex = 22
+        Me.TextBox2.Text = "1"
+        '
+        'Label18
+        '
+        Me.Label18.BackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label18.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label18.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Label18.ImeMode = System.Windows.Forms.ImeMode.NoControl
+        Me.Label18.Location = New System.Drawing.Point(193, 49)
+        Me.Label18.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label18.Name = "Label18"
+        Me.Label18.Size = New System.Drawing.Size(63, 17)
+        Me.Label18.TabIndex = 19
+        Me.Label18.Text = "(0.１～100)"
+        '
+        'Label96
+        '
+        Me.Label96.BackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label96.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label96.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Label96.ImeMode = System.Windows.Forms.ImeMode.NoControl
+        Me.Label96.Location = New System.Drawing.Point(44, 48)
+        Me.Label96.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label96.Name = "Label96"
+        Me.Label96.Size = New System.Drawing.Size(62, 19)
+        Me.Label96.TabIndex = 27
+        Me.Label96.Text = "第1変数"
+        '
+        'Label52
+        '
+        Me.Label52.BackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label52.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label52.ForeColor = System.Drawing.Color.Blue
+        Me.Label52.ImeMode = System.Windows.Forms.ImeMode.NoControl
+        Me.Label52.Location = New System.Drawing.Point(74, 22)
+        Me.Label52.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label52.Name = "Label52"
+        Me.Label52.Size = New System.Drawing.Size(380, 19)
+        Me.Label52.TabIndex = 30
+        Me.Label52.Text = "※適用　：歯面，会線，触線等々（歯先面は第1変数の倍率）"
+        '
+        'RadioButton28
+        '
+        Me.RadioButton28.AutoSize = True
+        Me.RadioButton28.BackColor = System.Drawing.Color.Yellow
+        Me.RadioButton28.ImeMode = System.Windows.Forms.ImeMode.NoControl
+        Me.RadioButton28.Location = New System.Drawing.Point(756, 14)
+        Me.RadioButton28.Name = "RadioButton28"
+        Me.RadioButton28.Size = New System.Drawing.Size(47, 16)
+        Me.RadioButton28.TabIndex = 9
+        Me.RadioButton28.Text = "触線"
+        Me.RadioButton28.UseVisualStyleBackColor = False
+        '
+        'RadioButton67
+        '
+        Me.RadioButton67.AutoSize = True
+        Me.RadioButton67.BackColor = System.Drawing.Color.Yellow
+        Me.RadioButton67.ImeMode = System.Windows.Forms.ImeMode.NoControl
+        Me.RadioButton67.Location = New System.Drawing.Point(756, 14)
+        Me.RadioButton67.Name = "RadioButton67"
+        Me.RadioButton67.Size = New System.Drawing.Size(47, 16)
+        Me.RadioButton67.TabIndex = 9
+        Me.RadioButton67.Text = "触線"
+        Me.RadioButton67.UseVisualStyleBackColor = False
+        '
+        'TabPage2
+        '
+        Me.TabPage2.Controls.Add(Me.Panel22)
+        Me.TabPage2.Location = New System.Drawing.Point(4, 22)
+        Me.TabPage2.Name = "TabPage2"
+        Me.TabPage2.Padding = New System.Windows.Forms.Padding(3)
+        Me.TabPage2.Size = New System.Drawing.Size(1013, 584)
+        Me.TabPage2.TabIndex = 1
+        Me.TabPage2.Text = "変数ＡＢ選択"
+        Me.TabPage2.UseVisualStyleBackColor = True
+        '
+        'Panel22
+        '
+        Me.Panel22.BackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Panel22.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Panel22.Controls.Add(Me.Panel26)
+        Me.Panel22.Controls.Add(Me.Panel39)
+        Me.Panel22.Controls.Add(Me.Panel28)
+        Me.Panel22.Location = New System.Drawing.Point(0, 0)
+        Me.Panel22.Name = "Panel22"
+        Me.Panel22.Size = New System.Drawing.Size(1013, 581)
+        Me.Panel22.TabIndex = 63
+        '
+        'Panel26
+        '
+        Me.Panel26.BackColor = System.Drawing.Color.Green
+        Me.Panel26.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Panel26.Controls.Add(Me.Label295)
+        Me.Panel26.Controls.Add(Me.Label252)
+        Me.Panel26.Controls.Add(Me.Label233)
+        Me.Panel26.ForeColor = System.Drawing.Color.White
+        Me.Panel26.Location = New System.Drawing.Point(3, 3)
+        Me.Panel26.Name = "Panel26"
+        Me.Panel26.Size = New System.Drawing.Size(1005, 58)
+        Me.Panel26.TabIndex = 9
+        '
+        'Label295
+        '
+        Me.Label295.BackColor = System.Drawing.Color.Green
+        Me.Label295.Font = New System.Drawing.Font("ＤＦ行書体", 18.0!, System.Drawing.FontStyle.Bold)
+        Me.Label295.ForeColor = System.Drawing.Color.Yellow
+        Me.Label295.ImeMode = System.Windows.Forms.ImeMode.NoControl
+        Me.Label295.Location = New System.Drawing.Point(4, 8)
+        Me.Label295.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label295.Name = "Label295"
+        Me.Label295.Size = New System.Drawing.Size(190, 39)
+        Me.Label295.TabIndex = 6
+        Me.Label295.Text = "表示設定２"
+        '
+        'Label252
+        '
+        Me.Label252.BackColor = System.Drawing.Color.Green
+        Me.Label252.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label252.ForeColor = System.Drawing.Color.Yellow
+        Me.Label252.ImeMode = System.Windows.Forms.ImeMode.NoControl
+        Me.Label252.Location = New System.Drawing.Point(200, 16)
+        Me.Label252.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label252.Name = "Label252"
+        Me.Label252.Size = New System.Drawing.Size(161, 19)
+        Me.Label252.TabIndex = 43
+        Me.Label252.Text = "変数ＡＢ選択"
+        '
+        'Label233
+        '
+        Me.Label233.BackColor = System.Drawing.Color.Green
+        Me.Label233.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label233.ForeColor = System.Drawing.Color.White
+        Me.Label233.ImeMode = System.Windows.Forms.ImeMode.NoControl
+        Me.Label233.Location = New System.Drawing.Point(380, 18)
+        Me.Label233.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label233.Name = "Label233"
+        Me.Label233.Size = New System.Drawing.Size(500, 19)
+        Me.Label233.TabIndex = 44
+        Me.Label233.Text = "※変数ＡＢ選択により形の異なる図表示が可能となります．"
+        '
+        'Panel39
+        '
+        Me.Panel39.BackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Panel39.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Panel39.Controls.Add(Me.PictureBox11)
+        Me.Panel39.Controls.Add(Me.PictureBox10)
+        Me.Panel39.Controls.Add(Me.Label377)
+        Me.Panel39.Controls.Add(Me.Label450)
+        Me.Panel39.ForeColor = System.Drawing.Color.White
+        Me.Panel39.Location = New System.Drawing.Point(3, 320)
+        Me.Panel39.Name = "Panel39"
+        Me.Panel39.Size = New System.Drawing.Size(1005, 258)
+        Me.Panel39.TabIndex = 41
+        '
+        'PictureBox11
+        '
+        Me.PictureBox11.BackColor = System.Drawing.Color.White
+        Me.PictureBox11.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.PictureBox11.Image = CType(resources.GetObject("PictureBox11.Image"), System.Drawing.Image)
+        Me.PictureBox11.Location = New System.Drawing.Point(254, 28)
+        Me.PictureBox11.Name = "PictureBox11"
+        Me.PictureBox11.Size = New System.Drawing.Size(239, 220)
+        Me.PictureBox11.TabIndex = 1
+        Me.PictureBox11.TabStop = False
+        '
+        'PictureBox10
+        '
+        Me.PictureBox10.BackColor = System.Drawing.Color.White
+        Me.PictureBox10.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.PictureBox10.Image = CType(resources.GetObject("PictureBox10.Image"), System.Drawing.Image)
+        Me.PictureBox10.Location = New System.Drawing.Point(11, 28)
+        Me.PictureBox10.Name = "PictureBox10"
+        Me.PictureBox10.Size = New System.Drawing.Size(239, 220)
+        Me.PictureBox10.TabIndex = 0
+        Me.PictureBox10.TabStop = False
+        '
+        'Label377
+        '
+        Me.Label377.BackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label377.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label377.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label377.ImeMode = System.Windows.Forms.ImeMode.NoControl
+        Me.Label377.Location = New System.Drawing.Point(8, 8)
+        Me.Label377.Margin = New System.Windows.Forms.Padding(0)
+        Me.Label377.Name = "Label377"
+        Me.Label377.Size = New System.Drawing.Size(219, 19)
+        Me.Label377.TabIndex = 2
+        Me.Label377.Text = "☆例　変数Ａ"
+        Me.Label377.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'Label450
+        '
+        Me.Label450.BackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label450.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label450.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label450.ImeMode = System.Windows.Forms.ImeMode.NoControl
+        Me.Label450.Location = New System.Drawing.Point(252, 8)
+        Me.Label450.Margin = New System.Windows.Forms.Padding(0)
+        Me.Label450.Name = "Label450"
+        Me.Label450.Size = New System.Drawing.Size(219, 19)
+        Me.Label450.TabIndex = 3
+        Me.Label450.Text = "☆例　変数Ｂ"
+        Me.Label450.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'Panel28
+        '
+        Me.Panel28.BackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Panel28.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Panel28.Controls.Add(Me.Label255)
+        Me.Panel28.Controls.Add(Me.Label129)
+        Me.Panel28.Controls.Add(Me.Panel59)
+        Me.Panel28.Controls.Add(Me.Label92)
+        Me.Panel28.Controls.Add(Me.Label93)
+        Me.Panel28.Controls.Add(Me.Panel41)
+        Me.Panel28.ForeColor = System.Drawing.Color.White
+        Me.Panel28.Location = New System.Drawing.Point(3, 65)
+        Me.Panel28.Name = "Panel28"
+        Me.Panel28.Size = New System.Drawing.Size(1005, 250)
+        Me.Panel28.TabIndex = 42
+        '
+        'Label255
+        '
+        Me.Label255.BackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label255.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label255.ForeColor = System.Drawing.Color.Yellow
+        Me.Label255.ImeMode = System.Windows.Forms.ImeMode.NoControl
+        Me.Label255.Location = New System.Drawing.Point(8, 9)
+        Me.Label255.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label255.Name = "Label255"
+        Me.Label255.Size = New System.Drawing.Size(144, 19)
+        Me.Label255.TabIndex = 26
+        Me.Label255.Text = "■変数ＡＢ選択"
+        '
+        'Label129
+        '
+        Me.Label129.BackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label129.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label129.ForeColor = System.Drawing.Color.Yellow
+        Me.Label129.ImeMode = System.Windows.Forms.ImeMode.NoControl
+        Me.Label129.Location = New System.Drawing.Point(486, 9)
+        Me.Label129.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label129.Name = "Label129"
+        Me.Label129.Size = New System.Drawing.Size(301, 19)
+        Me.Label129.TabIndex = 40
+        Me.Label129.Text = "■変数と表示"
+        '
+        'Panel59
+        '
+        Me.Panel59.BackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Panel59.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel59.Controls.Add(Me.Label134)
+        Me.Panel59.Controls.Add(Me.Label135)
+        Me.Panel59.Controls.Add(Me.Label131)
+        Me.Panel59.Controls.Add(Me.Label133)
+        Me.Panel59.Controls.Add(Me.Label132)
+        Me.Panel59.Controls.Add(Me.Label130)
+        Me.Panel59.Location = New System.Drawing.Point(489, 28)
+        Me.Panel59.Name = "Panel59"
+        Me.Panel59.Size = New System.Drawing.Size(493, 210)
+        Me.Panel59.TabIndex = 36
+        '
+        'Label134
+        '
+        Me.Label134.BackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label134.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label134.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Label134.ImeMode = System.Windows.Forms.ImeMode.NoControl
+        Me.Label134.Location = New System.Drawing.Point(10, 12)
+        Me.Label134.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label134.Name = "Label134"
+        Me.Label134.Size = New System.Drawing.Size(470, 15)
+        Me.Label134.TabIndex = 0
+        Me.Label134.Text = "【□】歯面等は第１変数，第２変数の２つの変数を介して計算されます．"
+        '
+        'Label135
+        '
+        Me.Label135.BackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label135.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label135.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Label135.ImeMode = System.Windows.Forms.ImeMode.NoControl
+        Me.Label135.Location = New System.Drawing.Point(10, 42)
+        Me.Label135.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label135.Name = "Label135"
+        Me.Label135.Size = New System.Drawing.Size(470, 15)
+        Me.Label135.TabIndex = 1
+        Me.Label135.Text = "【□】第１変数を間隔をもって変化させ，各数値毎に第２変数を微小間隔で"
+        '
+        'Label131
+        '
+        Me.Label131.BackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label131.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label131.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Label131.ImeMode = System.Windows.Forms.ImeMode.NoControl
+        Me.Label131.Location = New System.Drawing.Point(10, 60)
+        Me.Label131.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label131.Name = "Label131"
+        Me.Label131.Size = New System.Drawing.Size(470, 15)
+        Me.Label131.TabIndex = 2
+        Me.Label131.Text = "　　　変化させ曲線を描き，曲線織面としての歯面等が描かれます．"
+        '
+        'Label133
+        '
+        Me.Label133.BackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label133.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label133.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Label133.ImeMode = System.Windows.Forms.ImeMode.NoControl
+        Me.Label133.Location = New System.Drawing.Point(10, 90)
+        Me.Label133.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label133.Name = "Label133"
+        Me.Label133.Size = New System.Drawing.Size(470, 15)
+        Me.Label133.TabIndex = 3
+        Me.Label133.Text = "【□】ｕ曲線（ｖ一定，ｕ変化曲線）は歯面母線，ｖ曲線（ｕ一定，ｖ変化曲線）は"
+        '
+        'Label132
+        '
+        Me.Label132.BackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label132.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label132.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Label132.ImeMode = System.Windows.Forms.ImeMode.NoControl
+        Me.Label132.Location = New System.Drawing.Point(10, 108)
+        Me.Label132.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label132.Name = "Label132"
+        Me.Label132.Size = New System.Drawing.Size(470, 15)
+        Me.Label132.TabIndex = 4
+        Me.Label132.Text = "　　　インボリュート曲線またはツルマキ線となります．"
+        '
+        'Label130
+        '
+        Me.Label130.BackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label130.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label130.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Label130.ImeMode = System.Windows.Forms.ImeMode.NoControl
+        Me.Label130.Location = New System.Drawing.Point(10, 138)
+        Me.Label130.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label130.Name = "Label130"
+        Me.Label130.Size = New System.Drawing.Size(470, 15)
+        Me.Label130.TabIndex = 5
+        Me.Label130.Text = "【□】変数Ｂの場合，面表示１はインボリュート曲線，面表示２はツルマキ線です．"
+        '
+        'Label92
+        '
+        Me.Label92.BackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label92.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label92.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Label92.ImeMode = System.Windows.Forms.ImeMode.NoControl
+        Me.Label92.Location = New System.Drawing.Point(13, 78)
+        Me.Label92.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label92.Name = "Label92"
+        Me.Label92.Size = New System.Drawing.Size(458, 15)
+        Me.Label92.TabIndex = 45
+        Me.Label92.Text = "※変数Ａ：第１変数ｖ，第２変数ｕ（ｕ曲線＝歯面母線の線織面）"
+        '
+        'Label93
+        '
+        Me.Label93.BackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label93.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label93.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Label93.ImeMode = System.Windows.Forms.ImeMode.NoControl
+        Me.Label93.Location = New System.Drawing.Point(13, 98)
+        Me.Label93.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label93.Name = "Label93"
+        Me.Label93.Size = New System.Drawing.Size(458, 15)
+        Me.Label93.TabIndex = 46
+        Me.Label93.Text = "※変数Ｂ：第１変数ｕ，第２変数ｖ（ｖ曲線の曲線織面）"
+        '
+        'Panel41
+        '
+        Me.Panel41.BackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Panel41.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Panel41.Controls.Add(Me.RadioButton16)
+        Me.Panel41.Controls.Add(Me.RadioButton12)
+        Me.Panel41.Controls.Add(Me.Label90)
+        Me.Panel41.Location = New System.Drawing.Point(11, 28)
+        Me.Panel41.Name = "Panel41"
+        Me.Panel41.Size = New System.Drawing.Size(460, 40)
+        Me.Panel41.TabIndex = 15
+        '
+        'RadioButton16
+        '
+        Me.RadioButton16.AutoSize = True
+        Me.RadioButton16.BackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.RadioButton16.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.RadioButton16.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.RadioButton16.ImeMode = System.Windows.Forms.ImeMode.NoControl
+        Me.RadioButton16.Location = New System.Drawing.Point(176, 10)
+        Me.RadioButton16.Name = "RadioButton16"
+        Me.RadioButton16.Size = New System.Drawing.Size(59, 15)
+        Me.RadioButton16.TabIndex = 5
+        Me.RadioButton16.Text = "変数Ｂ"
+        Me.RadioButton16.UseVisualStyleBackColor = False
+        '
+        'RadioButton12
+        '
+        Me.RadioButton12.AutoSize = True
+        Me.RadioButton12.BackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.RadioButton12.Checked = True
+        Me.RadioButton12.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.RadioButton12.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.RadioButton12.ImeMode = System.Windows.Forms.ImeMode.NoControl
+        Me.RadioButton12.Location = New System.Drawing.Point(103, 10)
+        Me.RadioButton12.Name = "RadioButton12"
+        Me.RadioButton12.Size = New System.Drawing.Size(59, 15)
+        Me.RadioButton12.TabIndex = 3
+        Me.RadioButton12.TabStop = True
+        Me.RadioButton12.Text = "変数Ａ"
+        Me.RadioButton12.UseVisualStyleBackColor = False
+        '
+        'Label90
+        '
+        Me.Label90.BackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label90.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 9.0!, System.Drawing.FontStyle.Bold)
+        Me.Label90.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Label90.ImeMode = System.Windows.Forms.ImeMode.NoControl
+        Me.Label90.Location = New System.Drawing.Point(4, 9)
+        Me.Label90.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label90.Name = "Label90"
+        Me.Label90.Size = New System.Drawing.Size(92, 19)
+        Me.Label90.TabIndex = 11
+        Me.Label90.Text = "変数選択"
+        '
+        'TabPage3
+        '
+        Me.TabPage3.Controls.Add(Me.Panel30)
+        Me.TabPage3.Location = New System.Drawing.Point(4, 22)
+        Me.TabPage3.Name = "TabPage3"
+        Me.TabPage3.Padding = New System.Windows.Forms.Padding(3)
+        Me.TabPage3.Size = New System.Drawing.Size(1013, 584)
+        Me.TabPage3.TabIndex = 2
+        Me.TabPage3.Text = "表示タイプ選択"
+        Me.TabPage3.UseVisualStyleBackColor = True
+        '
+        'Panel30
+        '
+        Me.Panel30.BackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Panel30.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Panel30.Controls.Add(Me.Panel40)
+        Me.Panel30.Controls.Add(Me.Panel37)
+        Me.Panel30.Location = New System.Drawing.Point(0, 0)
+        Me.Panel30.Name = "Panel30"
+        Me.Panel30.Size = New System.Drawing.Size(1013, 581)
+        Me.Panel30.TabIndex = 64
+        '
+        'Panel40
+        '
+        Me.Panel40.BackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Panel40.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Panel40.Controls.Add(Me.Label296)
+        Me.Panel40.Controls.Add(Me.Label84)
+        Me.Panel40.Controls.Add(Me.Label79)
+        Me.Panel40.Controls.Add(Me.PictureBox1)
+        Me.Panel40.Controls.Add(Me.PictureBox2)
+        Me.Panel40.Controls.Add(Me.PictureBox3)
+        Me.Panel40.Controls.Add(Me.Label278)
+        Me.Panel40.Controls.Add(Me.Label279)
+        Me.Panel40.Controls.Add(Me.Label285)
+        Me.Panel40.Controls.Add(Me.Label286)
+        Me.Panel40.Controls.Add(Me.Panel42)
+        Me.Panel40.Controls.Add(Me.Panel27)
+        Me.Panel40.Controls.Add(Me.PictureBox5)
+        Me.Panel40.Controls.Add(Me.Label76)
+        Me.Panel40.Controls.Add(Me.Label73)
+        Me.Panel40.ForeColor = System.Drawing.Color.White
+        Me.Panel40.Location = New System.Drawing.Point(3, 65)
+        Me.Panel40.Name = "Panel40"
+        Me.Panel40.Size = New System.Drawing.Size(1005, 514)
+        Me.Panel40.TabIndex = 41
+        '
+        'Label296
+        '
+        Me.Label296.BackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label296.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label296.ForeColor = System.Drawing.Color.Yellow
+        Me.Label296.ImeMode = System.Windows.Forms.ImeMode.NoControl
+        Me.Label296.Location = New System.Drawing.Point(231, 8)
+        Me.Label296.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label296.Name = "Label296"
+        Me.Label296.Size = New System.Drawing.Size(301, 19)
+        Me.Label296.TabIndex = 44
+        Me.Label296.Text = "■表示タイプと諸元"
+        '
+        'Label84
+        '
+        Me.Label84.BackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label84.Font = New System.Drawing.Font("MS UI Gothic", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label84.ForeColor = System.Drawing.Color.Navy
+        Me.Label84.ImeMode = System.Windows.Forms.ImeMode.NoControl
+        Me.Label84.Location = New System.Drawing.Point(234, 30)
+        Me.Label84.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label84.Name = "Label84"
+        Me.Label84.Size = New System.Drawing.Size(600, 16)
+        Me.Label84.TabIndex = 135
+        Me.Label84.Text = "★標準歯車の場合の解析の表示タイプは１つで標準諸元に従います．"
+        Me.Label84.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'Label79
+        '
+        Me.Label79.BackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label79.Font = New System.Drawing.Font("MS UI Gothic", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label79.ForeColor = System.Drawing.Color.Navy
+        Me.Label79.ImeMode = System.Windows.Forms.ImeMode.NoControl
+        Me.Label79.Location = New System.Drawing.Point(234, 48)
+        Me.Label79.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label79.Name = "Label79"
+        Me.Label79.Size = New System.Drawing.Size(600, 16)
+        Me.Label79.TabIndex = 136
+        Me.Label79.Text = "★解析により選択可能な表示タイプが異なります．"
+        Me.Label79.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'PictureBox1
+        '
+        Me.PictureBox1.BackColor = System.Drawing.Color.White
+        Me.PictureBox1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.PictureBox1.Image = CType(resources.GetObject("PictureBox1.Image"), System.Drawing.Image)
+        Me.PictureBox1.Location = New System.Drawing.Point(11, 286)
+        Me.PictureBox1.Name = "PictureBox1"
+        Me.PictureBox1.Size = New System.Drawing.Size(239, 229)
+        Me.PictureBox1.TabIndex = 557
+        Me.PictureBox1.TabStop = False
+        '
+        'PictureBox2
+        '
+        Me.PictureBox2.BackColor = System.Drawing.Color.White
+        Me.PictureBox2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.PictureBox2.Image = CType(resources.GetObject("PictureBox2.Image"), System.Drawing.Image)
+        Me.PictureBox2.Location = New System.Drawing.Point(254, 286)
+        Me.PictureBox2.Name = "PictureBox2"
+        Me.PictureBox2.Size = New System.Drawing.Size(239, 229)
+        Me.PictureBox2.TabIndex = 558
+        Me.PictureBox2.TabStop = False
+        '
+        'PictureBox3
+        '
+        Me.PictureBox3.BackColor = System.Drawing.Color.White
+        Me.PictureBox3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.PictureBox3.Image = CType(resources.GetObject("PictureBox3.Image"), System.Drawing.Image)
+        Me.PictureBox3.Location = New System.Drawing.Point(740, 286)
+        Me.PictureBox3.Name = "PictureBox3"
+        Me.PictureBox3.Size = New System.Drawing.Size(239, 229)
+        Me.PictureBox3.TabIndex = 559
+        Me.PictureBox3.TabStop = False
+        '
+        'Label278
+        '
+        Me.Label278.BackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label278.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label278.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label278.ImeMode = System.Windows.Forms.ImeMode.NoControl
+        Me.Label278.Location = New System.Drawing.Point(8, 266)
+        Me.Label278.Margin = New System.Windows.Forms.Padding(0)
+        Me.Label278.Name = "Label278"
+        Me.Label278.Size = New System.Drawing.Size(219, 19)
+        Me.Label278.TabIndex = 561
+        Me.Label278.Text = "☆例　標準諸元"
+        Me.Label278.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'Label279
+        '
+        Me.Label279.BackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label279.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label279.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label279.ImeMode = System.Windows.Forms.ImeMode.NoControl
+        Me.Label279.Location = New System.Drawing.Point(252, 266)
+        Me.Label279.Margin = New System.Windows.Forms.Padding(0)
+        Me.Label279.Name = "Label279"
+        Me.Label279.Size = New System.Drawing.Size(219, 19)
+        Me.Label279.TabIndex = 562
+        Me.Label279.Text = "☆例　加工諸元"
+        Me.Label279.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'Label285
+        '
+        Me.Label285.BackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label285.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label285.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label285.ImeMode = System.Windows.Forms.ImeMode.NoControl
+        Me.Label285.Location = New System.Drawing.Point(495, 266)
+        Me.Label285.Margin = New System.Windows.Forms.Padding(0)
+        Me.Label285.Name = "Label285"
+        Me.Label285.Size = New System.Drawing.Size(219, 19)
+        Me.Label285.TabIndex = 563
+        Me.Label285.Text = "☆例　歯車諸元"
+        Me.Label285.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'Label286
+        '
+        Me.Label286.BackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label286.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label286.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label286.ImeMode = System.Windows.Forms.ImeMode.NoControl
+        Me.Label286.Location = New System.Drawing.Point(738, 266)
+        Me.Label286.Margin = New System.Windows.Forms.Padding(0)
+        Me.Label286.Name = "Label286"
+        Me.Label286.Size = New System.Drawing.Size(219, 19)
+        Me.Label286.TabIndex = 564
+        Me.Label286.Text = "☆例　かみあい諸元"
+        Me.Label286.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'Panel42
+        '
+        Me.Panel42.BackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Panel42.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel42.Controls.Add(Me.Panel44)
+        Me.Panel42.Controls.Add(Me.RadioButton21)
+        Me.Panel42.Controls.Add(Me.RadioButton20)
+        Me.Panel42.Controls.Add(Me.RadioButton22)
+        Me.Panel42.Controls.Add(Me.RadioButton23)
+        Me.Panel42.Location = New System.Drawing.Point(11, 28)
+        Me.Panel42.Name = "Panel42"
+        Me.Panel42.Size = New System.Drawing.Size(215, 222)
+        Me.Panel42.TabIndex = 38
+        '
+        'Panel44
+        '
+        Me.Panel44.BackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Panel44.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Panel44.Controls.Add(Me.Label71)
+        Me.Panel44.Controls.Add(Me.Label77)
+        Me.Panel44.Controls.Add(Me.Label75)
+        Me.Panel44.Controls.Add(Me.Label72)
+        Me.Panel44.Controls.Add(Me.Label68)
+        Me.Panel44.Controls.Add(Me.Label78)
+        Me.Panel44.Controls.Add(Me.Label70)
+        Me.Panel44.Location = New System.Drawing.Point(7, 102)
+        Me.Panel44.Name = "Panel44"
+        Me.Panel44.Size = New System.Drawing.Size(198, 114)
+        Me.Panel44.TabIndex = 15
+        '
+        'Label71
+        '
+        Me.Label71.BackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label71.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 9.0!, System.Drawing.FontStyle.Bold)
+        Me.Label71.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Label71.ImeMode = System.Windows.Forms.ImeMode.NoControl
+        Me.Label71.Location = New System.Drawing.Point(3, 3)
+        Me.Label71.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label71.Name = "Label71"
+        Me.Label71.Size = New System.Drawing.Size(180, 15)
+        Me.Label71.TabIndex = 0
+        Me.Label71.Text = "【諸元の区分】"
+        '
+        'Label77
+        '
+        Me.Label77.BackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label77.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label77.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Label77.ImeMode = System.Windows.Forms.ImeMode.NoControl
+        Me.Label77.Location = New System.Drawing.Point(3, 20)
+        Me.Label77.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label77.Name = "Label77"
+        Me.Label77.Size = New System.Drawing.Size(188, 13)
+        Me.Label77.TabIndex = 1
+        Me.Label77.Text = "標準歯車･･････標準諸元"
+        '
+        'Label75
+        '
+        Me.Label75.BackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label75.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label75.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Label75.ImeMode = System.Windows.Forms.ImeMode.NoControl
+        Me.Label75.Location = New System.Drawing.Point(3, 35)
+        Me.Label75.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label75.Name = "Label75"
+        Me.Label75.Size = New System.Drawing.Size(188, 13)
+        Me.Label75.TabIndex = 2
+        Me.Label75.Text = "転位歯車等･･････転位諸元"
+        '
+        'Label72
+        '
+        Me.Label72.BackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label72.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label72.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Label72.ImeMode = System.Windows.Forms.ImeMode.NoControl
+        Me.Label72.Location = New System.Drawing.Point(15, 50)
+        Me.Label72.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label72.Name = "Label72"
+        Me.Label72.Size = New System.Drawing.Size(176, 13)
+        Me.Label72.TabIndex = 3
+        Me.Label72.Text = "加工時･･････加工諸元"
+        '
+        'Label68
+        '
+        Me.Label68.BackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label68.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label68.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Label68.ImeMode = System.Windows.Forms.ImeMode.NoControl
+        Me.Label68.Location = New System.Drawing.Point(15, 65)
+        Me.Label68.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label68.Name = "Label68"
+        Me.Label68.Size = New System.Drawing.Size(176, 13)
+        Me.Label68.TabIndex = 4
+        Me.Label68.Text = "使用時①･･････歯車諸元"
+        '
+        'Label78
+        '
+        Me.Label78.BackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label78.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label78.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Label78.ImeMode = System.Windows.Forms.ImeMode.NoControl
+        Me.Label78.Location = New System.Drawing.Point(15, 80)
+        Me.Label78.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label78.Name = "Label78"
+        Me.Label78.Size = New System.Drawing.Size(176, 13)
+        Me.Label78.TabIndex = 5
+        Me.Label78.Text = "使用時②･･････かみあい諸元"
+        '
+        'Label70
+        '
+        Me.Label70.BackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label70.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label70.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Label70.ImeMode = System.Windows.Forms.ImeMode.NoControl
+        Me.Label70.Location = New System.Drawing.Point(3, 95)
+        Me.Label70.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label70.Name = "Label70"
+        Me.Label70.Size = New System.Drawing.Size(188, 13)
+        Me.Label70.TabIndex = 6
+        Me.Label70.Text = "※詳細は「ソフト解説」を参照ください．"
+        '
+        'RadioButton21
+        '
+        Me.RadioButton21.AutoSize = True
+        Me.RadioButton21.BackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.RadioButton21.Checked = True
+        Me.RadioButton21.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.RadioButton21.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.RadioButton21.ImeMode = System.Windows.Forms.ImeMode.NoControl
+        Me.RadioButton21.Location = New System.Drawing.Point(12, 10)
+        Me.RadioButton21.Name = "RadioButton21"
+        Me.RadioButton21.Size = New System.Drawing.Size(67, 15)
+        Me.RadioButton21.TabIndex = 0
+        Me.RadioButton21.TabStop = True
+        Me.RadioButton21.Text = "標準諸元"
+        Me.RadioButton21.UseVisualStyleBackColor = False
+        '
+        'RadioButton20
+        '
+        Me.RadioButton20.AutoSize = True
+        Me.RadioButton20.BackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.RadioButton20.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.RadioButton20.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.RadioButton20.ImeMode = System.Windows.Forms.ImeMode.NoControl
+        Me.RadioButton20.Location = New System.Drawing.Point(12, 32)
+        Me.RadioButton20.Name = "RadioButton20"
+        Me.RadioButton20.Size = New System.Drawing.Size(67, 15)
+        Me.RadioButton20.TabIndex = 1
+        Me.RadioButton20.Text = "加工諸元"
+        Me.RadioButton20.UseVisualStyleBackColor = False
+        '
+        'RadioButton22
+        '
+        Me.RadioButton22.AutoSize = True
+        Me.RadioButton22.BackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.RadioButton22.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.RadioButton22.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.RadioButton22.ImeMode = System.Windows.Forms.ImeMode.NoControl
+        Me.RadioButton22.Location = New System.Drawing.Point(12, 54)
+        Me.RadioButton22.Name = "RadioButton22"
+        Me.RadioButton22.Size = New System.Drawing.Size(67, 15)
+        Me.RadioButton22.TabIndex = 2
+        Me.RadioButton22.Text = "歯車諸元"
+        Me.RadioButton22.UseVisualStyleBackColor = False
+        '
+        'RadioButton23
+        '
+        Me.RadioButton23.AutoSize = True
+        Me.RadioButton23.BackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.RadioButton23.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.RadioButton23.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.RadioButton23.ImeMode = System.Windows.Forms.ImeMode.NoControl
+        Me.RadioButton23.Location = New System.Drawing.Point(12, 76)
+        Me.RadioButton23.Name = "RadioButton23"
+        Me.RadioButton23.Size = New System.Drawing.Size(84, 15)
+        Me.RadioButton23.TabIndex = 3
+        Me.RadioButton23.Text = "かみあい諸元"
+        Me.RadioButton23.UseVisualStyleBackColor = False
+        '
+        'Panel27
+        '
+        Me.Panel27.BackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Panel27.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel27.Controls.Add(Me.Label82)
+        Me.Panel27.Controls.Add(Me.Label257)
+        Me.Panel27.Controls.Add(Me.Label83)
+        Me.Panel27.Controls.Add(Me.Label122)
+        Me.Panel27.Controls.Add(Me.Label283)
+        Me.Panel27.Controls.Add(Me.Label282)
+        Me.Panel27.Controls.Add(Me.Label104)
+        Me.Panel27.Controls.Add(Me.Label74)
+        Me.Panel27.Controls.Add(Me.Label281)
+        Me.Panel27.Controls.Add(Me.Label91)
+        Me.Panel27.Controls.Add(Me.Label239)
+        Me.Panel27.Controls.Add(Me.Label234)
+        Me.Panel27.Location = New System.Drawing.Point(234, 88)
+        Me.Panel27.Name = "Panel27"
+        Me.Panel27.Size = New System.Drawing.Size(755, 100)
+        Me.Panel27.TabIndex = 39
+        '
+        'Label82
+        '
+        Me.Label82.BackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label82.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 9.0!, System.Drawing.FontStyle.Bold)
+        Me.Label82.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Label82.ImeMode = System.Windows.Forms.ImeMode.NoControl
+        Me.Label82.Location = New System.Drawing.Point(18, 8)
+        Me.Label82.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label82.Name = "Label82"
+        Me.Label82.Size = New System.Drawing.Size(100, 19)
+        Me.Label82.TabIndex = 517
+        Me.Label82.Text = "標準諸元"
+        Me.Label82.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'Label257
+        '
+        Me.Label257.BackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label257.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label257.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Label257.ImeMode = System.Windows.Forms.ImeMode.NoControl
+        Me.Label257.Location = New System.Drawing.Point(134, 8)
+        Me.Label257.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label257.Name = "Label257"
+        Me.Label257.Size = New System.Drawing.Size(312, 18)
+        Me.Label257.TabIndex = 446
+        Me.Label257.Text = "■転位零，誤差無の場合の設計諸元です．"
+        Me.Label257.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'Label83
+        '
+        Me.Label83.BackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label83.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 9.0!, System.Drawing.FontStyle.Bold)
+        Me.Label83.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Label83.ImeMode = System.Windows.Forms.ImeMode.NoControl
+        Me.Label83.Location = New System.Drawing.Point(18, 30)
+        Me.Label83.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label83.Name = "Label83"
+        Me.Label83.Size = New System.Drawing.Size(100, 19)
+        Me.Label83.TabIndex = 518
+        Me.Label83.Text = "加工諸元"
+        Me.Label83.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'Label122
+        '
+        Me.Label122.BackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label122.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 9.0!, System.Drawing.FontStyle.Bold)
+        Me.Label122.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Label122.ImeMode = System.Windows.Forms.ImeMode.NoControl
+        Me.Label122.Location = New System.Drawing.Point(18, 52)
+        Me.Label122.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label122.Name = "Label122"
+        Me.Label122.Size = New System.Drawing.Size(100, 19)
+        Me.Label122.TabIndex = 519
+        Me.Label122.Text = "歯車諸元"
+        Me.Label122.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'Label283
+        '
+        Me.Label283.BackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label283.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label283.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Label283.ImeMode = System.Windows.Forms.ImeMode.NoControl
+        Me.Label283.Location = New System.Drawing.Point(135, 52)
+        Me.Label283.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label283.Name = "Label283"
+        Me.Label283.Size = New System.Drawing.Size(136, 18)
+        Me.Label283.TabIndex = 452
+        Me.Label283.Text = "■使用時の転位諸元です．"
+        Me.Label283.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'Label282
+        '
+        Me.Label282.BackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label282.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label282.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Label282.ImeMode = System.Windows.Forms.ImeMode.NoControl
+        Me.Label282.Location = New System.Drawing.Point(271, 55)
+        Me.Label282.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label282.Name = "Label282"
+        Me.Label282.Size = New System.Drawing.Size(431, 13)
+        Me.Label282.TabIndex = 492
+        Me.Label282.Text = "※歯車１，２軸の軸間距離が変化し，設計基準点が変わります．"
+        Me.Label282.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'Label104
+        '
+        Me.Label104.BackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label104.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 9.0!, System.Drawing.FontStyle.Bold)
+        Me.Label104.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Label104.ImeMode = System.Windows.Forms.ImeMode.NoControl
+        Me.Label104.Location = New System.Drawing.Point(18, 74)
+        Me.Label104.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label104.Name = "Label104"
+        Me.Label104.Size = New System.Drawing.Size(100, 19)
+        Me.Label104.TabIndex = 520
+        Me.Label104.Text = "かみあい諸元"
+        Me.Label104.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'Label74
+        '
+        Me.Label74.BackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label74.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label74.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Label74.ImeMode = System.Windows.Forms.ImeMode.NoControl
+        Me.Label74.Location = New System.Drawing.Point(271, 77)
+        Me.Label74.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label74.Name = "Label74"
+        Me.Label74.Size = New System.Drawing.Size(431, 13)
+        Me.Label74.TabIndex = 493
+        Me.Label74.Text = "※歯車１，２軸の軸間距離が変化し，設計基準面と設計基準点が変わります．"
+        Me.Label74.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'Label281
+        '
+        Me.Label281.BackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label281.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label281.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Label281.ImeMode = System.Windows.Forms.ImeMode.NoControl
     End Sub
 
 End Class
