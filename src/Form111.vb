@@ -12,7 +12,7 @@ Partial Public Class 解析立体
             ' access.
             If (_instance Is Nothing) OrElse (_instance.IsDisposed) Then
 
-                _instance = New 解析立体() ' フォームの再表示処理をここ一か所にする
+                _instance = My.Forms.解析立体 ' フォームの再表示処理をここ一か所にする
 
                 _instance.MdiParent = MDIParent1
 

@@ -20,7 +20,7 @@ Public Class ホーム
     Public Shared ReadOnly Property Instance() As ホーム
         Get
             If (_instance Is Nothing OrElse _instance.IsDisposed) Then
-                _instance = New ホーム()
+                _instance = My.Forms.ホーム
                 _instance.MdiParent = My.Forms.MDIParent1
                 Dim value As Single
                 value = 1

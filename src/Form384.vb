@@ -78,7 +78,7 @@ Partial Public Class 図取説
         ' missing file makes Image.FromFile throw FileNotFoundException, and a file that is not a
         ' valid image makes it throw OutOfMemoryException. The text above is already in place by
         ' then, so a failure leaves the new text beside the old picture.
-        s = GetExeAppPath() & "\System\画像\解析図Ｓ\仮想ラック図　仮想ラック図Ｗ.png"
+        s = GetExeAppPath() & "/System/画像/解析図Ｓ/仮想ラック図　仮想ラック図Ｗ.png"
         Img = Image.FromFile(s)
         ' Image.FromFile keeps the file open for as long as the Image lives, so the PNG cannot be
         ' replaced on disk while it is shown.
@@ -108,7 +108,7 @@ Partial Public Class 図取説
         Instance.TextBox2.Text &= cNewLine & "　　　【□】この図は解析図を両歯車軸の中線を軸として半回転させたものです"
         Instance.TextBox2.Text &= cNewLine & "　　　"
 
-        s = GetExeAppPath() & "\System\画像\解析図Ｂ\解析図Ｂ　概要Ｗ.png"
+        s = GetExeAppPath() & "/System/画像/解析図Ｂ/解析図Ｂ　概要Ｗ.png"
         Img = Image.FromFile(s)
         Instance.PictureBox1.Image = Img
 
@@ -143,7 +143,7 @@ Partial Public Class 図取説
         Instance.TextBox2.Text &= cNewLine & "　　　【□】（0.1～100）は指定可能な倍率の範囲を示します．"
         Instance.TextBox2.Text &= cNewLine
 
-        s = GetExeAppPath() & "\System\画像\解析図Ｂ\詳細設定.png"
+        s = GetExeAppPath() & "/System/画像/解析図Ｂ/詳細設定.png"
         Img = Image.FromFile(s)
         Instance.PictureBox1.Image = Img
 
@@ -207,7 +207,7 @@ Partial Public Class 図取説
         Instance.TextBox2.Text &= cNewLine & "　　　【□】プレビュー　　：図印刷のプレビューです．"
         Instance.TextBox2.Text &= cNewLine
 
-        s = GetExeAppPath() & "\System\画像\解析図Ｂ\解析図Ｂ　解析図ＢＷ.png"
+        s = GetExeAppPath() & "/System/画像/解析図Ｂ/解析図Ｂ　解析図ＢＷ.png"
         Img = Image.FromFile(s)
         Instance.PictureBox1.Image = Img
 
@@ -229,7 +229,7 @@ Partial Public Class 図取説
         Instance.TextBox1.Text &= cNewLine & "　　　【★】この図はウォーム単体を中心に描いたものです．"
         Instance.TextBox1.Text &= cNewLine
 
-        s = GetExeAppPath() & "\System\画像\歯車１図\歯車１図　概要Ｗ.png"
+        s = GetExeAppPath() & "/System/画像/歯車１図/歯車１図　概要Ｗ.png"
         Img = Image.FromFile(s)
         Instance.PictureBox2.Image = Img
 
@@ -261,7 +261,7 @@ Partial Public Class 図取説
         Instance.TextBox1.Text &= cNewLine & "　　　【□】（0.1～100）は指定可能な倍率の範囲を示します．"
         Instance.TextBox1.Text &= cNewLine
 
-        s = GetExeAppPath() & "\System\画像\歯車１図\詳細設定.png"
+        s = GetExeAppPath() & "/System/画像/歯車１図/詳細設定.png"
         Img = Image.FromFile(s)
         Instance.PictureBox2.Image = Img
 
@@ -323,7 +323,7 @@ Partial Public Class 図取説
         Instance.TextBox1.Text &= cNewLine & "　　　【□】プレビュー　　：図印刷のプレビューです．"
         Instance.TextBox1.Text &= cNewLine
 
-        s = GetExeAppPath() & "\System\画像\歯車１図\歯車１図　歯車１図Ｗ.png"
+        s = GetExeAppPath() & "/System/画像/歯車１図/歯車１図　歯車１図Ｗ.png"
         Img = Image.FromFile(s)
         Instance.PictureBox2.Image = Img
 
@@ -346,7 +346,7 @@ Partial Public Class 図取説
         Instance.TextBox5.Text &= cNewLine & "　　　【★】この図はホイール単体を中心に描いたものです．"
         Instance.TextBox5.Text &= cNewLine
 
-        s = GetExeAppPath() & "\System\画像\歯車２図\歯車２図　概要Ｗ.png"
+        s = GetExeAppPath() & "/System/画像/歯車２図/歯車２図　概要Ｗ.png"
         Img = Image.FromFile(s)
         Instance.PictureBox5.Image = Img
 
@@ -378,7 +378,7 @@ Partial Public Class 図取説
         Instance.TextBox5.Text &= cNewLine & "　　　【□】（0.1～100）は指定可能な倍率の範囲を示します．"
         Instance.TextBox5.Text &= cNewLine
 
-        s = GetExeAppPath() & "\System\画像\歯車２図\詳細設定.png"
+        s = GetExeAppPath() & "/System/画像/歯車２図/詳細設定.png"
         Img = Image.FromFile(s)
         Instance.PictureBox5.Image = Img
 
@@ -443,7 +443,7 @@ Partial Public Class 図取説
         Instance.TextBox5.Text &= cNewLine & "　　　【□】プレビュー　　：図印刷のプレビューです．"
         Instance.TextBox5.Text &= cNewLine
 
-        s = GetExeAppPath() & "\System\画像\歯車２図\歯車２図　歯車２図Ｗ.png"
+        s = GetExeAppPath() & "/System/画像/歯車２図/歯車２図　歯車２図Ｗ.png"
         Img = Image.FromFile(s)
         Instance.PictureBox5.Image = Img
 
@@ -470,7 +470,7 @@ Partial Public Class 図取説
         Instance.TextBox6.Text &= cNewLine & "　　　【□】この図は切り下げ等の解析結果を示す最初の図です．"
         Instance.TextBox6.Text &= cNewLine
 
-        s = GetExeAppPath() & "\System\画像\特性図\概要.png"
+        s = GetExeAppPath() & "/System/画像/特性図/概要.png"
         Img = Image.FromFile(s)
         Instance.PictureBox6.Image = Img
 

@@ -76,7 +76,7 @@ Partial Public Class ホームソフト解説
         ' The text is set before the picture is loaded. If the file is missing or unreadable,
         ' FromFile throws with the new text already shown and the old picture still in place.
         ' Renaming a PNG under System\画像\解析 means changing this string too.
-        FileName = GetExeAppPath() & "\System\画像\解析\転位対応.png"
+        FileName = GetExeAppPath() & "/System/画像/解析/転位対応.png"
         ' FromFile keeps the file open for as long as the returned Image exists, so the PNG cannot
         ' be overwritten while it is displayed. A file that is not a valid image raises
         ' OutOfMemoryException rather than a file error.
@@ -118,7 +118,7 @@ Partial Public Class ホームソフト解説
 
 
         ' Same load order as the other topics: text first, then picture.
-        FileName = GetExeAppPath() & "\System\画像\解析\解析表示.png"
+        FileName = GetExeAppPath() & "/System/画像/解析/解析表示.png"
         FileImage = Drawing.Image.FromFile(FileName)
         Instance.PictureBox1.Image = FileImage
 
@@ -158,7 +158,7 @@ Partial Public Class ホームソフト解説
 
 
         ' The full-width digit in the name must match the file on disk exactly.
-        FileName = GetExeAppPath() & "\System\画像\解析\解析表示２.png"
+        FileName = GetExeAppPath() & "/System/画像/解析/解析表示２.png"
         FileImage = Drawing.Image.FromFile(FileName)
         Instance.PictureBox1.Image = FileImage
 
@@ -195,7 +195,7 @@ Partial Public Class ホームソフト解説
 
 
         ' The full-width digit in the name must match the file on disk exactly.
-        FileName = GetExeAppPath() & "\System\画像\解析\解析表示３.png"
+        FileName = GetExeAppPath() & "/System/画像/解析/解析表示３.png"
         FileImage = Drawing.Image.FromFile(FileName)
         Instance.PictureBox1.Image = FileImage
 
@@ -234,7 +234,7 @@ Partial Public Class ホームソフト解説
         Instance.TextBox77.Text &= vbCrLf & "　　　【□】解析図はこの座標系で表現しています．"
         Instance.TextBox77.Text &= vbCrLf
 
-        FileName = GetExeAppPath() & "\System\画像\解析\歯車と静止座標系.png"
+        FileName = GetExeAppPath() & "/System/画像/解析/歯車と静止座標系.png"
         FileImage = Drawing.Image.FromFile(FileName)
         Instance.PictureBox1.Image = FileImage
 
@@ -298,7 +298,7 @@ Partial Public Class ホームソフト解説
         Instance.TextBox77.Text &= vbCrLf
 
 
-        FileName = GetExeAppPath() & "\System\画像\解析\設計基準と基準座標系.png"
+        FileName = GetExeAppPath() & "/System/画像/解析/設計基準と基準座標系.png"
         FileImage = Drawing.Image.FromFile(FileName)
         Instance.PictureBox1.Image = FileImage
 
@@ -332,7 +332,7 @@ Partial Public Class ホームソフト解説
 
         ' The Roman numeral in the name is the single Unicode character Ⅱ, not two letters I, and
         ' must match the file name.
-        FileName = GetExeAppPath() & "\System\画像\解析\歯車２と静止座標系Ⅱ.png"
+        FileName = GetExeAppPath() & "/System/画像/解析/歯車２と静止座標系Ⅱ.png"
         FileImage = Drawing.Image.FromFile(FileName)
         Instance.PictureBox1.Image = FileImage
 

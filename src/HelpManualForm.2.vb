@@ -43,7 +43,7 @@ Partial Public Class HelpManualForm
         ' The path literal starts with a backslash, so GetExeAppPath is expected to return the
         ' folder without a trailing one. Folder and file names must match the files on disk
         ' exactly.
-        Dim filename As String = GetExeAppPath() + "\System\画像\速度\各種選択.png"
+        Dim filename As String = GetExeAppPath() + "/System/画像/速度/各種選択.png"
         ' Image.FromFile throws FileNotFoundException for a missing file and OutOfMemoryException
         ' for a file that is not a valid image. The text has already been replaced by then, so a
         ' failure leaves the new text beside the old diagram. The file stays locked while the
@@ -86,7 +86,7 @@ Partial Public Class HelpManualForm
         Instance.TextBox77.Text &= vbCrLf
         Instance.TextBox77.Text &= vbCrLf & "　　　【□】相対速度は摩耗に関係し，相対速度方向はすべり方向となります．"
         Instance.TextBox77.Text &= vbCrLf
-        Dim filename As String = GetExeAppPath() + "\System\画像\速度\速度.png"
+        Dim filename As String = GetExeAppPath() + "/System/画像/速度/速度.png"
         Dim img As Image = Image.FromFile(filename)
         Instance.PictureBox1.Image = img
     End Sub
@@ -108,7 +108,7 @@ Partial Public Class HelpManualForm
         Instance.TextBox77.Text &= vbCrLf
         ' The file name uses the full-width digit １ like the heading, and 速度２.png does the same.
         ' An ASCII digit would name a different file.
-        Dim filename As String = GetExeAppPath() + "\System\画像\速度\速度１.png"
+        Dim filename As String = GetExeAppPath() + "/System/画像/速度/速度１.png"
         Dim img As Image = Image.FromFile(filename)
         Instance.PictureBox1.Image = img
     End Sub
@@ -127,7 +127,7 @@ Partial Public Class HelpManualForm
         Instance.TextBox77.Text &= vbCrLf & "　　　【□】図は左右のねじれで歯車１を同方向，歯車２を反対方向に回転させた"
         Instance.TextBox77.Text &= vbCrLf & "　　　　　　場合です．"
         Instance.TextBox77.Text &= vbCrLf
-        Dim filename As String = GetExeAppPath() + "\System\画像\速度\ねじれと速度１.png"
+        Dim filename As String = GetExeAppPath() + "/System/画像/速度/ねじれと速度１.png"
         Dim img As Image = Image.FromFile(filename)
         Instance.PictureBox1.Image = img
     End Sub
@@ -142,7 +142,7 @@ Partial Public Class HelpManualForm
         Instance.TextBox77.Text &= vbCrLf
         Instance.TextBox77.Text &= vbCrLf & "　　　【□】直線の方向は速度方向，長さは速度の大きさを示します．"
         Instance.TextBox77.Text &= vbCrLf
-        Dim filename As String = GetExeAppPath() + "\System\画像\速度\速度２.png"
+        Dim filename As String = GetExeAppPath() + "/System/画像/速度/速度２.png"
         Dim img As Image = Image.FromFile(filename)
         Instance.PictureBox1.Image = img
     End Sub
@@ -154,7 +154,7 @@ Partial Public Class HelpManualForm
         Instance.TextBox77.Text &= vbCrLf & "　　　【□】右図に，左右のねじれと各ねじれごとの左右の歯面の会線上での速度"
         Instance.TextBox77.Text &= vbCrLf & "　　　　　　２を示します．"
         Instance.TextBox77.Text &= vbCrLf
-        Dim filename As String = GetExeAppPath() + "\System\画像\速度\ねじれと速度２.png"
+        Dim filename As String = GetExeAppPath() + "/System/画像/速度/ねじれと速度２.png"
         Dim img As Image = Image.FromFile(filename)
         Instance.PictureBox1.Image = img
     End Sub
@@ -170,7 +170,7 @@ Partial Public Class HelpManualForm
         Instance.TextBox77.Text &= vbCrLf
         Instance.TextBox77.Text &= vbCrLf & "　　　【□】直線の方向は相対速度方向，長さは相対速度の大きさを示します．"
         Instance.TextBox77.Text &= vbCrLf
-        Dim filename As String = GetExeAppPath() + "\System\画像\速度\相対速度.png"
+        Dim filename As String = GetExeAppPath() + "/System/画像/速度/相対速度.png"
         Dim img As Image = Image.FromFile(filename)
         Instance.PictureBox1.Image = img
     End Sub
@@ -182,7 +182,7 @@ Partial Public Class HelpManualForm
         Instance.TextBox77.Text &= vbCrLf & "　　　【□】右図に，左右のねじれと各ねじれごとの左右の歯面の会線上での相対"
         Instance.TextBox77.Text &= vbCrLf & "　　　　　　速度を示します．"
         Instance.TextBox77.Text &= vbCrLf
-        Dim filename As String = GetExeAppPath() + "\System\画像\速度\ねじれと相対速度.png"
+        Dim filename As String = GetExeAppPath() + "/System/画像/速度/ねじれと相対速度.png"
         Dim img As Image = Image.FromFile(filename)
         Instance.PictureBox1.Image = img
     End Sub
@@ -220,7 +220,7 @@ Partial Public Class HelpManualForm
         Instance.TextBox77.Text &= vbCrLf & "　　　【□】ピッチ円筒はピッチ円錐となり，ピッチ円錐や歯面等はこの設計基準"
         Instance.TextBox77.Text &= vbCrLf & "　　　　　　　点を通ります．"
         Instance.TextBox77.Text &= vbCrLf & "　　　　　　"
-        Dim filename As String = GetExeAppPath() + "\System\画像\速度\転位歯形.png"
+        Dim filename As String = GetExeAppPath() + "/System/画像/速度/転位歯形.png"
         Dim img As Image = Image.FromFile(filename)
         Instance.PictureBox1.Image = img
     End Sub
@@ -242,7 +242,7 @@ Partial Public Class HelpManualForm
         Instance.TextBox1.Text &= vbCrLf
         Instance.TextBox1.Text &= vbCrLf & "　　　【□】なお，180度差の２つの方向の曲率は実質的には同じです．"
         Instance.TextBox1.Text &= vbCrLf
-        Dim filename As String = GetExeAppPath() + "\System\画像\曲率\概要.png"
+        Dim filename As String = GetExeAppPath() + "/System/画像/曲率/概要.png"
         Dim img As Image = Image.FromFile(filename)
         Instance.PictureBox2.Image = img
     End Sub
@@ -283,7 +283,7 @@ Partial Public Class HelpManualForm
         Instance.TextBox1.Text &= vbCrLf & "　　　"
         ' This file has the same name as the velocity selection image, but it sits in the 曲率
         ' folder. Only the folder tells the two diagrams apart.
-        Dim filename As String = GetExeAppPath() + "\System\画像\曲率\各種選択.png"
+        Dim filename As String = GetExeAppPath() + "/System/画像/曲率/各種選択.png"
         Dim img As Image = Image.FromFile(filename)
         Instance.PictureBox2.Image = img
     End Sub
@@ -318,7 +318,7 @@ Partial Public Class HelpManualForm
         Instance.TextBox1.Text &= vbCrLf & "　　　"
         Instance.TextBox1.Text &= vbCrLf & "　　　【□】会線上の各点でもこれに準じます．"
         Instance.TextBox1.Text &= vbCrLf & "　　　"
-        Dim filename As String = GetExeAppPath() + "\System\画像\曲率\曲率.png"
+        Dim filename As String = GetExeAppPath() + "/System/画像/曲率/曲率.png"
         Dim img As Image = Image.FromFile(filename)
         Instance.PictureBox2.Image = img
     End Sub
@@ -338,7 +338,7 @@ Partial Public Class HelpManualForm
         Instance.TextBox1.Text &= vbCrLf & "　　　"
         Instance.TextBox1.Text &= vbCrLf & "　　　【□】会線上の各点でもこれに準じます．"
         Instance.TextBox1.Text &= vbCrLf & "　　　"
-        Dim filename As String = GetExeAppPath() + "\System\画像\曲率\曲率方向.png"
+        Dim filename As String = GetExeAppPath() + "/System/画像/曲率/曲率方向.png"
         Dim img As Image = Image.FromFile(filename)
         Instance.PictureBox2.Image = img
     End Sub

@@ -35,7 +35,7 @@ Partial Public Class HelpManualForm
 
         ' The path is relative to the application folder. The folder and file names use full-width
         ' characters, so the file on disk must match them character for character.
-        K1 = GetExeAppPath() + "\System\画像\曲率\曲率１.png"
+        K1 = GetExeAppPath() + "/System/画像/曲率/曲率１.png"
 
         ' Image.FromFile throws if the file is missing or is not a readable image. The text has
         ' already been replaced above, so a failure here leaves the new text next to the previous
@@ -63,7 +63,7 @@ Partial Public Class HelpManualForm
 
         ' The （ａ） in this name is full-width, unlike an ASCII "(a)", and must match the file on
         ' disk.
-        K1 = GetExeAppPath() + "\System\画像\曲率\ねじれと曲率１（ａ）.png"
+        K1 = GetExeAppPath() + "/System/画像/曲率/ねじれと曲率１（ａ）.png"
 
         Figure = Image.FromFile(K1)
         Instance.PictureBox2.Image = Figure
@@ -86,7 +86,7 @@ Partial Public Class HelpManualForm
         Instance.TextBox1.Text += vbNewLine + "　　　　　　１を示します．"
         Instance.TextBox1.Text += vbNewLine
 
-        K1 = GetExeAppPath() + "\System\画像\曲率\ねじれと曲率１（ｂ）.png"
+        K1 = GetExeAppPath() + "/System/画像/曲率/ねじれと曲率１（ｂ）.png"
 
         Figure = Image.FromFile(K1)
         Instance.PictureBox2.Image = Figure
@@ -118,7 +118,7 @@ Partial Public Class HelpManualForm
         Instance.TextBox1.Text += vbNewLine + "　　　【□】全方向表示の場合，曲率は回転対称となります．"
         Instance.TextBox1.Text += vbNewLine
 
-        K1 = GetExeAppPath() + "\System\画像\曲率\曲率２.png"
+        K1 = GetExeAppPath() + "/System/画像/曲率/曲率２.png"
 
         Figure = Image.FromFile(K1)
         Instance.PictureBox2.Image = Figure
@@ -140,7 +140,7 @@ Partial Public Class HelpManualForm
         Instance.TextBox1.Text += vbNewLine + "　　　　　　曲率２を示します．"
         Instance.TextBox1.Text += vbNewLine
 
-        K1 = GetExeAppPath() + "\System\画像\曲率\ねじれと曲率２（ａ）.png"
+        K1 = GetExeAppPath() + "/System/画像/曲率/ねじれと曲率２（ａ）.png"
 
         Figure = Image.FromFile(K1)
         Instance.PictureBox2.Image = Figure
@@ -162,7 +162,7 @@ Partial Public Class HelpManualForm
         Instance.TextBox1.Text += vbNewLine + "　　　　　　２を示します．"
         Instance.TextBox1.Text += vbNewLine
 
-        K1 = GetExeAppPath() + "\System\画像\曲率\ねじれと曲率２（ｂ）.png"
+        K1 = GetExeAppPath() + "/System/画像/曲率/ねじれと曲率２（ｂ）.png"
 
         Figure = Image.FromFile(K1)
         Instance.PictureBox2.Image = Figure
@@ -196,7 +196,7 @@ Partial Public Class HelpManualForm
         Instance.TextBox1.Text += vbNewLine + "　　　【□】相対曲率は摩耗と関係します．大きいほど摩耗しやすいと言えます．"
         Instance.TextBox1.Text += vbNewLine
 
-        K1 = GetExeAppPath() + "\System\画像\曲率\相対曲率.png"
+        K1 = GetExeAppPath() + "/System/画像/曲率/相対曲率.png"
 
         Figure = Image.FromFile(K1)
         Instance.PictureBox2.Image = Figure
@@ -218,7 +218,7 @@ Partial Public Class HelpManualForm
         Instance.TextBox1.Text += vbNewLine + "　　　　　　相対曲率を示します．"
         Instance.TextBox1.Text += vbNewLine
 
-        K1 = GetExeAppPath() + "\System\画像\曲率\ねじれと相対曲率（ａ）.png"
+        K1 = GetExeAppPath() + "/System/画像/曲率/ねじれと相対曲率（ａ）.png"
 
         Figure = Image.FromFile(K1)
         Instance.PictureBox2.Image = Figure
@@ -240,7 +240,7 @@ Partial Public Class HelpManualForm
         Instance.TextBox1.Text += vbNewLine + "　　　　　　曲率を示します．"
         Instance.TextBox1.Text += vbNewLine
 
-        K1 = GetExeAppPath() + "\System\画像\曲率\ねじれと相対曲率（ｂ）.png"
+        K1 = GetExeAppPath() + "/System/画像/曲率/ねじれと相対曲率（ｂ）.png"
 
         Figure = Image.FromFile(K1)
         Instance.PictureBox2.Image = Figure
@@ -288,7 +288,7 @@ Partial Public Class HelpManualForm
         Instance.TextBox1.Text += vbNewLine + "　　　　　　"
 
 
-        K1 = GetExeAppPath() + "\System\画像\曲率\転位歯形.png"
+        K1 = GetExeAppPath() + "/System/画像/曲率/転位歯形.png"
 
         Figure = Image.FromFile(K1)
         Instance.PictureBox2.Image = Figure
@@ -314,7 +314,7 @@ Partial Public Class HelpManualForm
         Instance.TextBox2.Text += vbNewLine + "　　　　　　って現れます．"
         Instance.TextBox2.Text += vbNewLine
 
-        K1 = GetExeAppPath() + "\System\画像\歯あたり\概要.png"
+        K1 = GetExeAppPath() + "/System/画像/歯あたり/概要.png"
 
         Figure = Image.FromFile(K1)
         Instance.PictureBox3.Image = Figure
@@ -370,7 +370,7 @@ Partial Public Class HelpManualForm
         Instance.TextBox2.Text += vbNewLine + "　　　　　　"
         ' The diagram for this topic is the detailed-settings image, not one named after the first
         ' heading.
-        K1 = GetExeAppPath() + "\System\画像\歯あたり\詳細設定.png"
+        K1 = GetExeAppPath() + "/System/画像/歯あたり/詳細設定.png"
 
         Figure = Image.FromFile(K1)
         Instance.PictureBox3.Image = Figure
@@ -412,7 +412,7 @@ Partial Public Class HelpManualForm
         Instance.TextBox2.Text += vbNewLine + "　　　　　　この軌跡が歯面の歯あたりです．"
         Instance.TextBox2.Text += vbNewLine
 
-        K1 = GetExeAppPath() + "\System\画像\歯あたり\歯あたり.png"
+        K1 = GetExeAppPath() + "/System/画像/歯あたり/歯あたり.png"
 
         Figure = Image.FromFile(K1)
         Instance.PictureBox3.Image = Figure
@@ -459,7 +459,7 @@ Partial Public Class HelpManualForm
         Instance.TextBox2.Text += vbNewLine + "　　　　　　絡線で，触線に沿った帯状となります．"
         Instance.TextBox2.Text += vbNewLine
 
-        K1 = GetExeAppPath() + "\System\画像\歯あたり\歯面１歯あたり.png"
+        K1 = GetExeAppPath() + "/System/画像/歯あたり/歯面１歯あたり.png"
 
         Figure = Image.FromFile(K1)
         Instance.PictureBox3.Image = Figure

@@ -20,7 +20,7 @@ Partial Public Class HelpManualForm
         Instance.TextBox2.Text += vbCrLf
 
         '図表示
-        Dim Path As String = GetExeAppPath() + "\System\画像\歯あたり\ねじれと歯面１歯あたり（ｂ）.png"
+        Dim Path As String = GetExeAppPath() + "/System/画像/歯あたり/ねじれと歯面１歯あたり（ｂ）.png"
 
         ' Image.FromFile throws FileNotFoundException when the file is absent and
         ' OutOfMemoryException when it is not a readable image. Nothing here catches either, so
@@ -49,7 +49,7 @@ Partial Public Class HelpManualForm
         Instance.TextBox2.Text += vbCrLf
 
         '図表示
-        Dim Path As String = GetExeAppPath() + "\System\画像\歯あたり\ねじれと歯面１歯あたり（ｃ）.png"
+        Dim Path As String = GetExeAppPath() + "/System/画像/歯あたり/ねじれと歯面１歯あたり（ｃ）.png"
 
         ' The local named Path hides System.IO.Path inside this method, so Path.Combine would need
         ' the full System.IO qualification here.
@@ -96,7 +96,7 @@ Partial Public Class HelpManualForm
 
 
         '図表示
-        Dim Path As String = GetExeAppPath() + "\System\画像\歯あたり\歯面２歯あたり.png"
+        Dim Path As String = GetExeAppPath() + "/System/画像/歯あたり/歯面２歯あたり.png"
 
         ' The figure folder name and file names are Japanese, so the path depends on the file
         ' system keeping these exact characters.
@@ -119,7 +119,7 @@ Partial Public Class HelpManualForm
         Instance.TextBox2.Text += vbCrLf
 
         '図表示
-        Dim Path As String = GetExeAppPath() + "\System\画像\歯あたり\ねじれと歯面２歯あたり（ｂ）.png"
+        Dim Path As String = GetExeAppPath() + "/System/画像/歯あたり/ねじれと歯面２歯あたり（ｂ）.png"
 
         Dim img As Image = Image.FromFile(Path)
 
@@ -139,7 +139,7 @@ Partial Public Class HelpManualForm
         Instance.TextBox2.Text += vbCrLf
 
         '図表示
-        Dim Path As String = GetExeAppPath() + "\System\画像\歯あたり\ねじれと歯面２歯あたり（ｃ）.png"
+        Dim Path As String = GetExeAppPath() + "/System/画像/歯あたり/ねじれと歯面２歯あたり（ｃ）.png"
 
         Dim img As Image = Image.FromFile(Path)
 
@@ -181,7 +181,7 @@ Partial Public Class HelpManualForm
         Instance.TextBox2.Text += vbCrLf + "　　　　　　"
 
         '図表示
-        Dim Path As String = GetExeAppPath() + "\System\画像\歯あたり\転位歯形.png"
+        Dim Path As String = GetExeAppPath() + "/System/画像/歯あたり/転位歯形.png"
 
         Dim img As Image = Image.FromFile(Path)
 
@@ -223,7 +223,7 @@ Partial Public Class HelpManualForm
         Instance.TextBox3.Text += vbCrLf + "　　　　　　　　　　　　　　　　　　　　　　　　　　　　　　　　　　　　　　"
 
         '図表示
-        Dim Path As String = GetExeAppPath() + "\System\画像\切り下げ\概要.png"
+        Dim Path As String = GetExeAppPath() + "/System/画像/切り下げ/概要.png"
 
         ' Figures for this section come from the 切り下げ folder, not from the 歯あたり folder used by the
         ' C buttons.
@@ -248,7 +248,7 @@ Partial Public Class HelpManualForm
         Instance.TextBox3.Text += vbCrLf
 
         '図表示
-        Dim Path As String = GetExeAppPath() + "\System\画像\切り下げ\設定.png"
+        Dim Path As String = GetExeAppPath() + "/System/画像/切り下げ/設定.png"
 
         Dim img As Image = Image.FromFile(Path)
 
@@ -293,7 +293,7 @@ Partial Public Class HelpManualForm
         Instance.TextBox3.Text += vbCrLf + "　　　　　　　きます．"
         Instance.TextBox3.Text += vbCrLf
         '図表示
-        Dim Path As String = GetExeAppPath() + "\System\画像\切り下げ\切り下げ.png"
+        Dim Path As String = GetExeAppPath() + "/System/画像/切り下げ/切り下げ.png"
 
         ' A missing or unreadable figure throws here, after TextBox3 has already been filled. The
         ' text then shows while PictureBox4 keeps the previous figure.

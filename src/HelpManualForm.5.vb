@@ -69,7 +69,7 @@ Partial Public Class HelpManualForm
             Dim img4 As Image
             ' The path is joined by plain concatenation with a leading backslash, so the image
             ' must sit in System\画像\切り下げ under the folder GetExeAppPath returns.
-            fname4 = GetExeAppPath() & "\System\画像\切り下げ\切り下げ２.png"
+            fname4 = GetExeAppPath() & "/System/画像/切り下げ/切り下げ２.png"
             ' Image.FromFile throws FileNotFoundException when the file is absent and
             ' OutOfMemoryException when it is not a readable image. Nothing here catches either.
             ' The text is already replaced by then, so a failure leaves the new text beside the
@@ -120,7 +120,7 @@ Partial Public Class HelpManualForm
             Dim fname4 As String
             Dim img4 As Image
             ' Loaded the same way as the undercut index image; only the file name differs.
-            fname4 = GetExeAppPath() & "\System\画像\切り下げ\特性図.png"
+            fname4 = GetExeAppPath() & "/System/画像/切り下げ/特性図.png"
             img4 = Image.FromFile(fname4)
             .PictureBox4.Image = img4
 
@@ -166,7 +166,7 @@ Partial Public Class HelpManualForm
             Dim img4 As Image
             ' A missing or unreadable file fails here after the text has already changed, as in
             ' the other topics.
-            fname4 = GetExeAppPath() & "\System\画像\切り下げ\形状図.png"
+            fname4 = GetExeAppPath() & "/System/画像/切り下げ/形状図.png"
             img4 = Image.FromFile(fname4)
             .PictureBox4.Image = img4
 
@@ -214,7 +214,7 @@ Partial Public Class HelpManualForm
             Dim fname4 As String
             Dim img4 As Image
             ' Same loading order and failure cases as the other topics.
-            fname4 = GetExeAppPath() & "\System\画像\切り下げ\切り下げ発生原理.png"
+            fname4 = GetExeAppPath() & "/System/画像/切り下げ/切り下げ発生原理.png"
             img4 = Image.FromFile(fname4)
             .PictureBox4.Image = img4
         End With
@@ -238,7 +238,7 @@ Partial Public Class HelpManualForm
 
             Dim fname4 As String
             Dim img4 As Image
-            fname4 = GetExeAppPath() & "\System\画像\切り下げ\転位と切り下げ.png"
+            fname4 = GetExeAppPath() & "/System/画像/切り下げ/転位と切り下げ.png"
             img4 = Image.FromFile(fname4)
             .PictureBox4.Image = img4
 
@@ -270,7 +270,7 @@ Partial Public Class HelpManualForm
             Dim img4 As Image
             ' As in every topic, the text is complete before this load, so a failure here still
             ' leaves the new text showing.
-            fname4 = GetExeAppPath() & "\System\画像\切り下げ\歯数と切り下げ.png"
+            fname4 = GetExeAppPath() & "/System/画像/切り下げ/歯数と切り下げ.png"
             img4 = Image.FromFile(fname4)
             .PictureBox4.Image = img4
 

@@ -29,7 +29,7 @@ Partial Public Class HelpManualForm
         Dim path_shita As String
         ' The literal begins with a backslash, so it is joined straight onto the GetExeAppPath
         ' result. Folder and file names must match the installed pictures character for character.
-        path_shita = GetExeAppPath() & "\System\画像\切り下げ\圧力角と切り下げ.png"
+        path_shita = GetExeAppPath() & "/System/画像/切り下げ/圧力角と切り下げ.png"
         Dim image_control2 As System.Drawing.Image
         ' Image.FromFile throws FileNotFoundException when the picture is missing and
         ' OutOfMemoryException when the file is not a readable image. Neither is caught here, so
@@ -71,7 +71,7 @@ Partial Public Class HelpManualForm
 
 
         Dim path_shita As String
-        path_shita = GetExeAppPath() & "\System\画像\切り下げ\ねじれ角と切り下げ.png"
+        path_shita = GetExeAppPath() & "/System/画像/切り下げ/ねじれ角と切り下げ.png"
         Dim image_control2 As System.Drawing.Image
         ' Fails the same way as the pressure-angle picture if this file is missing or unreadable.
         image_control2 = System.Drawing.Image.FromFile(path_shita)
@@ -100,7 +100,7 @@ Partial Public Class HelpManualForm
         Instance.TextBox3.Text &= vbCrLf & "　　　　　　　　　　" & "　　　　　　　　　　" & "　　　　　　　　　　" & "　　　　　　　　"
 
         Dim path_shita As String
-        path_shita = GetExeAppPath() & "\System\画像\切り下げ\条数と切り下げ.png"
+        path_shita = GetExeAppPath() & "/System/画像/切り下げ/条数と切り下げ.png"
         Dim image_control2 As System.Drawing.Image
         image_control2 = System.Drawing.Image.FromFile(path_shita)
         Instance.PictureBox4.Image = image_control2
@@ -143,7 +143,7 @@ Partial Public Class HelpManualForm
         Instance.TextBox3.Text &= vbCrLf & "　　　"
 
         Dim path_shita As String
-        path_shita = GetExeAppPath() & "\System\画像\切り下げ\切り下げ例.png"
+        path_shita = GetExeAppPath() & "/System/画像/切り下げ/切り下げ例.png"
         Dim image_control2 As System.Drawing.Image
         image_control2 = System.Drawing.Image.FromFile(path_shita)
         Instance.PictureBox4.Image = image_control2

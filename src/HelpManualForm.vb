@@ -7,7 +7,7 @@ Partial Public Class HelpManualForm
             'まだフォームが生成されていない、
             'またはすでに破棄されている場合は、インスタンスを再生成する
             If _instance Is Nothing OrElse _instance.IsDisposed Then
-                _instance = New HelpManualForm()
+                _instance = My.Forms.HelpManualForm
                 ' The parent is set before Show so the form first appears inside the MDI parent
                 ' window.
                 _instance.MdiParent = MDIParent1
@@ -30,7 +30,7 @@ Partial Public Class HelpManualForm
     Public Shared Function GetExeAppPath() As String
         Dim assembly As System.Reflection.Assembly = System.Reflection.Assembly.GetEntryAssembly()
         ' GetEntryAssembly can return Nothing, for example when the code is entered from unmanaged
-        ' code. With the empty result, the image paths below start with "\" and resolve from the
+        ' code. With the empty result, the image paths below start with "/" and resolve from the
         ' root of the current drive.
         If assembly Is Nothing Then
             Return ""
@@ -66,7 +66,7 @@ Partial Public Class HelpManualForm
 
         ' Image.FromFile throws if the file is missing or is not a valid image. Here that happens
         ' inside Load. The file stays locked for as long as the image is in use.
-        Dim pic1 As String = GetExeAppPath() & "\System\画像\速度\概要.png"
+        Dim pic1 As String = GetExeAppPath() & "/System/画像/速度/概要.png"
         Dim pic77 As System.Drawing.Image = _
         System.Drawing.Image.FromFile(pic1)
         Instance.PictureBox1.Image = pic77
@@ -82,7 +82,7 @@ Partial Public Class HelpManualForm
         Instance.TextBox1.Text = Instance.TextBox1.Text + vbCrLf + "　　　【□】なお，180度差の２つの方向の曲率は実質的には同じです．"
         Instance.TextBox1.Text = Instance.TextBox1.Text + vbCrLf
 
-        Dim pic2 As String = GetExeAppPath() & "\System\画像\曲率\概要.png"
+        Dim pic2 As String = GetExeAppPath() & "/System/画像/曲率/概要.png"
         Dim pic11 As System.Drawing.Image = _
         System.Drawing.Image.FromFile(pic2)
         Instance.PictureBox2.Image = pic11
@@ -97,7 +97,7 @@ Partial Public Class HelpManualForm
         Instance.TextBox2.Text = Instance.TextBox2.Text + vbCrLf + "　　　　　　って現れます．"
         Instance.TextBox2.Text = Instance.TextBox2.Text + vbCrLf
 
-        Dim pic3 As String = GetExeAppPath() & "\System\画像\歯あたり\概要.png"
+        Dim pic3 As String = GetExeAppPath() & "/System/画像/歯あたり/概要.png"
         Dim pic21 As System.Drawing.Image = _
         System.Drawing.Image.FromFile(pic3)
         Instance.PictureBox3.Image = pic21
@@ -129,7 +129,7 @@ Partial Public Class HelpManualForm
         Instance.TextBox3.Text = Instance.TextBox3.Text + vbCrLf + "　　　【※】解析の変数が範囲外の部分は計算されません．"
         Instance.TextBox3.Text = Instance.TextBox3.Text + vbCrLf + "　　　　　　　　　　　　　　　　　　　　　　　　　　　　　　　　　　　　　　"
 
-        Dim pic4 As String = GetExeAppPath() & "\System\画像\切り下げ\概要.png"
+        Dim pic4 As String = GetExeAppPath() & "/System/画像/切り下げ/概要.png"
         Dim pic31 As System.Drawing.Image = _
         System.Drawing.Image.FromFile(pic4)
         Instance.PictureBox4.Image = pic31
@@ -181,7 +181,7 @@ Partial Public Class HelpManualForm
         Instance.TextBox77.Text = Instance.TextBox77.Text + vbCrLf
 
         ' Each click loads a fresh Image from disk and replaces the one shown in PictureBox1.
-        Dim pic1 As String = GetExeAppPath() & "\System\画像\速度\概要.png"
+        Dim pic1 As String = GetExeAppPath() & "/System/画像/速度/概要.png"
         Dim pic77 As System.Drawing.Image = _
         System.Drawing.Image.FromFile(pic1)
         Instance.PictureBox1.Image = pic77

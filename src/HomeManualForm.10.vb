@@ -29,7 +29,7 @@ Partial Public Class HomeManualForm
 
         ' The file name must match the image on disk exactly, including the double space and the
         ' full-width characters.
-        Dim appfile As String = GetExeAppPath() & "\System\画像\触線\触線  触線の軌跡面Ｗ.png"
+        Dim appfile As String = GetExeAppPath() & "/System/画像/触線/触線  触線の軌跡面Ｗ.png"
         ' FromFile throws FileNotFoundException if the image is absent and OutOfMemoryException if
         ' it is not a readable image. The file stays locked while the image is in use.
         Dim im37 As System.Drawing.Image = System.Drawing.Bitmap.FromFile(appfile)                      '画像ファイルを読み込む
@@ -55,7 +55,7 @@ Partial Public Class HomeManualForm
         Instance.TextBox4.Text &= vbCrLf & "　　　　　　　ります．"
         Instance.TextBox4.Text &= vbCrLf
 
-        Dim appfile As String = GetExeAppPath() & "\System\画像\触線\触線例（右ねじれ歯面）.png"
+        Dim appfile As String = GetExeAppPath() & "/System/画像/触線/触線例（右ねじれ歯面）.png"
         Dim im37 As System.Drawing.Image = System.Drawing.Bitmap.FromFile(appfile)                      '画像ファイルを読み込む
         Instance.PictureBox5.Image = im37                                                                  '画像の設定
     End Sub
@@ -74,7 +74,7 @@ Partial Public Class HomeManualForm
         Instance.TextBox4.Text &= vbCrLf & "　　　　　　　ります．"
         Instance.TextBox4.Text &= vbCrLf
 
-        Dim appfile As String = GetExeAppPath() & "\System\画像\触線\触線例（左ねじれ歯面）.png"
+        Dim appfile As String = GetExeAppPath() & "/System/画像/触線/触線例（左ねじれ歯面）.png"
         Dim im37 As System.Drawing.Image = System.Drawing.Bitmap.FromFile(appfile)                      '画像ファイルを読み込む
         Instance.PictureBox5.Image = im37                                                                  '画像の設定
     End Sub
@@ -118,7 +118,7 @@ Partial Public Class HomeManualForm
         Instance.TextBox4.Text &= vbCrLf & "　　　　　　　点を通ります．"
         Instance.TextBox4.Text &= vbCrLf & "　　　　　　"
 
-        Dim appfile As String = GetExeAppPath() & "\System\画像\触線\転位歯形.png"
+        Dim appfile As String = GetExeAppPath() & "/System/画像/触線/転位歯形.png"
         Dim im37 As System.Drawing.Image = System.Drawing.Bitmap.FromFile(appfile)                      '画像ファイルを読み込む
         Instance.PictureBox5.Image = im37                                                                  '画像の設定
 
@@ -142,7 +142,7 @@ Partial Public Class HomeManualForm
         Instance.TextBox4.Text &= vbCrLf & "　　　　　　"
 
         ' Overlay topic. This file name also has to match the image folder exactly.
-        Dim appfile As String = GetExeAppPath() & "\System\画像\触線\同時解析.png"
+        Dim appfile As String = GetExeAppPath() & "/System/画像/触線/同時解析.png"
         Dim im37 As System.Drawing.Image = System.Drawing.Bitmap.FromFile(appfile)                              '画像ファイルを読み込む
         Instance.PictureBox5.Image = im37
 

@@ -24,7 +24,7 @@ Partial Public Class HomeManualForm
         HomeManualForm.Instance.TextBox4b.Text += vbCrLf + "　　　【★】また，外形は設計図面作成を支援します．"
         HomeManualForm.Instance.TextBox4b.Text += vbCrLf + "　　　"
 
-        Dim PATH15 As String = GetExeAppPath() & "\" & "System" & "\画像\外形\" & "外形　概要.png"
+        Dim PATH15 As String = GetExeAppPath() & "/" & "System" & "/画像/外形/" & "外形　概要.png"
         Dim IMG15 As Image
         ' Image.FromFile keeps the file open for as long as the Image is alive, so the png cannot
         ' be replaced on disk while it is displayed.
@@ -108,7 +108,7 @@ Partial Public Class HomeManualForm
 
         ' This topic and the design topic below both load a file named 概要.png. Only the folder
         ' (各種諸元 or 各種設計) tells them apart.
-        Dim PATH As String = GetExeAppPath() & "\" & "System" & "\画像\各種諸元\" & "概要.png"
+        Dim PATH As String = GetExeAppPath() & "/" & "System" & "/画像/各種諸元/" & "概要.png"
         Dim IMG As Image
         IMG = Image.FromFile(PATH)
         HomeManualForm.Instance.PictureBox7.Image = IMG
@@ -129,7 +129,7 @@ Partial Public Class HomeManualForm
         HomeManualForm.Instance.TextBox5b.Text += vbCrLf + "　　　         各種歯幅"
         HomeManualForm.Instance.TextBox5b.Text += vbCrLf + "　　　         バックラッシュ"
 
-        Dim PATH9 As String = GetExeAppPath() & "\" & "System" & "\画像\各種設計\" & "概要.png"
+        Dim PATH9 As String = GetExeAppPath() & "/" & "System" & "/画像/各種設計/" & "概要.png"
         Dim IMG9 As Image
         IMG9 = Image.FromFile(PATH9)
         HomeManualForm.Instance.PictureBox5b.Image = IMG9
@@ -161,7 +161,7 @@ Partial Public Class HomeManualForm
 
         ' The Ｗ at the end of this name and of the next three image names is a full-width letter.
         ' It must match the file name exactly.
-        Dim PATH10 As String = GetExeAppPath() & "\" & "System" & "\画像\設計基準\" & "設計基準　概要Ｗ.png"
+        Dim PATH10 As String = GetExeAppPath() & "/" & "System" & "/画像/設計基準/" & "設計基準　概要Ｗ.png"
         Dim IMG10 As Image
         IMG10 = Image.FromFile(PATH10)
         HomeManualForm.Instance.PictureBox1.Image = IMG10
@@ -185,7 +185,7 @@ Partial Public Class HomeManualForm
         HomeManualForm.Instance.TextBox2.Text += vbCrLf + "　　　【□】以下ではまず標準歯形の場合を中心に述べ，しかる後に転位歯形の"
         HomeManualForm.Instance.TextBox2.Text += vbCrLf + "　　　　　　　場合について述べます．"
 
-        Dim PATH11 As String = GetExeAppPath() & "\" & "System" & "\画像\歯面基準\" & "歯面基準　概要Ｗ.png"
+        Dim PATH11 As String = GetExeAppPath() & "/" & "System" & "/画像/歯面基準/" & "歯面基準　概要Ｗ.png"
         Dim IMG11 As Image
         IMG11 = Image.FromFile(PATH11)
         HomeManualForm.Instance.PictureBox3.Image = IMG11
@@ -213,7 +213,7 @@ Partial Public Class HomeManualForm
         HomeManualForm.Instance.TextBox3.Text += vbCrLf + "　　　【□】以下ではまず標準歯形の場合を中心に述べ，しかる後に転位歯形の"
         HomeManualForm.Instance.TextBox3.Text += vbCrLf + "　　　　　　　場合について述べます．"
 
-        Dim PATH12 As String = GetExeAppPath() & "\" & "System" & "\画像\歯面\" & "歯面　概要Ｗ.png"
+        Dim PATH12 As String = GetExeAppPath() & "/" & "System" & "/画像/歯面/" & "歯面　概要Ｗ.png"
         Dim IMG12 As Image
         IMG12 = Image.FromFile(PATH12)
         HomeManualForm.Instance.PictureBox4.Image = IMG12
@@ -254,7 +254,7 @@ Partial Public Class HomeManualForm
         HomeManualForm.Instance.TextBox1.Text += vbCrLf + "　　　【□】以下ではまず標準歯形の場合を中心に述べ，しかる後に転位歯形の"
         HomeManualForm.Instance.TextBox1.Text += vbCrLf + "　　　　　　　場合について述べます．"
 
-        Dim PATH13 As String = GetExeAppPath() & "\" & "System" & "\画像\会線\" & "会線  概要Ｗ.png"
+        Dim PATH13 As String = GetExeAppPath() & "/" & "System" & "/画像/会線/" & "会線  概要Ｗ.png"
         Dim IMG13 As Image
         IMG13 = Image.FromFile(PATH13)
         HomeManualForm.Instance.PictureBox2.Image = IMG13
@@ -279,7 +279,7 @@ Partial Public Class HomeManualForm
         HomeManualForm.Instance.TextBox4.Text += vbCrLf + "　　　　　　　場合について述べます．"
 
         ' This name also uses two ASCII spaces, like the 会線 image.
-        Dim PATH14 As String = GetExeAppPath() & "\" & "System" & "\画像\触線\" & "触線  概要Ｗ.png"
+        Dim PATH14 As String = GetExeAppPath() & "/" & "System" & "/画像/触線/" & "触線  概要Ｗ.png"
         Dim IMG14 As Image
         IMG14 = Image.FromFile(PATH14)
         HomeManualForm.Instance.PictureBox5.Image = IMG14
@@ -353,7 +353,7 @@ Partial Public Class HomeManualForm
         HomeManualForm.Instance.TextBox4b.Text += vbCrLf + "　　　【★】また，外形は設計図面作成を支援します．"
         HomeManualForm.Instance.TextBox4b.Text += vbCrLf + "　　　"
 
-        Dim PATH15 As String = GetExeAppPath() & "\" & "System" & "\画像\外形\" & "外形　概要.png"
+        Dim PATH15 As String = GetExeAppPath() & "/" & "System" & "/画像/外形/" & "外形　概要.png"
         Dim IMG15 As Image
         IMG15 = Image.FromFile(PATH15)
         HomeManualForm.Instance.PictureBox4b.Image = IMG15
@@ -381,7 +381,7 @@ Partial Public Class HomeManualForm
         ' Loads 設定.png from the same 外形 folder as the overview image. A missing file throws here
         ' after the text has already changed, so the new text ends up shown beside the old
         ' picture.
-        Dim PATH1 As String = GetExeAppPath() & "\" & "System" & "\画像\外形\" & "設定.png"
+        Dim PATH1 As String = GetExeAppPath() & "/" & "System" & "/画像/外形/" & "設定.png"
         Dim IMG1 As Image
         IMG1 = Image.FromFile(PATH1)
         HomeManualForm.Instance.PictureBox4b.Image = IMG1

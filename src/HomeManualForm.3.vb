@@ -31,7 +31,7 @@ Partial Public Class HomeManualForm
 
         Instance.TextBox4b.Text &= vbCrLf & "　　　"
         '-----------------------------------------------
-        Dim picn As String = GetExeAppPath() & "\System\画像\外形\外形諸図Ａ.png"
+        Dim picn As String = GetExeAppPath() & "/System/画像/外形/外形諸図Ａ.png"
         ' Image.FromFile throws if the file is missing or is not a readable image, and it keeps
         ' the file locked while the Image is alive. The text above has already been replaced by
         ' then, so a missing picture leaves the new text beside the previous picture.
@@ -82,7 +82,7 @@ Partial Public Class HomeManualForm
 
 
         '-----------------------------------------------
-        Dim picn As String = GetExeAppPath() & "\System\画像\外形\外形例.png"
+        Dim picn As String = GetExeAppPath() & "/System/画像/外形/外形例.png"
         Dim img As Image = Image.FromFile(picn)
         Instance.PictureBox4b.Image = img
 
@@ -106,7 +106,7 @@ Partial Public Class HomeManualForm
         Instance.TextBox4b.Text &= vbCrLf & "　　　"
 
         '-----------------------------------------------
-        Dim picn As String = GetExeAppPath() & "\System\画像\外形\外形　ウォーム外形.png"
+        Dim picn As String = GetExeAppPath() & "/System/画像/外形/外形　ウォーム外形.png"
         Dim img As Image = Image.FromFile(picn)
         Instance.PictureBox4b.Image = img
 
@@ -135,7 +135,7 @@ Partial Public Class HomeManualForm
         Instance.TextBox4b.Text &= vbCrLf & "　　　　　　が重要となります．"
         Instance.TextBox4b.Text &= vbCrLf & "　　　"
         '-----------------------------------------------
-        Dim picn As String = GetExeAppPath() & "\System\画像\外形\各種外形例.png"
+        Dim picn As String = GetExeAppPath() & "/System/画像/外形/各種外形例.png"
         Dim img As Image = Image.FromFile(picn)
         Instance.PictureBox4b.Image = img
 
@@ -146,7 +146,7 @@ Partial Public Class HomeManualForm
     '--------------
     'ボタンE7ｂ
     '--------------
-    Private Sub ButtonE7b_Click(sender As System.Object, e As System.EventArgs) Handles ButtonE7.Click
+    Private Sub ButtonE7b_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
         Instance.TextBox4b.Text = vbCrLf
         '-----------------------------------------------
         '外形
@@ -184,7 +184,7 @@ Partial Public Class HomeManualForm
         Instance.TextBox4b.Text &= vbCrLf & "　　　　　　要となります．"
         Instance.TextBox4b.Text &= vbCrLf & "　　　"
         '-----------------------------------------------
-        Dim picn As String = GetExeAppPath() & "\System\画像\外形\歯幅と外形.png"
+        Dim picn As String = GetExeAppPath() & "/System/画像/外形/歯幅と外形.png"
         Dim img As Image = Image.FromFile(picn)
         Instance.PictureBox4b.Image = img
 
@@ -234,7 +234,7 @@ Partial Public Class HomeManualForm
         Instance.TextBox4b.Text &= vbCrLf & "　　　　　　　を通ります．"
         Instance.TextBox4b.Text &= vbCrLf & "　　　　　　"
         '
-        Dim picn As String = GetExeAppPath() & "\System\画像\外形\転位歯形.png"
+        Dim picn As String = GetExeAppPath() & "/System/画像/外形/転位歯形.png"
         Dim img As Image = Image.FromFile(picn)
         Instance.PictureBox4b.Image = img
 
@@ -263,7 +263,7 @@ Partial Public Class HomeManualForm
         Instance.TextBox4b.Text &= vbCrLf & "　　　【□】右図より，外形と歯面の関係が把握できます．"
         Instance.TextBox4b.Text &= vbCrLf & "　　　　　　"
         '
-        Dim picn As String = GetExeAppPath() & "\System\画像\外形\同時解析.png"
+        Dim picn As String = GetExeAppPath() & "/System/画像/外形/同時解析.png"
         Dim img As Image = Image.FromFile(picn)
         Instance.PictureBox4b.Image = img
 
@@ -373,7 +373,7 @@ Partial Public Class HomeManualForm
         Instance.TextBox7.Text &= vbCrLf & "　　　【※】表記のない長さの単位はｍｍ，角度の単位は度（°）です．"
         Instance.TextBox7.Text &= vbCrLf
         '----------------------
-        Dim picn As String = GetExeAppPath() & "\System\画像\各種諸元\概要.png"
+        Dim picn As String = GetExeAppPath() & "/System/画像/各種諸元/概要.png"
         Dim img As Image = Image.FromFile(picn)
         Instance.PictureBox7.Image = img
     End Sub
@@ -396,7 +396,7 @@ Partial Public Class HomeManualForm
         Instance.TextBox7.Text &= vbCrLf & "　　　【□】右図に主要諸元表を示します．"
         Instance.TextBox7.Text &= vbCrLf
         '------------------------
-        Dim picn As String = GetExeAppPath() & "\System\画像\各種諸元\主要諸元.png"
+        Dim picn As String = GetExeAppPath() & "/System/画像/各種諸元/主要諸元.png"
         Dim img As Image = Image.FromFile(picn)
         Instance.PictureBox7.Image = img
 

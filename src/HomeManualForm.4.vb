@@ -75,7 +75,7 @@ Partial Public Class HomeManualForm
         Dim LoadFilePath As String
         ' The file name has a full-width space between its two words, and the path must match the
         ' file on disk character for character.
-        LoadFilePath = GetExeAppPath() & "\System\画像\各種諸元\諸量表示図　諸量表示図Ｗ.png"
+        LoadFilePath = GetExeAppPath() & "/System/画像/各種諸元/諸量表示図　諸量表示図Ｗ.png"
         ' Image.FromFile throws FileNotFoundException for a missing file and OutOfMemoryException
         ' for a file it cannot read as an image. Nothing here catches either, but the text is
         ' already filled because it is set before this load. The file stays open while the image
@@ -112,7 +112,7 @@ Partial Public Class HomeManualForm
         Dim LoadFilePath As String
         ' Every image for this region lives in the 各種設計 folder under a file named after the topic
         ' heading.
-        LoadFilePath = GetExeAppPath() & "\System\画像\各種設計\概要.png"
+        LoadFilePath = GetExeAppPath() & "/System/画像/各種設計/概要.png"
         Dim myImage1 As System.Drawing.Image = Image.FromFile(LoadFilePath)
         Instance.PictureBox5b.Image = myImage1
 
@@ -139,7 +139,7 @@ Partial Public Class HomeManualForm
 
 
         Dim LoadFilePath As String
-        LoadFilePath = GetExeAppPath() & "\System\画像\各種設計\かみあい率.png"
+        LoadFilePath = GetExeAppPath() & "/System/画像/各種設計/かみあい率.png"
         Dim myImage1 As System.Drawing.Image = Image.FromFile(LoadFilePath)
         Instance.PictureBox5b.Image = myImage1
 
@@ -187,7 +187,7 @@ Partial Public Class HomeManualForm
 
 
         Dim LoadFilePath As String
-        LoadFilePath = GetExeAppPath() & "\System\画像\各種設計\切り下げ指標.png"
+        LoadFilePath = GetExeAppPath() & "/System/画像/各種設計/切り下げ指標.png"
         Dim myImage1 As System.Drawing.Image = Image.FromFile(LoadFilePath)
         Instance.PictureBox5b.Image = myImage1
 
@@ -212,7 +212,7 @@ Partial Public Class HomeManualForm
         Instance.TextBox5b.Text += vbCrLf
 
         Dim LoadFilePath As String
-        LoadFilePath = GetExeAppPath() & "\System\画像\各種設計\最小歯数.png"
+        LoadFilePath = GetExeAppPath() & "/System/画像/各種設計/最小歯数.png"
         Dim myImage1 As System.Drawing.Image = Image.FromFile(LoadFilePath)
         Instance.PictureBox5b.Image = myImage1
 
@@ -248,7 +248,7 @@ Partial Public Class HomeManualForm
 
 
         Dim LoadFilePath As String
-        LoadFilePath = GetExeAppPath() & "\System\画像\各種設計\各種歯幅.png"
+        LoadFilePath = GetExeAppPath() & "/System/画像/各種設計/各種歯幅.png"
         Dim myImage1 As System.Drawing.Image = Image.FromFile(LoadFilePath)
         Instance.PictureBox5b.Image = myImage1
 
@@ -276,7 +276,7 @@ Partial Public Class HomeManualForm
 
 
         Dim LoadFilePath As String
-        LoadFilePath = GetExeAppPath() & "\System\画像\各種設計\バックラッシュ.png"
+        LoadFilePath = GetExeAppPath() & "/System/画像/各種設計/バックラッシュ.png"
         Dim myImage1 As System.Drawing.Image = Image.FromFile(LoadFilePath)
         Instance.PictureBox5b.Image = myImage1
 
@@ -318,7 +318,7 @@ Partial Public Class HomeManualForm
 
 
         Dim LoadFilePath As String
-        LoadFilePath = GetExeAppPath() & "\System\画像\各種設計\各種設計１.png"
+        LoadFilePath = GetExeAppPath() & "/System/画像/各種設計/各種設計１.png"
         Dim myImage1 As System.Drawing.Image = Image.FromFile(LoadFilePath)
         Instance.PictureBox5b.Image = myImage1
 
@@ -352,7 +352,7 @@ Partial Public Class HomeManualForm
 
 
         Dim LoadFilePath As String
-        LoadFilePath = GetExeAppPath() & "\System\画像\各種設計\各種設計２.png"
+        LoadFilePath = GetExeAppPath() & "/System/画像/各種設計/各種設計２.png"
         Dim myImage1 As System.Drawing.Image = Image.FromFile(LoadFilePath)
         Instance.PictureBox5b.Image = myImage1
 

@@ -47,7 +47,7 @@ Partial Public Class HomeManualForm
         Instance.TextBox5b.Text += vbCrLf & "　　　　　　　　"
         ' The diagram is loaded from a folder under the executable's location on every click. The
         ' file must ship with the program under exactly this Japanese path and name.
-        Dim selectedFile As String = GetExeAppPath() + "\System\画像\各種設計\各種設計３.png"
+        Dim selectedFile As String = GetExeAppPath() + "/System/画像/各種設計/各種設計３.png"
         Dim img As System.Drawing.Image
         ' FromFile throws if the file is missing or is not a valid image. Because the text was set
         ' first, the new text would then appear beside the old diagram. The image keeps the file
@@ -82,7 +82,7 @@ Partial Public Class HomeManualForm
         Instance.TextBox77.Text += vbCrLf
         Instance.TextBox77.Text += vbCrLf & "　　　【□】以下ではまず標準歯形の場合を中心に述べ，しかる後に転位歯形の"
         Instance.TextBox77.Text += vbCrLf & "　　　　　　　場合について述べます．"
-        Dim selectedFile As String = GetExeAppPath() + "\System\画像\設計基準\設計基準　概要Ｗ.png"
+        Dim selectedFile As String = GetExeAppPath() + "/System/画像/設計基準/設計基準　概要Ｗ.png"
         Dim img As System.Drawing.Image
         img = System.Drawing.Image.FromFile(selectedFile)
         Instance.PictureBox1.Image = img
@@ -123,7 +123,7 @@ Partial Public Class HomeManualForm
         Instance.TextBox77.Text += vbCrLf
         Instance.TextBox77.Text += vbCrLf & "　　　【□】表示タイプはホーム画面で選択します．"
         Instance.TextBox77.Text += vbCrLf & "　　　"
-        Dim selectedFile As String = GetExeAppPath() + "\System\画像\設計基準\設計基準選択.png"
+        Dim selectedFile As String = GetExeAppPath() + "/System/画像/設計基準/設計基準選択.png"
         Dim img As System.Drawing.Image
         img = System.Drawing.Image.FromFile(selectedFile)
         Instance.PictureBox1.Image = img
@@ -162,7 +162,7 @@ Partial Public Class HomeManualForm
         Instance.TextBox77.Text += vbCrLf
         Instance.TextBox77.Text += vbCrLf & "　　　【□】歯面法線は，会線（接触点軌跡線）に一致します．"
         Instance.TextBox77.Text += vbCrLf
-        Dim selectedFile As String = GetExeAppPath() + "\System\画像\設計基準\設計基準.png"
+        Dim selectedFile As String = GetExeAppPath() + "/System/画像/設計基準/設計基準.png"
         Dim img As System.Drawing.Image
         img = System.Drawing.Image.FromFile(selectedFile)
         Instance.PictureBox1.Image = img
@@ -196,7 +196,7 @@ Partial Public Class HomeManualForm
         Instance.TextBox77.Text += vbCrLf & "　　　【□】相対速度方向線は，設計基準点を通り相対速度方向を向く直線で，設"
         Instance.TextBox77.Text += vbCrLf & "　　　　　　計基準面に垂直です．"
         Instance.TextBox77.Text += vbCrLf
-        Dim selectedFile As String = GetExeAppPath() + "\System\画像\設計基準\設計基準２.png"
+        Dim selectedFile As String = GetExeAppPath() + "/System/画像/設計基準/設計基準２.png"
         Dim img As System.Drawing.Image
         img = System.Drawing.Image.FromFile(selectedFile)
         Instance.PictureBox1.Image = img
@@ -225,7 +225,7 @@ Partial Public Class HomeManualForm
         Instance.TextBox77.Text += vbCrLf
         ' Two trailing empty lines, unlike the other pages. They only add space at the bottom.
         Instance.TextBox77.Text += vbCrLf
-        Dim selectedFile As String = GetExeAppPath() + "\System\画像\設計基準\設計基準　設計基準面と設計基準点Ｗ.png"
+        Dim selectedFile As String = GetExeAppPath() + "/System/画像/設計基準/設計基準　設計基準面と設計基準点Ｗ.png"
         Dim img As System.Drawing.Image
         img = System.Drawing.Image.FromFile(selectedFile)
         Instance.PictureBox1.Image = img
@@ -254,7 +254,7 @@ Partial Public Class HomeManualForm
         Instance.TextBox77.Text += vbCrLf & "　　　【□】設計基準面は設計基準点での相対速度に垂直な，ウォーム軸とホイ"
         Instance.TextBox77.Text += vbCrLf & "　　　　　　ール軸の共通垂線を含む平面になります．"
         Instance.TextBox77.Text += vbCrLf
-        Dim selectedFile As String = GetExeAppPath() + "\System\画像\設計基準\設計基準面構成.png"
+        Dim selectedFile As String = GetExeAppPath() + "/System/画像/設計基準/設計基準面構成.png"
         Dim img As System.Drawing.Image
         img = System.Drawing.Image.FromFile(selectedFile)
         Instance.PictureBox1.Image = img
@@ -289,7 +289,7 @@ Partial Public Class HomeManualForm
         Instance.TextBox77.Text += vbCrLf & "　　　【□】ウォームでは進み角が，ホイールではねじれ角が主として使用されます"
         Instance.TextBox77.Text += vbCrLf & "　　　　　　が，この２つは同角です．"
         Instance.TextBox77.Text += vbCrLf
-        Dim selectedFile As String = GetExeAppPath() + "\System\画像\設計基準\進み角とねじれ角.png"
+        Dim selectedFile As String = GetExeAppPath() + "/System/画像/設計基準/進み角とねじれ角.png"
         Dim img As System.Drawing.Image
         img = System.Drawing.Image.FromFile(selectedFile)
         Instance.PictureBox1.Image = img

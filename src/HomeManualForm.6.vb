@@ -26,7 +26,7 @@ Partial Public Class HomeManualForm
         ' The backslash at the start of the literal is the only separator between GetExeAppPath's
         ' result and the subfolder. The folder and file names must match the image folder exactly,
         ' including full-width characters.
-        Dim A2 As String = GetExeAppPath() & "\System\画像\設計基準\設計基準面と基準ラック.png"
+        Dim A2 As String = GetExeAppPath() & "/System/画像/設計基準/設計基準面と基準ラック.png"
         ' Image.FromFile throws if the file is missing or is not a readable image. The new text is
         ' already shown by then, so the panel would pair it with the diagram from the previous
         ' topic. The file stays locked while this Image is alive.
@@ -50,7 +50,7 @@ Partial Public Class HomeManualForm
         Instance.TextBox77.Text &= vbNewLine
         Instance.TextBox77.Text &= vbNewLine & "　　　【□】図の歯車１，２に対応する基準ラックは同一歯面で実質部を異にします．"
         Instance.TextBox77.Text &= vbNewLine
-        Dim A2 As String = GetExeAppPath() & "\System\画像\設計基準\歯形寸法.png"
+        Dim A2 As String = GetExeAppPath() & "/System/画像/設計基準/歯形寸法.png"
         Dim B2 As Image = Image.FromFile(A2)
         Instance.PictureBox1.Image = B2
     End Sub
@@ -69,7 +69,7 @@ Partial Public Class HomeManualForm
         Instance.TextBox77.Text &= vbNewLine & "　　　"
         ' This file name holds a full-width space and a full-width Ｗ. Typing half-width characters
         ' gives a different name, and FromFile then throws.
-        Dim A2 As String = GetExeAppPath() & "\System\画像\設計基準\設計基準　ピッチ円筒Ｗ.png"
+        Dim A2 As String = GetExeAppPath() & "/System/画像/設計基準/設計基準　ピッチ円筒Ｗ.png"
         Dim B2 As Image = Image.FromFile(A2)
         Instance.PictureBox1.Image = B2
     End Sub
@@ -91,7 +91,7 @@ Partial Public Class HomeManualForm
         Instance.TextBox77.Text &= vbNewLine & "　　　"
         ' This name also holds a full-width space and a full-width Ｗ, which must match the file on
         ' disk.
-        Dim A2 As String = GetExeAppPath() & "\System\画像\設計基準\設計基準　ピッチ平面Ｗ.png"
+        Dim A2 As String = GetExeAppPath() & "/System/画像/設計基準/設計基準　ピッチ平面Ｗ.png"
         Dim B2 As Image = Image.FromFile(A2)
         Instance.PictureBox1.Image = B2
     End Sub
@@ -116,7 +116,7 @@ Partial Public Class HomeManualForm
         Instance.TextBox77.Text &= vbNewLine
         Instance.TextBox77.Text &= vbNewLine & "　　　【□】ウォームとホイール，ラックの歯直角ピッチは等しくなります．"
         Instance.TextBox77.Text &= vbNewLine
-        Dim A2 As String = GetExeAppPath() & "\System\画像\設計基準\ピッチ.png"
+        Dim A2 As String = GetExeAppPath() & "/System/画像/設計基準/ピッチ.png"
         Dim B2 As Image = Image.FromFile(A2)
         Instance.PictureBox1.Image = B2
     End Sub
@@ -126,7 +126,7 @@ Partial Public Class HomeManualForm
         Instance.TextBox77.Text &= vbNewLine
         Instance.TextBox77.Text &= vbNewLine & "　　　【□】右図に，各ねじれ方向の設計基準（ウォーム主体）を示します．"
         Instance.TextBox77.Text &= vbNewLine & "　　　"
-        Dim A2 As String = GetExeAppPath() & "\System\画像\設計基準\設計基準例（ウォーム主体）.png"
+        Dim A2 As String = GetExeAppPath() & "/System/画像/設計基準/設計基準例（ウォーム主体）.png"
         Dim B2 As Image = Image.FromFile(A2)
         Instance.PictureBox1.Image = B2
     End Sub
@@ -136,7 +136,7 @@ Partial Public Class HomeManualForm
         Instance.TextBox77.Text &= vbNewLine
         Instance.TextBox77.Text &= vbNewLine & "　　　【□】右図に，各ねじれ方向の設計基準（ホイール主体）を示します．"
         Instance.TextBox77.Text &= vbNewLine & "　　　"
-        Dim A2 As String = GetExeAppPath() & "\System\画像\設計基準\設計基準例（ホイール主体）.png"
+        Dim A2 As String = GetExeAppPath() & "/System/画像/設計基準/設計基準例（ホイール主体）.png"
         Dim B2 As Image = Image.FromFile(A2)
         Instance.PictureBox1.Image = B2
     End Sub
@@ -192,7 +192,7 @@ Partial Public Class HomeManualForm
         Instance.TextBox77.Text &= vbNewLine & "　　　　　　"
         Instance.TextBox77.Text &= vbNewLine & "　　　【□】ピッチ円筒，歯面等はこの設計基準点を通ります．"
         Instance.TextBox77.Text &= vbNewLine & "　　　　　　"
-        Dim A2 As String = GetExeAppPath() & "\System\画像\設計基準\表示タイプ.png"
+        Dim A2 As String = GetExeAppPath() & "/System/画像/設計基準/表示タイプ.png"
         Dim B2 As Image = Image.FromFile(A2)
         Instance.PictureBox1.Image = B2
     End Sub
@@ -204,7 +204,7 @@ Partial Public Class HomeManualForm
         Instance.TextBox77.Text &= vbNewLine & "　　　"
         Instance.TextBox77.Text &= vbNewLine & "　　　【□】ここで，左右歯面の設計基準は共通垂線を軸に回転対称となります．"
         Instance.TextBox77.Text &= vbNewLine & "　　　"
-        Dim A2 As String = GetExeAppPath() & "\System\画像\設計基準\左右歯面.png"
+        Dim A2 As String = GetExeAppPath() & "/System/画像/設計基準/左右歯面.png"
         Dim B2 As Image = Image.FromFile(A2)
         Instance.PictureBox1.Image = B2
     End Sub
@@ -218,7 +218,7 @@ Partial Public Class HomeManualForm
         Instance.TextBox77.Text &= vbNewLine & "　　　【□】ここで，左右ねじれの設計基準は歯車１軸と共通垂線を含む平面に対し"
         Instance.TextBox77.Text &= vbNewLine & "　　　　　　て左右対称になります．"
         Instance.TextBox77.Text &= vbNewLine & "　　　"
-        Dim A2 As String = GetExeAppPath() & "\System\画像\設計基準\左右ねじれ.png"
+        Dim A2 As String = GetExeAppPath() & "/System/画像/設計基準/左右ねじれ.png"
         Dim B2 As Image = Image.FromFile(A2)
         Instance.PictureBox1.Image = B2
     End Sub
@@ -232,7 +232,7 @@ Partial Public Class HomeManualForm
         Instance.TextBox77.Text &= vbNewLine
         Instance.TextBox77.Text &= vbNewLine & "　　　【□】右図より，設計基準と歯面の関係が把握できます．"
         Instance.TextBox77.Text &= vbNewLine & "　　　　　　"
-        Dim A2 As String = GetExeAppPath() & "\System\画像\設計基準\同時解析.png"
+        Dim A2 As String = GetExeAppPath() & "/System/画像/設計基準/同時解析.png"
         Dim B2 As Image = Image.FromFile(A2)
         Instance.PictureBox1.Image = B2
     End Sub
@@ -260,7 +260,7 @@ Partial Public Class HomeManualForm
         Instance.TextBox2.Text &= vbNewLine & "　　　【□】以下ではまず標準歯形の場合を中心に述べ，しかる後に転位歯形の"
         Instance.TextBox2.Text &= vbNewLine & "　　　　　　　場合について述べます．"
         ' This file name holds a full-width space and a full-width Ｗ, like the pitch images.
-        Dim A2 As String = GetExeAppPath() & "\System\画像\歯面基準\歯面基準　概要Ｗ.png"
+        Dim A2 As String = GetExeAppPath() & "/System/画像/歯面基準/歯面基準　概要Ｗ.png"
         Dim B2 As Image = Image.FromFile(A2)
         Instance.PictureBox3.Image = B2
     End Sub
@@ -296,7 +296,7 @@ Partial Public Class HomeManualForm
         ' sets it.
         Instance.TextBox2.Text &= vbNewLine & "　　　【□】表示タイプはホーム画面で選択します．"
         Instance.TextBox2.Text &= vbNewLine & "　　　"
-        Dim A2 As String = GetExeAppPath() & "\System\画像\歯面基準\歯面基準選択.png"
+        Dim A2 As String = GetExeAppPath() & "/System/画像/歯面基準/歯面基準選択.png"
         Dim B2 As Image = Image.FromFile(A2)
         Instance.PictureBox3.Image = B2
     End Sub

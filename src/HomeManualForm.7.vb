@@ -50,7 +50,7 @@ Partial Public Class HomeManualForm
         ' No separator is added between GetExeAppPath() and the literal; the leading backslash in
         ' the literal supplies it. The image folder is always resolved under the path that call
         ' returns.
-        s_path = GetExeAppPath() & "\System\画像\歯面基準\歯面基準.png"
+        s_path = GetExeAppPath() & "/System/画像/歯面基準/歯面基準.png"
         ' Image.FromFile throws if the png is missing or is not a readable image. By that point
         ' TextBox2 already holds the new notes, so the panel shows them beside the previous
         ' diagram and the exception leaves the Click handler. A loaded file also stays open for as
@@ -95,7 +95,7 @@ Partial Public Class HomeManualForm
         Instance.TextBox2.Text &= vbCrLf & "　　　　　　と言えます．"
         Instance.TextBox2.Text &= vbCrLf
 
-        s_path = GetExeAppPath() & "\System\画像\歯面基準\歯面基準詳細.png"
+        s_path = GetExeAppPath() & "/System/画像/歯面基準/歯面基準詳細.png"
         load = Image.FromFile(s_path)
         Instance.PictureBox3.Image = load
 
@@ -139,7 +139,7 @@ Partial Public Class HomeManualForm
         Instance.TextBox2.Text &= vbCrLf & "　　　　　　ります．"
         Instance.TextBox2.Text &= vbCrLf
 
-        s_path = GetExeAppPath() & "\System\画像\歯面基準\歯面と基礎平面.png"
+        s_path = GetExeAppPath() & "/System/画像/歯面基準/歯面と基礎平面.png"
         load = Image.FromFile(s_path)
         Instance.PictureBox3.Image = load
 
@@ -166,7 +166,7 @@ Partial Public Class HomeManualForm
         Instance.TextBox2.Text &= vbCrLf & "　　　　　　線になります．"
         Instance.TextBox2.Text &= vbCrLf
 
-        s_path = GetExeAppPath() & "\System\画像\歯面基準\基礎平面上接触線軌跡.png"
+        s_path = GetExeAppPath() & "/System/画像/歯面基準/基礎平面上接触線軌跡.png"
         load = Image.FromFile(s_path)
         Instance.PictureBox3.Image = load
     End Sub
@@ -182,7 +182,7 @@ Partial Public Class HomeManualForm
         Instance.TextBox2.Text &= vbCrLf
 
         ' The parentheses in this file name are full-width and must match the image file exactly.
-        s_path = GetExeAppPath() & "\System\画像\歯面基準\歯面基準例（ウォーム）.png"
+        s_path = GetExeAppPath() & "/System/画像/歯面基準/歯面基準例（ウォーム）.png"
         load = Image.FromFile(s_path)
         Instance.PictureBox3.Image = load
     End Sub
@@ -197,7 +197,7 @@ Partial Public Class HomeManualForm
         Instance.TextBox2.Text &= vbCrLf & "　　　【□】右図に，ホイールの各ねじれ方向の設計基準を示します．"
         Instance.TextBox2.Text &= vbCrLf
 
-        s_path = GetExeAppPath() & "\System\画像\歯面基準\歯面基準例（ホイール）.png"
+        s_path = GetExeAppPath() & "/System/画像/歯面基準/歯面基準例（ホイール）.png"
         load = Image.FromFile(s_path)
         Instance.PictureBox3.Image = load
     End Sub
@@ -240,7 +240,7 @@ Partial Public Class HomeManualForm
         Instance.TextBox2.Text &= vbCrLf & "　　　【□】ピッチ円筒，歯面等はこの設計基準点を通ります．"
         Instance.TextBox2.Text &= vbCrLf & "　　　　　　"
 
-        s_path = GetExeAppPath() & "\System\画像\歯面基準\表示タイプ.png"
+        s_path = GetExeAppPath() & "/System/画像/歯面基準/表示タイプ.png"
         load = Image.FromFile(s_path)
         Instance.PictureBox3.Image = load
 
@@ -265,7 +265,7 @@ Partial Public Class HomeManualForm
         Instance.TextBox2.Text &= vbCrLf & "　　　"
 
 
-        s_path = GetExeAppPath() & "\System\画像\歯面基準\左右歯面.png"
+        s_path = GetExeAppPath() & "/System/画像/歯面基準/左右歯面.png"
         load = Image.FromFile(s_path)
         Instance.PictureBox3.Image = load
     End Sub
@@ -284,7 +284,7 @@ Partial Public Class HomeManualForm
         Instance.TextBox2.Text &= vbCrLf & "　　　　　　て左右対称になります．"
         Instance.TextBox2.Text &= vbCrLf & "　　　"
 
-        s_path = GetExeAppPath() & "\System\画像\歯面基準\左右ねじれ.png"
+        s_path = GetExeAppPath() & "/System/画像/歯面基準/左右ねじれ.png"
         load = Image.FromFile(s_path)
         Instance.PictureBox3.Image = load
     End Sub
@@ -304,7 +304,7 @@ Partial Public Class HomeManualForm
         Instance.TextBox2.Text &= vbCrLf & "　　　　　　"
 
 
-        s_path = GetExeAppPath() & "\System\画像\歯面基準\同時解析.png"
+        s_path = GetExeAppPath() & "/System/画像/歯面基準/同時解析.png"
         load = Image.FromFile(s_path)
         Instance.PictureBox3.Image = load
     End Sub
@@ -340,7 +340,7 @@ Partial Public Class HomeManualForm
 
         ' The file name contains a full-width space and a full-width letter. It has to match the
         ' file on disk character for character, or FromFile fails.
-        s_path = GetExeAppPath() & "\System\画像\歯面\歯面　概要Ｗ.png"
+        s_path = GetExeAppPath() & "/System/画像/歯面/歯面　概要Ｗ.png"
         load = Image.FromFile(s_path)
         Instance.PictureBox4.Image = load
     End Sub

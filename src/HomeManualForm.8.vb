@@ -53,7 +53,7 @@ Partial Public Class HomeManualForm
         Instance.TextBox3.Text += vbCrLf
 
         'PictureBox4
-        Dim strPath4 As String = GetExeAppPath() & "\System\画像\歯面\設定.png"
+        Dim strPath4 As String = GetExeAppPath() & "/System/画像/歯面/設定.png"
 
         ' Image.FromFile throws if the file is missing or is not a readable image, and the
         ' exception leaves this handler after the text has already been replaced. The path is
@@ -93,7 +93,7 @@ Partial Public Class HomeManualForm
         Instance.TextBox3.Text += vbCrLf + "　　　【□】全歯面の場合，計算時間が長くなります．"
         Instance.TextBox3.Text += vbCrLf + "　　　"
         'PictureBox4
-        Dim strPath4 As String = GetExeAppPath() & "\System\画像\歯面\歯面　歯面数Ｗ.png"
+        Dim strPath4 As String = GetExeAppPath() & "/System/画像/歯面/歯面　歯面数Ｗ.png"
 
         Dim image4 As Image = Image.FromFile(strPath4)
         Instance.PictureBox4.Image = image4
@@ -126,7 +126,7 @@ Partial Public Class HomeManualForm
         Instance.TextBox3.Text += vbCrLf + "　　　        変数B:         つる巻き線の集合面"
         Instance.TextBox3.Text += vbCrLf + "　　　"
         'PictureBox4
-        Dim strPath4 As String = GetExeAppPath() & "\System\画像\歯面\歯面　歯面表示方法Ｗ.png"
+        Dim strPath4 As String = GetExeAppPath() & "/System/画像/歯面/歯面　歯面表示方法Ｗ.png"
 
         Dim image4 As Image = Image.FromFile(strPath4)
         Instance.PictureBox4.Image = image4
@@ -150,7 +150,7 @@ Partial Public Class HomeManualForm
         Instance.TextBox3.Text += vbCrLf + "　　　"
 
         'PictureBox4
-        Dim strPath4 As String = GetExeAppPath() & "\System\画像\歯面\歯面.png"
+        Dim strPath4 As String = GetExeAppPath() & "/System/画像/歯面/歯面.png"
 
         Dim image4 As Image = Image.FromFile(strPath4)
         Instance.PictureBox4.Image = image4
@@ -171,7 +171,7 @@ Partial Public Class HomeManualForm
         Instance.TextBox3.Text += vbCrLf + "　　　      右側に示します．"
         Instance.TextBox3.Text += vbCrLf + "　　　"
         'PictureBox4
-        Dim strPath4 As String = GetExeAppPath() & "\System\画像\歯面\ウォーム複歯面.png"
+        Dim strPath4 As String = GetExeAppPath() & "/System/画像/歯面/ウォーム複歯面.png"
 
         Dim image4 As Image = Image.FromFile(strPath4)
         Instance.PictureBox4.Image = image4
@@ -196,7 +196,7 @@ Partial Public Class HomeManualForm
         Instance.TextBox3.Text += vbCrLf + "　　　【□】この凹曲面は逃げでかみ合いには関与しません．"
         Instance.TextBox3.Text += vbCrLf + "　　　"
         'PictureBox4
-        Dim strPath4 As String = GetExeAppPath() & "\System\画像\歯面\歯面例.png"
+        Dim strPath4 As String = GetExeAppPath() & "/System/画像/歯面/歯面例.png"
 
         Dim image4 As Image = Image.FromFile(strPath4)
         Instance.PictureBox4.Image = image4
@@ -246,7 +246,7 @@ Partial Public Class HomeManualForm
         Instance.TextBox3.Text += vbCrLf + "　　　      ます．"
         Instance.TextBox3.Text += vbCrLf + "　　　"
         'PictureBox4
-        Dim strPath4 As String = GetExeAppPath() & "\System\画像\歯面\歯面　インボリュートヘリコイドＷ.png"
+        Dim strPath4 As String = GetExeAppPath() & "/System/画像/歯面/歯面　インボリュートヘリコイドＷ.png"
 
         Dim image4 As Image = Image.FromFile(strPath4)
         Instance.PictureBox4.Image = image4
@@ -269,7 +269,7 @@ Partial Public Class HomeManualForm
         Instance.TextBox3.Text += vbCrLf + "　　　　　　を示します．"
         Instance.TextBox3.Text += vbCrLf + "　　　"
         'PictureBox4
-        Dim strPath4 As String = GetExeAppPath() & "\System\画像\歯面\歯面母線.png"
+        Dim strPath4 As String = GetExeAppPath() & "/System/画像/歯面/歯面母線.png"
 
         Dim image4 As Image = Image.FromFile(strPath4)
         Instance.PictureBox4.Image = image4
@@ -291,7 +291,7 @@ Partial Public Class HomeManualForm
         Instance.TextBox3.Text += vbCrLf + "　　　　　　ます．"
         Instance.TextBox3.Text += vbCrLf + "　　　"
         'PictureBox4
-        Dim strPath4 As String = GetExeAppPath() & "\System\画像\歯面\歯面　インボリュート歯形Ｗ.png"
+        Dim strPath4 As String = GetExeAppPath() & "/System/画像/歯面/歯面　インボリュート歯形Ｗ.png"
 
         Dim image4 As Image = Image.FromFile(strPath4)
         Instance.PictureBox4.Image = image4
@@ -318,7 +318,7 @@ Partial Public Class HomeManualForm
         Instance.TextBox3.Text += vbCrLf + "　　　【□】右図下にウォームとホイールの歯面上のツルマキ線を示します．"
         Instance.TextBox3.Text += vbCrLf + "　　　"
         'PictureBox4
-        Dim strPath4 As String = GetExeAppPath() & "\System\画像\歯面\歯面　つる巻き線Ｗ.png"
+        Dim strPath4 As String = GetExeAppPath() & "/System/画像/歯面/歯面　つる巻き線Ｗ.png"
 
         Dim image4 As Image = Image.FromFile(strPath4)
         Instance.PictureBox4.Image = image4
@@ -338,7 +338,7 @@ Partial Public Class HomeManualForm
         Instance.TextBox3.Text += vbCrLf + "　　　【□】右図下にウォームとホイールの歯面上の触線を示します．"
         Instance.TextBox3.Text += vbCrLf + "　　　"
         'PictureBox4
-        Dim strPath4 As String = GetExeAppPath() & "\System\画像\歯面\触線.png"
+        Dim strPath4 As String = GetExeAppPath() & "/System/画像/歯面/触線.png"
 
         Dim image4 As Image = Image.FromFile(strPath4)
         Instance.PictureBox4.Image = image4
@@ -357,7 +357,7 @@ Partial Public Class HomeManualForm
         Instance.TextBox3.Text += vbCrLf + "　　　"
 
         'PictureBox4
-        Dim strPath4 As String = GetExeAppPath() & "\System\画像\歯面\ウォーム歯面例.png"
+        Dim strPath4 As String = GetExeAppPath() & "/System/画像/歯面/ウォーム歯面例.png"
 
         Dim image4 As Image = Image.FromFile(strPath4)
         Instance.PictureBox4.Image = image4
@@ -372,7 +372,7 @@ Partial Public Class HomeManualForm
         Instance.TextBox3.Text += vbCrLf + "　　　"
 
         'PictureBox4
-        Dim strPath4 As String = GetExeAppPath() & "\System\画像\歯面\ホイール歯面例.png"
+        Dim strPath4 As String = GetExeAppPath() & "/System/画像/歯面/ホイール歯面例.png"
 
         Dim image4 As Image = Image.FromFile(strPath4)
         Instance.PictureBox4.Image = image4

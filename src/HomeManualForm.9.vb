@@ -65,7 +65,7 @@ Partial Public Class HomeManualForm
 
         ' The image path is relative to the folder GetExeAppPath returns. The file must exist
         ' there under exactly this name, Japanese characters included.
-        Dim Z As String = GetExeAppPath() & "\System\画像\歯面\表示タイプ.png"
+        Dim Z As String = GetExeAppPath() & "/System/画像/歯面/表示タイプ.png"
         ' Bitmap.FromFile throws FileNotFoundException if the file is missing and
         ' OutOfMemoryException if the format is not supported. The text is already replaced by
         ' this point, so on failure the new text shows beside the old picture and the exception
@@ -92,7 +92,7 @@ Partial Public Class HomeManualForm
         Instance.TextBox3.Text &= Chr(13) + Chr(10) & "　　　　　　転位歯形の場合は切り下げがありません．"
         Instance.TextBox3.Text &= Chr(13) + Chr(10) & "　　　"
 
-        Dim Z As String = GetExeAppPath() & "\System\画像\歯面\転位歯形.png"
+        Dim Z As String = GetExeAppPath() & "/System/画像/歯面/転位歯形.png"
         Dim Image = System.Drawing.Bitmap.FromFile(Z)
         Instance.PictureBox4.Image = Image
     End Sub
@@ -113,7 +113,7 @@ Partial Public Class HomeManualForm
         Instance.TextBox3.Text &= Chr(13) + Chr(10) & "　　　【□】図より，多条ねじの場合の歯面や接触状況がわかります．"
         Instance.TextBox3.Text &= Chr(13) + Chr(10) & "　　　"
 
-        Dim Z As String = GetExeAppPath() & "\System\画像\歯面\多条ウォーム.png"
+        Dim Z As String = GetExeAppPath() & "/System/画像/歯面/多条ウォーム.png"
         Dim Image = System.Drawing.Bitmap.FromFile(Z)
         Instance.PictureBox4.Image = Image
     End Sub
@@ -162,7 +162,7 @@ Partial Public Class HomeManualForm
 
         ' This file name has two ASCII spaces and a full-width Ｗ. Both must match the file on disk
         ' exactly, or FromFile fails.
-        Dim Z As String = GetExeAppPath() & "\System\画像\会線\会線  概要Ｗ.png"
+        Dim Z As String = GetExeAppPath() & "/System/画像/会線/会線  概要Ｗ.png"
         Dim Image = System.Drawing.Bitmap.FromFile(Z)
         Instance.PictureBox2.Image = Image
     End Sub
@@ -178,7 +178,7 @@ Partial Public Class HomeManualForm
         Instance.TextBox1.Text &= Chr(13) + Chr(10) & "　　　　　　　です．"
         Instance.TextBox1.Text &= Chr(13) + Chr(10)
 
-        Dim Z As String = GetExeAppPath() & "\System\画像\会線\詳細設定.png"
+        Dim Z As String = GetExeAppPath() & "/System/画像/会線/詳細設定.png"
         Dim Image = System.Drawing.Bitmap.FromFile(Z)
         Instance.PictureBox2.Image = Image
     End Sub
@@ -203,7 +203,7 @@ Partial Public Class HomeManualForm
         Instance.TextBox1.Text &= Chr(13) + Chr(10) & "　　　 【□】会線は設計基準面上の設計基準点を通る直線です．"
         Instance.TextBox1.Text &= Chr(13) + Chr(10)
 
-        Dim Z As String = GetExeAppPath() & "\System\画像\会線\会線.png"
+        Dim Z As String = GetExeAppPath() & "/System/画像/会線/会線.png"
         Dim Image = System.Drawing.Bitmap.FromFile(Z)
         Instance.PictureBox2.Image = Image
     End Sub
@@ -220,7 +220,7 @@ Partial Public Class HomeManualForm
         Instance.TextBox1.Text &= Chr(13) + Chr(10) & "　　　　　　　示します．"
         Instance.TextBox1.Text &= Chr(13) + Chr(10)
 
-        Dim Z As String = GetExeAppPath() & "\System\画像\会線\接触線.png"
+        Dim Z As String = GetExeAppPath() & "/System/画像/会線/接触線.png"
         Dim Image = System.Drawing.Bitmap.FromFile(Z)
         Instance.PictureBox2.Image = Image
     End Sub
@@ -236,7 +236,7 @@ Partial Public Class HomeManualForm
         Instance.TextBox1.Text &= Chr(13) + Chr(10) & "　　　　　　　の軌跡面の諸図を示します．"
         Instance.TextBox1.Text &= Chr(13) + Chr(10)
 
-        Dim Z As String = GetExeAppPath() & "\System\画像\会線\接触線軌跡面.png"
+        Dim Z As String = GetExeAppPath() & "/System/画像/会線/接触線軌跡面.png"
         Dim Image = System.Drawing.Bitmap.FromFile(Z)
         Instance.PictureBox2.Image = Image
     End Sub
@@ -258,7 +258,7 @@ Partial Public Class HomeManualForm
         Instance.TextBox1.Text &= Chr(13) + Chr(10)
         Instance.TextBox1.Text &= Chr(13) + Chr(10)
 
-        Dim Z As String = GetExeAppPath() & "\System\画像\会線\基準ラック.png"
+        Dim Z As String = GetExeAppPath() & "/System/画像/会線/基準ラック.png"
         Dim Image = System.Drawing.Bitmap.FromFile(Z)
         Instance.PictureBox2.Image = Image
     End Sub
@@ -304,7 +304,7 @@ Partial Public Class HomeManualForm
         Instance.TextBox1.Text &= Chr(13) + Chr(10) & "　　　 【□】なお，会線は設計基準点を通る直線で歯面法線に一致します．"
         Instance.TextBox1.Text &= Chr(13) + Chr(10)
 
-        Dim Z As String = GetExeAppPath() & "\System\画像\会線\かみあい原理.png"
+        Dim Z As String = GetExeAppPath() & "/System/画像/会線/かみあい原理.png"
         Dim Image = System.Drawing.Bitmap.FromFile(Z)
         Instance.PictureBox2.Image = Image
     End Sub
@@ -320,7 +320,7 @@ Partial Public Class HomeManualForm
         Instance.TextBox1.Text &= Chr(13) + Chr(10) & "　　　　　　　の軌跡面を示します．"
         Instance.TextBox1.Text &= Chr(13) + Chr(10)
 
-        Dim Z As String = GetExeAppPath() & "\System\画像\会線\接触線軌跡面詳細.png"
+        Dim Z As String = GetExeAppPath() & "/System/画像/会線/接触線軌跡面詳細.png"
         Dim Image = System.Drawing.Bitmap.FromFile(Z)
         Instance.PictureBox2.Image = Image
     End Sub
@@ -340,7 +340,7 @@ Partial Public Class HomeManualForm
 
         ' The parentheses in this file name are full-width. An ASCII "(" would point to a
         ' different, absent file.
-        Dim Z As String = GetExeAppPath() & "\System\画像\会線\会線例（ウォーム）.png"
+        Dim Z As String = GetExeAppPath() & "/System/画像/会線/会線例（ウォーム）.png"
         Dim Image = System.Drawing.Bitmap.FromFile(Z)
         Instance.PictureBox2.Image = Image
     End Sub
@@ -358,7 +358,7 @@ Partial Public Class HomeManualForm
         Instance.TextBox1.Text &= Chr(13) + Chr(10) & "　　　　　　　ます．"
         Instance.TextBox1.Text &= Chr(13) + Chr(10)
 
-        Dim Z As String = GetExeAppPath() & "\System\画像\会線\会線例（ホイール）.png"
+        Dim Z As String = GetExeAppPath() & "/System/画像/会線/会線例（ホイール）.png"
         Dim Image = System.Drawing.Bitmap.FromFile(Z)
         Instance.PictureBox2.Image = Image
     End Sub

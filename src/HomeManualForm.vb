@@ -27,7 +27,7 @@ Partial Public Class HomeManualForm
             ' A closed form is disposed and cannot be shown again, so a fresh one is built in its
             ' place; a live instance is reused.
             If _instance Is Nothing OrElse _instance.IsDisposed Then
-                _instance = New HomeManualForm()
+                _instance = My.Forms.HomeManualForm
                 ' The parent is set before Show so that the form opens as a child inside
                 ' MDIParent1.
                 _instance.MdiParent = MDIParent1

@@ -11,7 +11,7 @@ Partial Public Class HomeManualForm2
     Public Shared ReadOnly Property Instance As HomeManualForm2
         Get
             If _instance Is Nothing OrElse _instance.IsDisposed Then
-                _instance = New HomeManualForm2()
+                _instance = My.Forms.HomeManualForm2
                 ' The parent is set before Show so the window opens inside MDIParent1 and not as a
                 ' top-level form.
                 _instance.MdiParent = MDIParent1

@@ -38,7 +38,7 @@ Partial Public Class HomeManualForm2
         Instance.TextBox77.Text &= vbCrLf & "　　　　　　"
         ' The path is the executable folder plus a fixed subfolder under System. Renaming or
         ' moving an image folder breaks this page.
-        Dim GIFP1 As String = GetExeAppPath() & "\System\画像\データ出力\概要.png"
+        Dim GIFP1 As String = GetExeAppPath() & "/System/画像/データ出力/概要.png"
         Dim GIF1 As System.Drawing.Image
         ' Image.FromFile throws FileNotFoundException for a missing file and OutOfMemoryException
         ' for a file it cannot read as an image. Nothing here catches either, so Load stops at the
@@ -61,7 +61,7 @@ Partial Public Class HomeManualForm2
         Instance.TextBox1.Text &= vbCrLf
         ' This text describes the conversion display, but its image is taken from the データ入力
         ' folder.
-        Dim GIFP2 As String = GetExeAppPath() & "\System\画像\データ入力\概要.png"
+        Dim GIFP2 As String = GetExeAppPath() & "/System/画像/データ入力/概要.png"
         Dim GIF2 As System.Drawing.Image
         GIF2 = System.Drawing.Image.FromFile(GIFP2)
         Instance.PictureBox2.Image = GIF2
@@ -81,7 +81,7 @@ Partial Public Class HomeManualForm2
         Instance.TextBox7.Text &= vbCrLf & "　　　" & "【※】転位諸元の場合は加工諸元です．"
         Instance.TextBox7.Text &= vbCrLf
         ' PictureBox8, not PictureBox7, is the picture for TextBox7.
-        Dim GIFP3 As String = GetExeAppPath() & "\System\画像\データ変換\概要.png"
+        Dim GIFP3 As String = GetExeAppPath() & "/System/画像/データ変換/概要.png"
         Dim GIF3 As System.Drawing.Image
         GIF3 = System.Drawing.Image.FromFile(GIFP3)
         Instance.PictureBox8.Image = GIF3
@@ -103,7 +103,7 @@ Partial Public Class HomeManualForm2
         Instance.TextBox2.Text &= vbCrLf
         Instance.TextBox2.Text &= vbCrLf & "　　　" & "【※】但し，精度は下がります． "
         Instance.TextBox2.Text &= vbCrLf
-        Dim GIFP4 As String = GetExeAppPath() & "\System\画像\動画制作\概要.png"
+        Dim GIFP4 As String = GetExeAppPath() & "/System/画像/動画制作/概要.png"
         Dim GIF4 As System.Drawing.Image
         GIF4 = System.Drawing.Image.FromFile(GIFP4)
         Instance.PictureBox3.Image = GIF4
@@ -118,7 +118,7 @@ Partial Public Class HomeManualForm2
         Instance.TextBox3.Text &= vbCrLf
         Instance.TextBox3.Text &= vbCrLf & "　　　" & "【□】歯面動画データ選択は動画制作の場合と同じです．"
         Instance.TextBox3.Text &= vbCrLf
-        Dim GIFP5 As String = GetExeAppPath() & "\System\画像\動画再生\概要.png"
+        Dim GIFP5 As String = GetExeAppPath() & "/System/画像/動画再生/概要.png"
         Dim GIF5 As System.Drawing.Image
         GIF5 = System.Drawing.Image.FromFile(GIFP5)
         Instance.PictureBox4.Image = GIF5
@@ -132,7 +132,7 @@ Partial Public Class HomeManualForm2
         Instance.TextBox4.Text &= vbCrLf & "　　　" & "【□】ここでは，立体画を制作します．"
         ' Ends the page with a line of full-width spaces, which shows as a blank line.
         Instance.TextBox4.Text &= vbCrLf & "　　　　　　"
-        Dim GIFP6 As String = GetExeAppPath() & "\System\画像\立体制作\概要.png"
+        Dim GIFP6 As String = GetExeAppPath() & "/System/画像/立体制作/概要.png"
         Dim GIF6 As System.Drawing.Image
         GIF6 = System.Drawing.Image.FromFile(GIFP6)
         Instance.PictureBox5.Image = GIF6
@@ -151,7 +151,7 @@ Partial Public Class HomeManualForm2
         Instance.TextBox5.Text &= vbCrLf
         ' GIFP8 and GIF8 feed PictureBox6. The numbers in these local names do not follow the
         ' control numbers.
-        Dim GIFP8 As String = GetExeAppPath() & "\System\画像\立体再生\概要.png"
+        Dim GIFP8 As String = GetExeAppPath() & "/System/画像/立体再生/概要.png"
         Dim GIF8 As System.Drawing.Image
         GIF8 = System.Drawing.Image.FromFile(GIFP8)
         Instance.PictureBox6.Image = GIF8
@@ -240,7 +240,7 @@ Partial Public Class HomeManualForm2
         Instance.TextBox77.Text &= vbCrLf
         Instance.TextBox77.Text &= vbCrLf & "　　　" & "【※】表記のない長さの単位はｍｍ，角度の単位は度（°）です．"
         Instance.TextBox77.Text &= vbCrLf & "　　　　　　"
-        Dim GIFP1 As String = GetExeAppPath() & "\System\画像\データ出力\概要.png"
+        Dim GIFP1 As String = GetExeAppPath() & "/System/画像/データ出力/概要.png"
         Dim GIF1 As System.Drawing.Image
         GIF1 = System.Drawing.Image.FromFile(GIFP1)
         Instance.PictureBox1.Image = GIF1
@@ -274,7 +274,7 @@ Partial Public Class HomeManualForm2
         Instance.TextBox77.Text &= vbCrLf
         Instance.TextBox77.Text &= vbCrLf & "　　　" & "【□】ホームへのボタンを押してホームに戻ります．"
         Instance.TextBox77.Text &= vbCrLf & "　　　　　　"
-        Dim GIFP1 As String = GetExeAppPath() & "\System\画像\データ出力\詳細設定.png"
+        Dim GIFP1 As String = GetExeAppPath() & "/System/画像/データ出力/詳細設定.png"
         Dim GIF1 As System.Drawing.Image
         GIF1 = System.Drawing.Image.FromFile(GIFP1)
         Instance.PictureBox1.Image = GIF1
@@ -309,7 +309,7 @@ Partial Public Class HomeManualForm2
         Instance.TextBox77.Text &= vbCrLf & "　　　" & "【□】歯面には，歯面の頂げき部も表示されますがデータとして出力は"
         Instance.TextBox77.Text &= vbCrLf & "　　　　　　　" & "されません．"
         Instance.TextBox77.Text &= vbCrLf & "　　　　　　"
-        Dim GIFP1 As String = GetExeAppPath() & "\System\画像\データ出力\出力.png"
+        Dim GIFP1 As String = GetExeAppPath() & "/System/画像/データ出力/出力.png"
         Dim GIF1 As System.Drawing.Image
         GIF1 = System.Drawing.Image.FromFile(GIFP1)
         Instance.PictureBox1.Image = GIF1
@@ -340,7 +340,7 @@ Partial Public Class HomeManualForm2
         Instance.TextBox77.Text &= vbCrLf & "　　　" & "【□】歯面のデータ数は表示設定で増減可能です． 但し，多いと計算時間が"
         Instance.TextBox77.Text &= vbCrLf & "　　　　　　" & "かかり，多すぎると出力不可となります．"
         Instance.TextBox77.Text &= vbCrLf
-        Dim GIFP1 As String = GetExeAppPath() & "\System\画像\データ出力\データ出力.png"
+        Dim GIFP1 As String = GetExeAppPath() & "/System/画像/データ出力/データ出力.png"
         Dim GIF1 As System.Drawing.Image
         GIF1 = System.Drawing.Image.FromFile(GIFP1)
         Instance.PictureBox1.Image = GIF1
@@ -403,7 +403,7 @@ Partial Public Class HomeManualForm2
         ' covers both.
         Instance.TextBox77.Text &= vbCrLf & "　　　【□】歯面１データと歯面２データのデータ形式は同じです．"
         Instance.TextBox77.Text &= vbCrLf & "　　　　　　"
-        Dim GIFP1 As String = GetExeAppPath() & "\System\画像\データ出力\出力データ.png"
+        Dim GIFP1 As String = GetExeAppPath() & "/System/画像/データ出力/出力データ.png"
         Dim GIF1 As System.Drawing.Image
         GIF1 = System.Drawing.Image.FromFile(GIFP1)
         Instance.PictureBox1.Image = GIF1

@@ -39,7 +39,7 @@ Partial Public Class HomeManualForm2
         ' The literal starts with its own backslash, so the path is only well formed when
         ' GetExeAppPath returns the folder without a trailing separator. The folder and file names
         ' must match the PNG assets character for character, including the Japanese parts.
-        Dim previmage As String = GetExeAppPath() & "\System\画像\データ出力\歯面１外形.png"
+        Dim previmage As String = GetExeAppPath() & "/System/画像/データ出力/歯面１外形.png"
         ' Image.FromFile keeps the PNG file open and locked for as long as the returned Image
         ' lives, so the asset on disk cannot be replaced while it is shown. A missing file throws
         ' FileNotFoundException, and a file that is not a valid image throws OutOfMemoryException.
@@ -64,7 +64,7 @@ Partial Public Class HomeManualForm2
         Instance.TextBox77.Text &= vbNewLine & "　　　　　　順を示します．"
         Instance.TextBox77.Text &= vbNewLine
 
-        Dim previmage As String = GetExeAppPath() & "\System\画像\データ出力\ねじれと歯面１外形.png"
+        Dim previmage As String = GetExeAppPath() & "/System/画像/データ出力/ねじれと歯面１外形.png"
         Dim dispimage As Image = Image.FromFile(previmage)
 
         Instance.PictureBox1.Image = dispimage
@@ -86,7 +86,7 @@ Partial Public Class HomeManualForm2
         Instance.TextBox77.Text &= vbNewLine & "　　　　　　されます．"
         Instance.TextBox77.Text &= vbNewLine
 
-        Dim previmage As String = GetExeAppPath() & "\System\画像\データ出力\歯面１母線.png"
+        Dim previmage As String = GetExeAppPath() & "/System/画像/データ出力/歯面１母線.png"
         Dim dispimage As Image = Image.FromFile(previmage)
 
         Instance.PictureBox1.Image = dispimage
@@ -102,7 +102,7 @@ Partial Public Class HomeManualForm2
         Instance.TextBox77.Text &= vbNewLine & "　　　　　　の出力順を示します．"
         Instance.TextBox77.Text &= vbNewLine
 
-        Dim previmage As String = GetExeAppPath() & "\System\画像\データ出力\ねじれと歯面１母線.png"
+        Dim previmage As String = GetExeAppPath() & "/System/画像/データ出力/ねじれと歯面１母線.png"
         Dim dispimage As Image = Image.FromFile(previmage)
 
         Instance.PictureBox1.Image = dispimage
@@ -124,7 +124,7 @@ Partial Public Class HomeManualForm2
         Instance.TextBox77.Text &= vbNewLine & "　　　　　　されます．"
         Instance.TextBox77.Text &= vbNewLine
 
-        Dim previmage As String = GetExeAppPath() & "\System\画像\データ出力\歯面１インボリュート.png"
+        Dim previmage As String = GetExeAppPath() & "/System/画像/データ出力/歯面１インボリュート.png"
         Dim dispimage As Image = Image.FromFile(previmage)
 
         Instance.PictureBox1.Image = dispimage
@@ -140,7 +140,7 @@ Partial Public Class HomeManualForm2
         Instance.TextBox77.Text &= vbNewLine & "　　　　　　形１群とその出力順を示します．"
         Instance.TextBox77.Text &= vbNewLine
 
-        Dim previmage As String = GetExeAppPath() & "\System\画像\データ出力\ねじれと歯面１インボリュート.png"
+        Dim previmage As String = GetExeAppPath() & "/System/画像/データ出力/ねじれと歯面１インボリュート.png"
         Dim dispimage As Image = Image.FromFile(previmage)
 
         Instance.PictureBox1.Image = dispimage
@@ -162,7 +162,7 @@ Partial Public Class HomeManualForm2
         Instance.TextBox77.Text &= vbNewLine & "　　　　　　号順に出力されます．"
         Instance.TextBox77.Text &= vbNewLine
 
-        Dim previmage As String = GetExeAppPath() & "\System\画像\データ出力\歯面１つるまき線.png"
+        Dim previmage As String = GetExeAppPath() & "/System/画像/データ出力/歯面１つるまき線.png"
         Dim dispimage As Image = Image.FromFile(previmage)
 
         Instance.PictureBox1.Image = dispimage
@@ -178,7 +178,7 @@ Partial Public Class HomeManualForm2
         Instance.TextBox77.Text &= vbNewLine & "　　　　　　とその出力順を示します．"
         Instance.TextBox77.Text &= vbNewLine
 
-        Dim previmage As String = GetExeAppPath() & "\System\画像\データ出力\ねじれと歯面１つるまき線.png"
+        Dim previmage As String = GetExeAppPath() & "/System/画像/データ出力/ねじれと歯面１つるまき線.png"
         Dim dispimage As Image = Image.FromFile(previmage)
 
         Instance.PictureBox1.Image = dispimage
@@ -206,7 +206,7 @@ Partial Public Class HomeManualForm2
         Instance.TextBox6.Text &= vbNewLine & "　　　　　　　　歯底ツルマキ線"
         Instance.TextBox6.Text &= vbNewLine
 
-        Dim previmage As String = GetExeAppPath() & "\System\画像\データ出力\歯面２外形.png"
+        Dim previmage As String = GetExeAppPath() & "/System/画像/データ出力/歯面２外形.png"
         Dim dispimage As Image = Image.FromFile(previmage)
 
         Instance.PictureBox7.Image = dispimage
@@ -222,7 +222,7 @@ Partial Public Class HomeManualForm2
         Instance.TextBox6.Text &= vbNewLine & "　　　　　　力順を示します．"
         Instance.TextBox6.Text &= vbNewLine
 
-        Dim previmage As String = GetExeAppPath() & "\System\画像\データ出力\ねじれと歯面２外形.png"
+        Dim previmage As String = GetExeAppPath() & "/System/画像/データ出力/ねじれと歯面２外形.png"
         Dim dispimage As Image = Image.FromFile(previmage)
 
         Instance.PictureBox7.Image = dispimage
@@ -244,7 +244,7 @@ Partial Public Class HomeManualForm2
         Instance.TextBox6.Text &= vbNewLine & "　　　　　　されます．"
         Instance.TextBox6.Text &= vbNewLine
 
-        Dim previmage As String = GetExeAppPath() & "\System\画像\データ出力\歯面２母線.png"
+        Dim previmage As String = GetExeAppPath() & "/System/画像/データ出力/歯面２母線.png"
         Dim dispimage As Image = Image.FromFile(previmage)
 
         Instance.PictureBox7.Image = dispimage
@@ -260,7 +260,7 @@ Partial Public Class HomeManualForm2
         Instance.TextBox6.Text &= vbNewLine & "　　　　　　とその出力順を示します．"
         Instance.TextBox6.Text &= vbNewLine
 
-        Dim previmage As String = GetExeAppPath() & "\System\画像\データ出力\ねじれと歯面２母線.png"
+        Dim previmage As String = GetExeAppPath() & "/System/画像/データ出力/ねじれと歯面２母線.png"
         Dim dispimage As Image = Image.FromFile(previmage)
 
         Instance.PictureBox7.Image = dispimage
@@ -282,7 +282,7 @@ Partial Public Class HomeManualForm2
         Instance.TextBox6.Text &= vbNewLine & "　　　　　　されます．"
         Instance.TextBox6.Text &= vbNewLine
 
-        Dim previmage As String = GetExeAppPath() & "\System\画像\データ出力\歯面２インボリュート.png"
+        Dim previmage As String = GetExeAppPath() & "/System/画像/データ出力/歯面２インボリュート.png"
         Dim dispimage As Image = Image.FromFile(previmage)
 
         Instance.PictureBox7.Image = dispimage
@@ -298,7 +298,7 @@ Partial Public Class HomeManualForm2
         Instance.TextBox6.Text &= vbNewLine & "　　　　　　形２群とその出力順を示します．"
         Instance.TextBox6.Text &= vbNewLine
 
-        Dim previmage As String = GetExeAppPath() & "\System\画像\データ出力\ねじれと歯面２インボリュート.png"
+        Dim previmage As String = GetExeAppPath() & "/System/画像/データ出力/ねじれと歯面２インボリュート.png"
         Dim dispimage As Image = Image.FromFile(previmage)
 
         Instance.PictureBox7.Image = dispimage
@@ -320,7 +320,7 @@ Partial Public Class HomeManualForm2
         Instance.TextBox6.Text &= vbNewLine & "　　　　　　号順に出力されます．"
         Instance.TextBox6.Text &= vbNewLine
 
-        Dim previmage As String = GetExeAppPath() & "\System\画像\データ出力\歯面２つるまき線.png"
+        Dim previmage As String = GetExeAppPath() & "/System/画像/データ出力/歯面２つるまき線.png"
         Dim dispimage As Image = Image.FromFile(previmage)
 
         Instance.PictureBox7.Image = dispimage
@@ -336,7 +336,7 @@ Partial Public Class HomeManualForm2
         Instance.TextBox6.Text &= vbNewLine & "　　　　　　とその出力順を示します．"
         Instance.TextBox6.Text &= vbNewLine
 
-        Dim previmage As String = GetExeAppPath() & "\System\画像\データ出力\ねじれと歯面２つるまき線.png"
+        Dim previmage As String = GetExeAppPath() & "/System/画像/データ出力/ねじれと歯面２つるまき線.png"
         Dim dispimage As Image = Image.FromFile(previmage)
 
         Instance.PictureBox7.Image = dispimage
@@ -372,7 +372,7 @@ Partial Public Class HomeManualForm2
         Instance.TextBox6.Text &= vbNewLine & "　　　【□】ピッチ円筒，歯面等はこの設計基準点を通ります．"
         Instance.TextBox6.Text &= vbNewLine & "　　　　　　"
 
-        Dim previmage As String = GetExeAppPath() & "\System\画像\データ出力\転位歯形.png"
+        Dim previmage As String = GetExeAppPath() & "/System/画像/データ出力/転位歯形.png"
         Dim dispimage As Image = Image.FromFile(previmage)
 
         Instance.PictureBox7.Image = dispimage
@@ -401,7 +401,7 @@ Partial Public Class HomeManualForm2
         Instance.TextBox1.Text &= vbNewLine & "　　　　　　ずしも一致しません．"
         Instance.TextBox1.Text &= vbNewLine
 
-        Dim previmage As String = GetExeAppPath() & "\System\画像\データ入力\概要.png"
+        Dim previmage As String = GetExeAppPath() & "/System/画像/データ入力/概要.png"
         Dim dispimage As Image = Image.FromFile(previmage)
 
         Instance.PictureBox2.Image = dispimage
@@ -437,7 +437,7 @@ Partial Public Class HomeManualForm2
         Instance.TextBox1.Text &= vbNewLine & "　　　【□】ホームへのボタンを押してホームに戻ります．"
         Instance.TextBox1.Text &= vbNewLine & "　　　　　　"
 
-        Dim previmage As String = GetExeAppPath() & "\System\画像\データ入力\詳細設定.png"
+        Dim previmage As String = GetExeAppPath() & "/System/画像/データ入力/詳細設定.png"
         Dim dispimage As Image = Image.FromFile(previmage)
 
         Instance.PictureBox2.Image = dispimage

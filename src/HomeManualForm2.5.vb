@@ -28,7 +28,7 @@ Partial Public Class HomeManualForm2
 
         ' The path is built by plain concatenation under System\画像. The subfolder for each region
         ' (データ入力, データ変換, 動画制作) must match the folder on disk.
-        Dim myPng As String = GetExeAppPath() & "\System\画像\データ入力\入力.png"
+        Dim myPng As String = GetExeAppPath() & "/System/画像/データ入力/入力.png"
         ' Image.FromFile throws if the picture is missing or unreadable, so each image must exist
         ' at exactly this path. The file stays locked while the image is in use.
         Dim img As Image = Image.FromFile(myPng)
@@ -74,7 +74,7 @@ Partial Public Class HomeManualForm2
         Instance.TextBox1.Text += vbCrLf & "　　　【□】歯面データは右図に示すように歯面を静止座標で表したものです．"
         Instance.TextBox1.Text += vbCrLf & "　　　　　　"
 
-        Dim myPng As String = GetExeAppPath() & "\System\画像\データ入力\データ入力.png"
+        Dim myPng As String = GetExeAppPath() & "/System/画像/データ入力/データ入力.png"
         Dim img As Image = Image.FromFile(myPng)
         Instance.PictureBox2.Image = img
     End Sub
@@ -139,7 +139,7 @@ Partial Public Class HomeManualForm2
         Instance.TextBox1.Text += vbCrLf & "　　　　　　　　Z1＝"
         Instance.TextBox1.Text += vbCrLf & "　　　　　　　　Z1の値"
 
-        Dim myPng As String = GetExeAppPath() & "\System\画像\データ入力\入力データ.png"
+        Dim myPng As String = GetExeAppPath() & "/System/画像/データ入力/入力データ.png"
         Dim img As Image = Image.FromFile(myPng)
         Instance.PictureBox2.Image = img
     End Sub
@@ -174,7 +174,7 @@ Partial Public Class HomeManualForm2
         Instance.TextBox1.Text += vbCrLf & "　　　【□】ピッチ円筒，歯面等はこの設計基準点を通ります．"
         Instance.TextBox1.Text += vbCrLf & "　　　　　　"
 
-        Dim myPng As String = GetExeAppPath() & "\System\画像\データ入力\転位歯形.png"
+        Dim myPng As String = GetExeAppPath() & "/System/画像/データ入力/転位歯形.png"
         Dim img As Image = Image.FromFile(myPng)
         Instance.PictureBox2.Image = img
     End Sub
@@ -205,7 +205,7 @@ Partial Public Class HomeManualForm2
         Instance.TextBox7.Text += vbCrLf & "　　　【※】転位諸元の場合は加工諸元です．"
         Instance.TextBox7.Text += vbCrLf
 
-        Dim myPng As String = GetExeAppPath() & "\System\画像\データ変換\概要.png"
+        Dim myPng As String = GetExeAppPath() & "/System/画像/データ変換/概要.png"
         Dim img As Image = Image.FromFile(myPng)
         Instance.PictureBox8.Image = img
     End Sub
@@ -241,7 +241,7 @@ Partial Public Class HomeManualForm2
         Instance.TextBox7.Text += vbCrLf & "　　　【□】ホームへのボタンを押してホームに戻ります．"
         Instance.TextBox7.Text += vbCrLf & "　　　　　　"
 
-        Dim myPng As String = GetExeAppPath() & "\System\画像\データ変換\詳細設定.png"
+        Dim myPng As String = GetExeAppPath() & "/System/画像/データ変換/詳細設定.png"
         Dim img As Image = Image.FromFile(myPng)
         Instance.PictureBox8.Image = img
     End Sub
@@ -280,7 +280,7 @@ Partial Public Class HomeManualForm2
         Instance.TextBox7.Text += vbCrLf & "　　　【□】ファイルが変換され歯面が画面に表示されます．"
         Instance.TextBox7.Text += vbCrLf & "　　　　　　"
 
-        Dim myPng As String = GetExeAppPath() & "\System\画像\データ変換\変換.png"
+        Dim myPng As String = GetExeAppPath() & "/System/画像/データ変換/変換.png"
         Dim img As Image = Image.FromFile(myPng)
         Instance.PictureBox8.Image = img
     End Sub
@@ -310,7 +310,7 @@ Partial Public Class HomeManualForm2
         Instance.TextBox2.Text += vbCrLf & "　　　【※】但し，精度は下がります． "
         Instance.TextBox2.Text += vbCrLf
 
-        Dim myPng As String = GetExeAppPath() & "\System\画像\動画制作\概要.png"
+        Dim myPng As String = GetExeAppPath() & "/System/画像/動画制作/概要.png"
         Dim img As Image = Image.FromFile(myPng)
         Instance.PictureBox3.Image = img
     End Sub

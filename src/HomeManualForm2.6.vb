@@ -52,7 +52,7 @@ Partial Public Class HomeManualForm2
 
         ' The screenshot is looked up beside the executable under System\画像\動画制作. Folder and file
         ' names must match the installed files exactly, including the Japanese characters.
-        Dim Path As String = GetExeAppPath() & "\System\画像\動画制作\詳細設定.png"
+        Dim Path As String = GetExeAppPath() & "/System/画像/動画制作/詳細設定.png"
         ' Image.FromFile throws if the screenshot is missing or is not a readable image. The text
         ' set above is already in place by then, but the picture does not change. GDI+ keeps the
         ' file open for as long as the Image is alive.
@@ -84,7 +84,7 @@ Partial Public Class HomeManualForm2
         Instance.TextBox2.Text &= vbCrLf & "　　　【□】進度情報は左上に表示されます．"
         Instance.TextBox2.Text &= vbCrLf & "　　　　　　"
 
-        Dim Path As String = GetExeAppPath() & "\System\画像\動画制作\制作.png"
+        Dim Path As String = GetExeAppPath() & "/System/画像/動画制作/制作.png"
         Dim Img As Image = Image.FromFile(Path)
         Instance.PictureBox3.Image = Img
 
@@ -120,7 +120,7 @@ Partial Public Class HomeManualForm2
         Instance.TextBox2.Text &= vbCrLf & "　　　　　　"
 
 
-        Dim Path As String = GetExeAppPath() & "\System\画像\動画制作\追加データ.png"
+        Dim Path As String = GetExeAppPath() & "/System/画像/動画制作/追加データ.png"
         Dim Img As Image = Image.FromFile(Path)
         Instance.PictureBox3.Image = Img
 
@@ -171,7 +171,7 @@ Partial Public Class HomeManualForm2
         Instance.TextBox2.Text &= vbCrLf & "　　　　　　"
 
 
-        Dim Path As String = GetExeAppPath() & "\System\画像\動画制作\動画制作.png"
+        Dim Path As String = GetExeAppPath() & "/System/画像/動画制作/動画制作.png"
         Dim Img As Image = Image.FromFile(Path)
         Instance.PictureBox3.Image = Img
 
@@ -189,7 +189,7 @@ Partial Public Class HomeManualForm2
         Instance.TextBox2.Text &= vbCrLf & "　　　【□】進度欄に制作の進度状況が表示されます．"
         Instance.TextBox2.Text &= vbCrLf
 
-        Dim Path As String = GetExeAppPath() & "\System\画像\動画制作\動画図.png"
+        Dim Path As String = GetExeAppPath() & "/System/画像/動画制作/動画図.png"
         Dim Img As Image = Image.FromFile(Path)
         Instance.PictureBox3.Image = Img
 
@@ -212,7 +212,7 @@ Partial Public Class HomeManualForm2
         Instance.TextBox3.Text &= vbCrLf & "　　　【□】歯面動画データ選択は動画制作の場合と同じです．"
         Instance.TextBox3.Text &= vbCrLf
 
-        Dim Path As String = GetExeAppPath() & "\System\画像\動画再生\概要.png"
+        Dim Path As String = GetExeAppPath() & "/System/画像/動画再生/概要.png"
         Dim Img As Image = Image.FromFile(Path)
         Instance.PictureBox4.Image = Img
 
@@ -255,7 +255,7 @@ Partial Public Class HomeManualForm2
         Instance.TextBox3.Text &= vbCrLf & "　　　【□】ホームへのボタンを押してホームに戻ります．"
         Instance.TextBox3.Text &= vbCrLf & "　　　　　　"
 
-        Dim Path As String = GetExeAppPath() & "\System\画像\動画再生\詳細設定.png"
+        Dim Path As String = GetExeAppPath() & "/System/画像/動画再生/詳細設定.png"
         Dim Img As Image = Image.FromFile(Path)
         Instance.PictureBox4.Image = Img
 
@@ -277,7 +277,7 @@ Partial Public Class HomeManualForm2
         Instance.TextBox3.Text &= vbCrLf & "　　　【□】画面右上で再生の各種設定が可能です．"
         Instance.TextBox3.Text &= vbCrLf & "　　　　　　"
 
-        Dim Path As String = GetExeAppPath() & "\System\画像\動画再生\再生.png"
+        Dim Path As String = GetExeAppPath() & "/System/画像/動画再生/再生.png"
         Dim Img As Image = Image.FromFile(Path)
         Instance.PictureBox4.Image = Img
 
@@ -306,7 +306,7 @@ Partial Public Class HomeManualForm2
         Instance.TextBox3.Text &= vbCrLf & "　　　　　　"
 
 
-        Dim Path As String = GetExeAppPath() & "\System\画像\動画再生\追加データ.png"
+        Dim Path As String = GetExeAppPath() & "/System/画像/動画再生/追加データ.png"
         Dim Img As Image = Image.FromFile(Path)
         Instance.PictureBox4.Image = Img
 
@@ -329,7 +329,7 @@ Partial Public Class HomeManualForm2
         Instance.TextBox3.Text &= vbCrLf & "　　　【□】数値が大きいほど早くなります．"
         Instance.TextBox3.Text &= vbCrLf & "　　　　　　"
 
-        Dim Path As String = GetExeAppPath() & "\System\画像\動画再生\動画図.png"
+        Dim Path As String = GetExeAppPath() & "/System/画像/動画再生/動画図.png"
         Dim Img As Image = Image.FromFile(Path)
         Instance.PictureBox4.Image = Img
 
@@ -350,7 +350,7 @@ Partial Public Class HomeManualForm2
         Instance.TextBox4.Text &= vbCrLf & "　　　【□】ここでは，立体画を制作します．"
         Instance.TextBox4.Text &= vbCrLf & "　　　　　　"
 
-        Dim Path As String = GetExeAppPath() & "\System\画像\立体制作\概要.png"
+        Dim Path As String = GetExeAppPath() & "/System/画像/立体制作/概要.png"
         Dim Img As Image = Image.FromFile(Path)
         Instance.PictureBox5.Image = Img
 
@@ -396,7 +396,7 @@ Partial Public Class HomeManualForm2
         Instance.TextBox4.Text &= vbCrLf & "　　　【□】ホームへのボタンを押してホームに戻ります．"
         Instance.TextBox4.Text &= vbCrLf & "　　　　　　"
 
-        Dim Path As String = GetExeAppPath() & "\System\画像\立体制作\詳細設定.png"
+        Dim Path As String = GetExeAppPath() & "/System/画像/立体制作/詳細設定.png"
         Dim Img As Image = Image.FromFile(Path)
         Instance.PictureBox5.Image = Img
 
@@ -422,7 +422,7 @@ Partial Public Class HomeManualForm2
         Instance.TextBox4.Text &= vbCrLf & "　　　【□】進度情報は左上に表示されます．"
         Instance.TextBox4.Text &= vbCrLf & "　　　　　　"
 
-        Dim Path As String = GetExeAppPath() & "\System\画像\立体制作\制作.png"
+        Dim Path As String = GetExeAppPath() & "/System/画像/立体制作/制作.png"
         Dim Img As Image = Image.FromFile(Path)
         Instance.PictureBox5.Image = Img
 

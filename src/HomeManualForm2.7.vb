@@ -19,7 +19,7 @@ Partial Public Class HomeManualForm2
         HomeManualForm2.Instance.TextBox5.Text &= vbCrLf & "　　　　　　"
 
         '画像表示
-        Dim imgPath As String = GetExeAppPath() & "\System\画像\立体再生\立体図.png" '取得したパスを変数に入れて
+        Dim imgPath As String = GetExeAppPath() & "/System/画像/立体再生/立体図.png" '取得したパスを変数に入れて
         ' Image.FromFile throws when the png is missing or not a readable image, and nothing here
         ' catches it. GDI+ keeps the file open while the Image is alive, so the png cannot be
         ' replaced while it is shown.
@@ -57,7 +57,7 @@ Partial Public Class HomeManualForm2
         HomeManualForm2.Instance.TextBox5.Text &= vbCrLf & "　　　　　　"
 
         '画像表示
-        Dim imgPath As String = GetExeAppPath() & "\System\画像\立体再生\立体.png" '取得したパスを変数に入れて
+        Dim imgPath As String = GetExeAppPath() & "/System/画像/立体再生/立体.png" '取得したパスを変数に入れて
         Dim img As Image = Image.FromFile(imgPath)
         HomeManualForm2.Instance.PictureBox6.Image = img
 
@@ -85,7 +85,7 @@ Partial Public Class HomeManualForm2
         HomeManualForm2.Instance.TextBox5.Text &= vbCrLf & "　　　　　　"
 
         '画像表示
-        Dim imgPath As String = GetExeAppPath() & "\System\画像\立体再生\追加データ.png" '取得したパスを変数に入れて
+        Dim imgPath As String = GetExeAppPath() & "/System/画像/立体再生/追加データ.png" '取得したパスを変数に入れて
         Dim img As Image = Image.FromFile(imgPath)
         HomeManualForm2.Instance.PictureBox6.Image = img
 
@@ -108,7 +108,7 @@ Partial Public Class HomeManualForm2
         HomeManualForm2.Instance.TextBox5.Text &= vbCrLf & "　　　　　　"
 
         '画像表示
-        Dim imgPath As String = GetExeAppPath() & "\System\画像\立体再生\再生.png" '取得したパスを変数に入れて
+        Dim imgPath As String = GetExeAppPath() & "/System/画像/立体再生/再生.png" '取得したパスを変数に入れて
         Dim img As Image = Image.FromFile(imgPath)
         HomeManualForm2.Instance.PictureBox6.Image = img
 
@@ -148,7 +148,7 @@ Partial Public Class HomeManualForm2
         HomeManualForm2.Instance.TextBox5.Text &= vbCrLf & "　　　　　　"
 
         '画像表示
-        Dim imgPath As String = GetExeAppPath() & "\System\画像\立体再生\詳細設定.png" '取得したパスを変数に入れて
+        Dim imgPath As String = GetExeAppPath() & "/System/画像/立体再生/詳細設定.png" '取得したパスを変数に入れて
         Dim img As Image = Image.FromFile(imgPath)
         HomeManualForm2.Instance.PictureBox6.Image = img
 
@@ -173,7 +173,7 @@ Partial Public Class HomeManualForm2
         HomeManualForm2.Instance.TextBox5.Text &= vbCrLf
 
         '画像表示(実行ファイルのパスを取得する)
-        Dim imgPath As String = GetExeAppPath() & "\System\画像\立体再生\概要.png" '取得したパスを変数に入れて
+        Dim imgPath As String = GetExeAppPath() & "/System/画像/立体再生/概要.png" '取得したパスを変数に入れて
         Dim img As Image = Image.FromFile(imgPath)
         HomeManualForm2.Instance.PictureBox6.Image = img
 
@@ -196,7 +196,7 @@ Partial Public Class HomeManualForm2
         HomeManualForm2.Instance.TextBox4.Text &= vbCrLf
 
         '画像表示
-        Dim imgPath As String = GetExeAppPath() & "\System\画像\立体制作\立体図.png" '取得したパスを変数に入れて
+        Dim imgPath As String = GetExeAppPath() & "/System/画像/立体制作/立体図.png" '取得したパスを変数に入れて
         Dim img As Image = Image.FromFile(imgPath)
         ' This sets PictureBox5, not PictureBox6, so it matches the TextBox4 written above.
         HomeManualForm2.Instance.PictureBox5.Image = img
@@ -233,7 +233,7 @@ Partial Public Class HomeManualForm2
         HomeManualForm2.Instance.TextBox4.Text &= vbCrLf & "　　　　　　"
 
         '画像表示
-        Dim imgPath As String = GetExeAppPath() & "\System\画像\立体制作\追加データ.png" '取得したパスを変数に入れて
+        Dim imgPath As String = GetExeAppPath() & "/System/画像/立体制作/追加データ.png" '取得したパスを変数に入れて
         Dim img As Image = Image.FromFile(imgPath)
         HomeManualForm2.Instance.PictureBox5.Image = img
 
@@ -276,7 +276,7 @@ Partial Public Class HomeManualForm2
         HomeManualForm2.Instance.TextBox4.Text &= vbCrLf & "　　　　　　"
 
         '画像表示
-        Dim imgPath As String = GetExeAppPath() & "\System\画像\立体制作\立体制作.png" '取得したパスを変数に入れて
+        Dim imgPath As String = GetExeAppPath() & "/System/画像/立体制作/立体制作.png" '取得したパスを変数に入れて
         Dim img As Image = Image.FromFile(imgPath)
         HomeManualForm2.Instance.PictureBox5.Image = img
 

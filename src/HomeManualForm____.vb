@@ -46,7 +46,7 @@ Partial Public Class HomeManualForm
         ' The path is built from the executable's folder as returned by GetExeAppPath, followed by
         ' Japanese folder and file names. If an image is renamed or moved, the button that loads
         ' it fails.
-        exepath = GetExeAppPath() + "\System\画像\会線\転位歯形.png"
+        exepath = GetExeAppPath() + "/System/画像/会線/転位歯形.png"
         ' Image.FromFile throws FileNotFoundException for a missing file and OutOfMemoryException
         ' for a file that is not a valid image. Nothing here catches either one, so the exception
         ' leaves the handler with the new text shown and the old image still in place. The file
@@ -101,7 +101,7 @@ Partial Public Class HomeManualForm
         Instance.TextBox1.Text += vbCrLf & "　　　 　　　　が可能となります．"
         Instance.TextBox1.Text += vbCrLf & "　　　 　　　"
         Dim exepath As String
-        exepath = GetExeAppPath() + "\System\画像\会線\かみあい率.png"
+        exepath = GetExeAppPath() + "/System/画像/会線/かみあい率.png"
         Dim myImage As Image = Image.FromFile(exepath)
         Instance.PictureBox2.Image = myImage
     End Sub
@@ -145,7 +145,7 @@ Partial Public Class HomeManualForm
         Instance.TextBox1.Text += vbCrLf & "　　　 【□】以上の関係が右図より見て取れます．"
         Instance.TextBox1.Text += vbCrLf & "　　　 　　　"
         Dim exepath As String
-        exepath = GetExeAppPath() + "\System\画像\会線\会線と基準.png"
+        exepath = GetExeAppPath() + "/System/画像/会線/会線と基準.png"
         Dim myImage As Image = Image.FromFile(exepath)
         Instance.PictureBox2.Image = myImage
     End Sub
@@ -165,7 +165,7 @@ Partial Public Class HomeManualForm
         Instance.TextBox1.Text += vbCrLf & "　　　【□】右図より，会線と歯面の関係が把握できます．"
         Instance.TextBox1.Text += vbCrLf & "　　　　　　"
         Dim exepath As String
-        exepath = GetExeAppPath() + "\System\画像\会線\同時解析.png"
+        exepath = GetExeAppPath() + "/System/画像/会線/同時解析.png"
         Dim myImage As Image = Image.FromFile(exepath)
         Instance.PictureBox2.Image = myImage
     End Sub
@@ -187,7 +187,7 @@ Partial Public Class HomeManualForm
         Instance.TextBox1.Text += vbCrLf & "　　　【□】その為，標準の場合に比べ会線が短くなり，かみあい率が下がります．"
         Instance.TextBox1.Text += vbCrLf & "　　　　　　"
         Dim exepath As String
-        exepath = GetExeAppPath() + "\System\画像\会線\会線と歯面２.png"
+        exepath = GetExeAppPath() + "/System/画像/会線/会線と歯面２.png"
         Dim myImage As Image = Image.FromFile(exepath)
         Instance.PictureBox2.Image = myImage
     End Sub
@@ -216,7 +216,7 @@ Partial Public Class HomeManualForm
         Dim exepath As String
         ' This file name contains two spaces and full-width letters, and the name on disk must
         ' match it character for character.
-        exepath = GetExeAppPath() + "\System\画像\触線\触線  概要Ｗ.png"
+        exepath = GetExeAppPath() + "/System/画像/触線/触線  概要Ｗ.png"
         Dim myImage As Image = Image.FromFile(exepath)
         Instance.PictureBox5.Image = myImage
     End Sub
@@ -237,7 +237,7 @@ Partial Public Class HomeManualForm
         Instance.TextBox4.Text += vbCrLf & "　　　【□】触線か触線軌跡面のいずれかを選択します．"
         Instance.TextBox4.Text += vbCrLf & "　　　　　　　　　　　　　　　　　　　　　　　　　　　　　　　　　　　　　　"
         Dim exepath As String
-        exepath = GetExeAppPath() + "\System\画像\触線\詳細設定.png"
+        exepath = GetExeAppPath() + "/System/画像/触線/詳細設定.png"
         Dim myImage As Image = Image.FromFile(exepath)
         Instance.PictureBox5.Image = myImage
     End Sub
@@ -263,7 +263,7 @@ Partial Public Class HomeManualForm
         Instance.TextBox4.Text += vbCrLf & "　　　　　　れます．"
         Instance.TextBox4.Text += vbCrLf & "　　　"
         Dim exepath As String
-        exepath = GetExeAppPath() + "\System\画像\触線\触線.png"
+        exepath = GetExeAppPath() + "/System/画像/触線/触線.png"
         Dim myImage As Image = Image.FromFile(exepath)
         Instance.PictureBox5.Image = myImage
     End Sub
@@ -280,7 +280,7 @@ Partial Public Class HomeManualForm
         Instance.TextBox4.Text += vbCrLf & "　　　【□】触線は回転と共に空間上に触線の軌跡面を描がきます．"
         Instance.TextBox4.Text += vbCrLf & "　　　"
         Dim exepath As String
-        exepath = GetExeAppPath() + "\System\画像\触線\触線軌跡面.png"
+        exepath = GetExeAppPath() + "/System/画像/触線/触線軌跡面.png"
         Dim myImage As Image = Image.FromFile(exepath)
         Instance.PictureBox5.Image = myImage
     End Sub
@@ -303,7 +303,7 @@ Partial Public Class HomeManualForm
         Dim exepath As String
         ' This file name also contains two spaces and full-width letters, so it must be matched
         ' exactly.
-        exepath = GetExeAppPath() + "\System\画像\触線\触線  触線Ｗ.png"
+        exepath = GetExeAppPath() + "/System/画像/触線/触線  触線Ｗ.png"
         Dim myImage As Image = Image.FromFile(exepath)
         Instance.PictureBox5.Image = myImage
     End Sub

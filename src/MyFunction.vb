@@ -8,7 +8,7 @@ Partial Public Class 設計各種
             ' A missing or disposed form is replaced, so callers never get a disposed one.
             ' Show and MdiParent happen only on creation; later callers must call Show themselves.
             If _instance Is Nothing OrElse _instance.IsDisposed Then
-                _instance = New 設計各種()
+                _instance = My.Forms.設計各種
                 _instance.MdiParent = My.Forms.MDIParent1
                 Dim 版 As Single = 18
                 _instance.Text = "設計各種 " & 版

@@ -28,7 +28,7 @@ Partial Public Class ホームソフト解説
         Instance.TextBox2.Text &= vbNewLine & "　　　　　　への入力がされませんのでご注意ください．"
         Instance.TextBox2.Text &= vbNewLine
 
-        Dim 注意事項 As String = GetExeAppPath() & "\System\画像\注意事項\注意事項.png"
+        Dim 注意事項 As String = GetExeAppPath() & "/System/画像/注意事項/注意事項.png"
         ' Image.FromFile keeps the file locked while the image exists, and throws if the file is
         ' missing or is not a valid image.
         Dim mimgs As Image = Image.FromFile(注意事項)

@@ -39,7 +39,7 @@ Partial Public Class ホームソフト解説
             Instance.TextBox77.Text &= Chr(13) + Chr(10) + "　　　【□】解析ＧＯのボタンを押すと解析が実行され結果が表示されます．"
             Instance.TextBox77.Text &= Chr(13) + Chr(10)
             Dim PicStr As String
-            PicStr = GetExeAppPath() + "\System\画像\解析\" + "解析　フォーム③" + ".png"
+            PicStr = GetExeAppPath() + "/System/画像/解析/" + "解析　フォーム③" + ".png"
             ' Image.FromFile throws if the file is missing or is not a readable image, and it
             ' keeps the file locked while the Image is alive. The text is filled first, so a
             ' failed load leaves the new text beside the previous picture.
@@ -108,7 +108,7 @@ Partial Public Class ホームソフト解説
             Instance.TextBox77.Text &= Chr(13) + Chr(10) + "　　　【□】入力はアンバランス防止，誤動作防止等の為，範囲を設定しています．"
             Instance.TextBox77.Text &= Chr(13) + Chr(10)
             Dim PicStr As String
-            PicStr = GetExeAppPath() + "\System\画像\解析\" + "解析　解析歯車" + ".png"
+            PicStr = GetExeAppPath() + "/System/画像/解析/" + "解析　解析歯車" + ".png"
             Instance.PictureBox1.Image = Image.FromFile(PicStr)
 
         End If
@@ -141,7 +141,7 @@ Partial Public Class ホームソフト解説
 
             Dim PicStr As String
             ' This page uses image ①. Button14 uses ②, and Button15 uses the unnumbered "解析ソフト".
-            PicStr = GetExeAppPath() + "\System\画像\解析\" + "解析ソフト①" + ".png"
+            PicStr = GetExeAppPath() + "/System/画像/解析/" + "解析ソフト①" + ".png"
             Instance.PictureBox1.Image = Image.FromFile(PicStr)
 
         End If
@@ -227,7 +227,7 @@ Partial Public Class ホームソフト解説
             Instance.TextBox77.Text &= Chr(13) + Chr(10)
 
             Dim PicStr As String
-            PicStr = GetExeAppPath() + "\System\画像\解析\" + "解析ソフト②" + ".png"
+            PicStr = GetExeAppPath() + "/System/画像/解析/" + "解析ソフト②" + ".png"
             Instance.PictureBox1.Image = Image.FromFile(PicStr)
 
         End If
@@ -280,7 +280,7 @@ Partial Public Class ホームソフト解説
             Dim PicStr As String
             ' Unlike the numbered images used by Button12 and Button14, this file name has no
             ' circled number.
-            PicStr = GetExeAppPath() + "\System\画像\解析\" + "解析ソフト" + ".png"
+            PicStr = GetExeAppPath() + "/System/画像/解析/" + "解析ソフト" + ".png"
             Instance.PictureBox1.Image = Image.FromFile(PicStr)
 
         End If

@@ -14,7 +14,7 @@ Public Class キー
             If _instance Is Nothing OrElse _instance.IsDisposed Then
                 ' A closed form is disposed, so after Close the next call builds a fresh dialog
                 ' with empty boxes.
-                _instance = New キー()
+                _instance = My.Forms.キー
             End If
             Return _instance
         End Get

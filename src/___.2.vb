@@ -43,7 +43,7 @@ Partial Public Class 図取説
         ' The relative part starts with a backslash, so GetExeAppPath is expected to return the
         ' folder without a trailing one. The screenshot has to exist under System\画像 below that
         ' folder.
-        Dim img As String = GetExeAppPath() & "\System\画像\特性図\詳細設定.png"
+        Dim img As String = GetExeAppPath() & "/System/画像/特性図/詳細設定.png"
         ' Image.FromFile throws FileNotFoundException for a missing file and OutOfMemoryException
         ' for a file that is not a valid image. Nothing here catches either, and the text box is
         ' already filled by then. The file stays locked while the image is alive.
@@ -93,7 +93,7 @@ Partial Public Class 図取説
         Instance.TextBox6.Text &= vbCrLf
 
 
-        Dim img As String = GetExeAppPath() & "\System\画像\特性図\特性図.png"
+        Dim img As String = GetExeAppPath() & "/System/画像/特性図/特性図.png"
         Dim image1 As Drawing.Image = Drawing.Image.FromFile(img)
         Instance.PictureBox6.Image = image1
     End Sub
@@ -110,7 +110,7 @@ Partial Public Class 図取説
         Instance.TextBox7.Text &= vbCrLf & "　　　【★】動画図には歯面のかみあい動画が再生されます．"
         Instance.TextBox7.Text &= vbCrLf
 
-        Dim img As String = GetExeAppPath() & "\System\画像\動画立体図\概要.png"
+        Dim img As String = GetExeAppPath() & "/System/画像/動画立体図/概要.png"
         Dim image1 As Drawing.Image = Drawing.Image.FromFile(img)
         Instance.PictureBox7.Image = image1
     End Sub
@@ -134,7 +134,7 @@ Partial Public Class 図取説
         Instance.TextBox7.Text &= vbCrLf & "　　　【□】数値の１が標準で，1より大きいと早く，小さいと遅くなります．"
         Instance.TextBox7.Text &= vbCrLf
 
-        Dim img As String = GetExeAppPath() & "\System\画像\動画立体図\詳細設定.png"
+        Dim img As String = GetExeAppPath() & "/System/画像/動画立体図/詳細設定.png"
         Dim image1 As Drawing.Image = Drawing.Image.FromFile(img)
         Instance.PictureBox7.Image = image1
     End Sub
@@ -166,7 +166,7 @@ Partial Public Class 図取説
         Instance.TextBox7.Text &= vbCrLf & "　　　【□】設定は左の目次「詳細設定」を参照ください．．"
         Instance.TextBox7.Text &= vbCrLf
 
-        Dim img As String = GetExeAppPath() & "\System\画像\動画立体図\動画図.png"
+        Dim img As String = GetExeAppPath() & "/System/画像/動画立体図/動画図.png"
         Dim image1 As Drawing.Image = Drawing.Image.FromFile(img)
         Instance.PictureBox7.Image = image1
     End Sub
@@ -183,7 +183,7 @@ Partial Public Class 図取説
         Instance.TextBox8.Text &= vbCrLf & "　　　【★】立体図には歯面の立体画が表示されます．"
         Instance.TextBox8.Text &= vbCrLf
 
-        Dim img As String = GetExeAppPath() & "\System\画像\動画立体図\立体概要.png"
+        Dim img As String = GetExeAppPath() & "/System/画像/動画立体図/立体概要.png"
         Dim image1 As Drawing.Image = Drawing.Image.FromFile(img)
         Instance.PictureBox8.Image = image1
     End Sub
@@ -201,7 +201,7 @@ Partial Public Class 図取説
         Instance.TextBox8.Text &= vbCrLf & "　　　【□】HELP　取説　　：HELP（取説）へ移動します．"
         Instance.TextBox8.Text &= vbCrLf
 
-        Dim img As String = GetExeAppPath() & "\System\画像\動画立体図\立体図.png"
+        Dim img As String = GetExeAppPath() & "/System/画像/動画立体図/立体図.png"
         Dim image1 As Drawing.Image = Drawing.Image.FromFile(img)
         Instance.PictureBox8.Image = image1
     End Sub

@@ -119,7 +119,7 @@ Partial Public Class 図取説
             ' The form is created, attached to the MDI parent and shown only on first use or after
             ' disposal. Later calls return the existing form without showing it again.
             If _instance Is Nothing OrElse _instance.IsDisposed Then
-                _instance = New 図取説()
+                _instance = My.Forms.図取説
                 _instance.MdiParent = My.Forms.MDIParent1
                 ' The title becomes "図取説 14", since CStr of the Single 14 gives "14".
                 Dim ver As Single = 14
@@ -133,7 +133,7 @@ Partial Public Class 図取説
 
     ''' <summary>
     ''' Image paths below are built on this folder. With no entry assembly it returns "", so each
-    ''' path starts at "\System\..." instead.
+    ''' path starts at "/System/..." instead.
     ''' </summary>
     Public Shared Function GetExeAppPath() As String
         Dim asm As System.Reflection.Assembly
@@ -147,7 +147,7 @@ Partial Public Class 図取説
     ''' its line breaks are placed by hand, full-width spaces keeping wrapped lines under the text
     ''' after 【★】 or 【□】.
     ''' </summary>
-    Private Sub ホームソフト解説_Load(sender As Object, e As EventArgs)
+    Private Sub ホームソフト解説_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         ' Every write goes through Instance, not Me, so it lands on the shared form. If that form
         ' was disposed, the getter first creates and shows a new one.
@@ -161,7 +161,7 @@ Partial Public Class 図取説
         Instance.TextBox3.Text &= vbCrLf & "　　　【★】この図はウォーム（歯車１）を主体に構成されています．"
         Instance.TextBox3.Text &= vbCrLf
 
-        Dim FName3 As String = GetExeAppPath() & "\System\画像\解析図\解析図　概要Ｗ.png"
+        Dim FName3 As String = GetExeAppPath() & "/System/画像/解析図/解析図　概要Ｗ.png"
         ' Image.FromFile throws if the file is missing or is not a valid image, and the load stops
         ' at the first such file. The file stays locked while the image is in use.
         Dim img3 As Image = Image.FromFile(FName3)
@@ -174,7 +174,7 @@ Partial Public Class 図取説
         Instance.TextBox4.Text &= vbCrLf
         Instance.TextBox4.Text &= vbCrLf & "　　　【□】歯車のかみあい原理，加工原理は基準ラックを介して説明されます．"
         Instance.TextBox4.Text &= vbCrLf
-        Dim FName4 As String = GetExeAppPath() & "\System\画像\解析図Ｓ\仮想ラック図　概要Ｗ.png"
+        Dim FName4 As String = GetExeAppPath() & "/System/画像/解析図Ｓ/仮想ラック図　概要Ｗ.png"
         Dim img4 As Image = Image.FromFile(FName4)
         Instance.PictureBox4.Image = img4
 
@@ -189,7 +189,7 @@ Partial Public Class 図取説
         Instance.TextBox2.Text &= vbCrLf & "　　　【□】この図は解析図を両歯車軸の中線を軸として半回転させたものです"
         Instance.TextBox2.Text &= vbCrLf & "　　　"
 
-        Dim FName2 As String = GetExeAppPath() & "\System\画像\解析図Ｂ\解析図Ｂ　概要Ｗ.png"
+        Dim FName2 As String = GetExeAppPath() & "/System/画像/解析図Ｂ/解析図Ｂ　概要Ｗ.png"
         Dim img2 As Image = Image.FromFile(FName2)
         Instance.PictureBox1.Image = img2
 
@@ -199,7 +199,7 @@ Partial Public Class 図取説
         Instance.TextBox1.Text &= vbCrLf & "　　　【★】この図はウォーム単体を中心に描いたものです．"
         Instance.TextBox1.Text &= vbCrLf
 
-        Dim FName1 As String = GetExeAppPath() & "\System\画像\歯車１図\歯車１図　概要Ｗ.png"
+        Dim FName1 As String = GetExeAppPath() & "/System/画像/歯車１図/歯車１図　概要Ｗ.png"
         Dim img1 As Image = Image.FromFile(FName1)
         ' TextBox1's picture is PictureBox2. The numbers are crossed here too.
         Instance.PictureBox2.Image = img1
@@ -210,7 +210,7 @@ Partial Public Class 図取説
         Instance.TextBox5.Text &= vbCrLf & "　　　【★】この図はホイール単体を中心に描いたものです．"
         Instance.TextBox5.Text &= vbCrLf
 
-        Dim FName5 As String = GetExeAppPath() & "\System\画像\歯車２図\歯車２図　概要Ｗ.png"
+        Dim FName5 As String = GetExeAppPath() & "/System/画像/歯車２図/歯車２図　概要Ｗ.png"
         Dim img5 As Image = Image.FromFile(FName5)
         Instance.PictureBox5.Image = img5
 
@@ -222,7 +222,7 @@ Partial Public Class 図取説
         Instance.TextBox6.Text &= vbCrLf & "　　　【□】この図は切り下げ等の解析結果を示す最初の図です．"
         Instance.TextBox6.Text &= vbCrLf
 
-        Dim FName6 As String = GetExeAppPath() & "\System\画像\特性図\概要.png"
+        Dim FName6 As String = GetExeAppPath() & "/System/画像/特性図/概要.png"
         Dim img6 As Image = Image.FromFile(FName6)
         Instance.PictureBox6.Image = img6
 
@@ -232,7 +232,7 @@ Partial Public Class 図取説
         Instance.TextBox7.Text &= vbCrLf & "　　　【★】動画図には歯面のかみあい動画が再生されます．"
         Instance.TextBox7.Text &= vbCrLf
 
-        Dim FName7 As String = GetExeAppPath() & "\System\画像\動画立体図\概要.png"
+        Dim FName7 As String = GetExeAppPath() & "/System/画像/動画立体図/概要.png"
         Dim img7 As Image = Image.FromFile(FName7)
         Instance.PictureBox7.Image = img7
 
@@ -242,7 +242,7 @@ Partial Public Class 図取説
         Instance.TextBox8.Text &= vbCrLf & "　　　【★】立体図には歯面の立体画が表示されます．"
         Instance.TextBox8.Text &= vbCrLf
 
-        Dim FName8 As String = GetExeAppPath() & "\System\画像\動画立体図\立体概要.png"
+        Dim FName8 As String = GetExeAppPath() & "/System/画像/動画立体図/立体概要.png"
         Dim img8 As Image = Image.FromFile(FName8)
         Instance.PictureBox8.Image = img8
 
@@ -307,7 +307,7 @@ Partial Public Class 図取説
         Instance.TextBox3.Text &= vbCrLf
         Instance.TextBox3.Text &= vbCrLf & "　　　【★】この図はウォーム（歯車１）を主体に構成されています．"
         Instance.TextBox3.Text &= vbCrLf
-        Dim FName3 As String = GetExeAppPath() & "\System\画像\解析図\解析図　概要Ｗ.png"
+        Dim FName3 As String = GetExeAppPath() & "/System/画像/解析図/解析図　概要Ｗ.png"
         Dim img3 As Image = Image.FromFile(FName3)
         Instance.PictureBox3.Image = img3
     End Sub
@@ -339,7 +339,7 @@ Partial Public Class 図取説
         ' The 0.1 to 100 range is only stated in this text. The zoom input is not checked here.
         Instance.TextBox3.Text &= vbCrLf & "　　　【□】（0.1～100）は指定可能な倍率の範囲を示します．"
         Instance.TextBox3.Text &= vbCrLf
-        Dim FName3 As String = GetExeAppPath() & "\System\画像\解析図\詳細設定.png"
+        Dim FName3 As String = GetExeAppPath() & "/System/画像/解析図/詳細設定.png"
         Dim img3 As Image = Image.FromFile(FName3)
         Instance.PictureBox3.Image = img3
     End Sub
@@ -397,7 +397,7 @@ Partial Public Class 図取説
         Instance.TextBox3.Text &= vbCrLf & "　　　【□】プレビュー　　：図印刷のプレビューです．"
         Instance.TextBox3.Text &= vbCrLf
         ' This topic uses the main analysis image rather than the settings image used by A2.
-        Dim FName3 As String = GetExeAppPath() & "\System\画像\解析図\解析図　解析図Ｗ.png"
+        Dim FName3 As String = GetExeAppPath() & "/System/画像/解析図/解析図　解析図Ｗ.png"
         Dim img3 As Image = Image.FromFile(FName3)
         Instance.PictureBox3.Image = img3
 
@@ -414,7 +414,7 @@ Partial Public Class 図取説
         Instance.TextBox4.Text &= vbCrLf
         Instance.TextBox4.Text &= vbCrLf & "　　　【□】歯車のかみあい原理，加工原理は基準ラックを介して説明されます．"
         Instance.TextBox4.Text &= vbCrLf
-        Dim FName4 As String = GetExeAppPath() & "\System\画像\解析図Ｓ\仮想ラック図　概要Ｗ.png"
+        Dim FName4 As String = GetExeAppPath() & "/System/画像/解析図Ｓ/仮想ラック図　概要Ｗ.png"
         Dim img4 As Image = Image.FromFile(FName4)
         Instance.PictureBox4.Image = img4
     End Sub
@@ -435,7 +435,7 @@ Partial Public Class 図取説
         Instance.TextBox4.Text &= vbCrLf
         Instance.TextBox4.Text &= vbCrLf & "　　　【□】（0.1～100）は指定可能な倍率の範囲を示します．"
         Instance.TextBox4.Text &= vbCrLf
-        Dim FName4 As String = GetExeAppPath() & "\System\画像\解析図Ｓ\詳細設定.png"
+        Dim FName4 As String = GetExeAppPath() & "/System/画像/解析図Ｓ/詳細設定.png"
         Dim img4 As Image = Image.FromFile(FName4)
         Instance.PictureBox4.Image = img4
     End Sub

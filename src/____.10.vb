@@ -15,7 +15,7 @@ Partial Public Class 解析動画
             ' access. Every caller reaches the form through this property.
             If (_instance Is Nothing) OrElse (_instance.IsDisposed) Then
 
-                _instance = New 解析動画() ' フォームの再表示処理をここ一か所にする
+                _instance = My.Forms.解析動画 ' フォームの再表示処理をここ一か所にする
 
                 _instance.MdiParent = MDIParent1
 

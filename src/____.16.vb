@@ -797,28 +797,28 @@ Partial Public Class 解析立体
             If DetailSettingsForm.Instance.RadioButton16.Checked = True Then
 
 
-                strFile3 = GetExeAppPath() & "\User\歯面立体データ\データ１\立体データ３.bmp"
-                strFile4 = GetExeAppPath() & "\User\歯面立体データ\データ１\立体データ４.bmp"
+                strFile3 = GetExeAppPath() & "/User/歯面立体データ/データ１/立体データ３.bmp"
+                strFile4 = GetExeAppPath() & "/User/歯面立体データ/データ１/立体データ４.bmp"
             End If
 
             If DetailSettingsForm.Instance.RadioButton10.Checked = True Then
-                strFile3 = GetExeAppPath() & "\User\歯面立体データ\データ２\立体データ３.bmp"
-                strFile4 = GetExeAppPath() & "\User\歯面立体データ\データ２\立体データ４.bmp"
+                strFile3 = GetExeAppPath() & "/User/歯面立体データ/データ２/立体データ３.bmp"
+                strFile4 = GetExeAppPath() & "/User/歯面立体データ/データ２/立体データ４.bmp"
             End If
 
             If DetailSettingsForm.Instance.RadioButton9.Checked = True Then
-                strFile3 = GetExeAppPath() & "\User\歯面立体データ\データ３\立体データ３.bmp"
-                strFile4 = GetExeAppPath() & "\User\歯面立体データ\データ３\立体データ４.bmp"
+                strFile3 = GetExeAppPath() & "/User/歯面立体データ/データ３/立体データ３.bmp"
+                strFile4 = GetExeAppPath() & "/User/歯面立体データ/データ３/立体データ４.bmp"
             End If
 
             If DetailSettingsForm.Instance.RadioButton8.Checked = True Then
-                strFile3 = GetExeAppPath() & "\User\歯面立体データ\データ４\立体データ３.bmp"
-                strFile4 = GetExeAppPath() & "\User\歯面立体データ\データ４\立体データ４.bmp"
+                strFile3 = GetExeAppPath() & "/User/歯面立体データ/データ４/立体データ３.bmp"
+                strFile4 = GetExeAppPath() & "/User/歯面立体データ/データ４/立体データ４.bmp"
             End If
 
             If DetailSettingsForm.Instance.RadioButton7.Checked = True Then
-                strFile3 = GetExeAppPath() & "\User\歯面立体データ\データ５\立体データ３.bmp"
-                strFile4 = GetExeAppPath() & "\User\歯面立体データ\データ５\立体データ４.bmp"
+                strFile3 = GetExeAppPath() & "/User/歯面立体データ/データ５/立体データ３.bmp"
+                strFile4 = GetExeAppPath() & "/User/歯面立体データ/データ５/立体データ４.bmp"
             End If
 
             ' Only PictureBox4 is saved. The file gets PNG data under a .bmp name, and
@@ -861,28 +861,28 @@ Partial Public Class 解析立体
         Dim strFile4 As String
 
         If DetailSettingsForm.Instance.RadioButton16.Checked = True Then
-            strFile3 = GetExeAppPath() & "\User\歯面立体データ\データ１\立体データ３.bmp"
-            strFile4 = GetExeAppPath() & "\User\歯面立体データ\データ１\立体データ４.bmp"
+            strFile3 = GetExeAppPath() & "/User/歯面立体データ/データ１/立体データ３.bmp"
+            strFile4 = GetExeAppPath() & "/User/歯面立体データ/データ１/立体データ４.bmp"
         End If
 
         If DetailSettingsForm.Instance.RadioButton10.Checked = True Then
-            strFile3 = GetExeAppPath() & "\User\歯面立体データ\データ２\立体データ３.bmp"
-            strFile4 = GetExeAppPath() & "\User\歯面立体データ\データ２\立体データ４.bmp"
+            strFile3 = GetExeAppPath() & "/User/歯面立体データ/データ２/立体データ３.bmp"
+            strFile4 = GetExeAppPath() & "/User/歯面立体データ/データ２/立体データ４.bmp"
         End If
 
         If DetailSettingsForm.Instance.RadioButton9.Checked = True Then
-            strFile3 = GetExeAppPath() & "\User\歯面立体データ\データ３\立体データ３.bmp"
-            strFile4 = GetExeAppPath() & "\User\歯面立体データ\データ３\立体データ４.bmp"
+            strFile3 = GetExeAppPath() & "/User/歯面立体データ/データ３/立体データ３.bmp"
+            strFile4 = GetExeAppPath() & "/User/歯面立体データ/データ３/立体データ４.bmp"
         End If
 
         If DetailSettingsForm.Instance.RadioButton8.Checked = True Then
-            strFile3 = GetExeAppPath() & "\User\歯面立体データ\データ４\立体データ３.bmp"
-            strFile4 = GetExeAppPath() & "\User\歯面立体データ\データ４\立体データ４.bmp"
+            strFile3 = GetExeAppPath() & "/User/歯面立体データ/データ４/立体データ３.bmp"
+            strFile4 = GetExeAppPath() & "/User/歯面立体データ/データ４/立体データ４.bmp"
         End If
 
         If DetailSettingsForm.Instance.RadioButton7.Checked = True Then
-            strFile3 = GetExeAppPath() & "\User\歯面立体データ\データ５\立体データ３.bmp"
-            strFile4 = GetExeAppPath() & "\User\歯面立体データ\データ５\立体データ４.bmp"
+            strFile3 = GetExeAppPath() & "/User/歯面立体データ/データ５/立体データ３.bmp"
+            strFile4 = GetExeAppPath() & "/User/歯面立体データ/データ５/立体データ４.bmp"
         End If
         ' Image.FromFile keeps the file open for as long as the image exists.
         Dim imgl As System.Drawing.Image = Image.FromFile(strFile3)

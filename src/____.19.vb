@@ -16,7 +16,7 @@ Public Class 設定取説
             'まだ作成されていないか調べ、
             'されていないときは、つくる
             If _instance Is Nothing OrElse _instance.IsDisposed Then
-                _instance = New 設定取説()
+                _instance = My.Forms.設定取説
                 'MDI親子関係とする
                 _instance.MdiParent = MDIParent1
                 Dim className As String = "設定取説 "
@@ -37,12 +37,12 @@ Public Class 設定取説
     '実行中のアプリケーションがあるフォルダ名を取得する
     Public Shared Function GetExeAppPath() As String
         ' Returns the folder of the entry assembly with no trailing separator, which is why every
-        ' path literal below starts with "\". For example, "C:\App" becomes
-        ' "C:\App\System\画像\...".
+        ' path literal below starts with "/". For example, "C:\App" becomes
+        ' "C:\App/System/画像/...".
         Dim asem As System.Reflection.Assembly
         asem = System.Reflection.Assembly.GetEntryAssembly()
         ' GetEntryAssembly returns Nothing when the process was not started from a managed
-        ' executable. In that case the image paths start with "\System\" and resolve against the
+        ' executable. In that case the image paths start with "/System/" and resolve against the
         ' root of the current drive.
         If asem Is Nothing Then
             Return ""
@@ -79,7 +79,7 @@ Public Class 設定取説
         Dim appPathW As String
         ' File names must match exactly, including the full-width space and the half-width W here.
         ' The display-settings names use a full-width Ｗ instead.
-        appPathW = GetExeAppPath() & "\System\画像\歯車設定\歯車設定　概要W.png"
+        appPathW = GetExeAppPath() & "/System/画像/歯車設定/歯車設定　概要W.png"
 
         Dim image_W As System.Drawing.Image
         ' FromFile throws when the file is missing or is not a valid image. The text above has
@@ -108,7 +108,7 @@ Public Class 設定取説
 
         Dim appPath3W As String
         ' This name ends in a full-width Ｗ, unlike the gear-settings overview image.
-        appPath3W = GetExeAppPath() & "\System\画像\表示設定\表示設定　概要Ｗ.png"
+        appPath3W = GetExeAppPath() & "/System/画像/表示設定/表示設定　概要Ｗ.png"
 
         Dim image3_W As System.Drawing.Image
         image3_W = System.Drawing.Image.FromFile(appPath3W)
@@ -150,7 +150,7 @@ Public Class 設定取説
         Instance.TextBox77.Text &= vbCrLf & "　　　"
 
         Dim appPathW As String
-        appPathW = GetExeAppPath() & "\System\画像\歯車設定\歯車設定　概要W.png"
+        appPathW = GetExeAppPath() & "/System/画像/歯車設定/歯車設定　概要W.png"
 
 
         Dim image_W As System.Drawing.Image
@@ -184,7 +184,7 @@ Public Class 設定取説
         Instance.TextBox77.Text &= vbCrLf & "　　　"
 
         Dim appPathW As String
-        appPathW = GetExeAppPath() & "\System\画像\歯車設定\歯車設定.png"
+        appPathW = GetExeAppPath() & "/System/画像/歯車設定/歯車設定.png"
 
 
         Dim image_W As System.Drawing.Image
@@ -201,7 +201,7 @@ Public Class 設定取説
         Instance.TextBox77.Text &= vbCrLf & "　　　"
 
         Dim appPathW As String
-        appPathW = GetExeAppPath() & "\System\画像\歯車設定\ウォーム歯面例.png"
+        appPathW = GetExeAppPath() & "/System/画像/歯車設定/ウォーム歯面例.png"
 
 
         Dim image_W As System.Drawing.Image
@@ -218,7 +218,7 @@ Public Class 設定取説
         Instance.TextBox77.Text &= vbCrLf & "　　　"
 
         Dim appPathW As String
-        appPathW = GetExeAppPath() & "\System\画像\歯車設定\ホイール歯面例.png"
+        appPathW = GetExeAppPath() & "/System/画像/歯車設定/ホイール歯面例.png"
 
 
         Dim image_W As System.Drawing.Image
@@ -240,7 +240,7 @@ Public Class 設定取説
         Instance.TextBox77.Text &= vbCrLf & "　　　"
 
         Dim appPathW As String
-        appPathW = GetExeAppPath() & "\System\画像\歯車設定\歯車設定　回転方向ＡとＢW.png"
+        appPathW = GetExeAppPath() & "/System/画像/歯車設定/歯車設定　回転方向ＡとＢW.png"
 
 
         Dim image_W As System.Drawing.Image
@@ -272,7 +272,7 @@ Public Class 設定取説
         Instance.TextBox77.Text &= vbCrLf & ""
 
         Dim appPathW As String
-        appPathW = GetExeAppPath() & "\System\画像\歯車設定\歯車設定　右ねじれと左ねじれW.png"
+        appPathW = GetExeAppPath() & "/System/画像/歯車設定/歯車設定　右ねじれと左ねじれW.png"
 
 
         Dim image_W As System.Drawing.Image
@@ -297,7 +297,7 @@ Public Class 設定取説
         Instance.TextBox77.Text &= vbCrLf & "　　　"
 
         Dim appPathW As String
-        appPathW = GetExeAppPath() & "\System\画像\歯車設定\歯車設定　右ねじれと回転方向ＡW.png"
+        appPathW = GetExeAppPath() & "/System/画像/歯車設定/歯車設定　右ねじれと回転方向ＡW.png"
 
 
         Dim image_W As System.Drawing.Image
@@ -315,7 +315,7 @@ Public Class 設定取説
         Instance.TextBox77.Text &= vbCrLf & ""
 
         Dim appPathW As String
-        appPathW = GetExeAppPath() & "\System\画像\歯車設定\歯車設定　左ねじれと回転方向ＢW.png"
+        appPathW = GetExeAppPath() & "/System/画像/歯車設定/歯車設定　左ねじれと回転方向ＢW.png"
 
 
         Dim image_W As System.Drawing.Image
@@ -355,7 +355,7 @@ Public Class 設定取説
         Instance.TextBox77.Text &= vbCrLf & "　　　"
 
         Dim appPathW As String
-        appPathW = GetExeAppPath() & "\System\画像\歯車設定\歯車設定　右歯面W.png"
+        appPathW = GetExeAppPath() & "/System/画像/歯車設定/歯車設定　右歯面W.png"
 
         Dim image_W As System.Drawing.Image
         image_W = System.Drawing.Image.FromFile(appPathW)
@@ -373,7 +373,7 @@ Public Class 設定取説
 
 
         Dim appPathW As String
-        appPathW = GetExeAppPath() & "\System\画像\歯車設定\歯車設定　左歯面W.png"
+        appPathW = GetExeAppPath() & "/System/画像/歯車設定/歯車設定　左歯面W.png"
 
 
         Dim image_W As System.Drawing.Image
@@ -405,7 +405,7 @@ Public Class 設定取説
         Instance.TextBox2.Text &= vbCrLf & "　　　"
 
         Dim appPath3W As String
-        appPath3W = GetExeAppPath() & "\System\画像\表示設定\表示設定　概要Ｗ.png"
+        appPath3W = GetExeAppPath() & "/System/画像/表示設定/表示設定　概要Ｗ.png"
 
 
         Dim image3_W As System.Drawing.Image
@@ -473,7 +473,7 @@ Public Class 設定取説
 
 
         Dim appPath3W As String
-        appPath3W = GetExeAppPath() & "\System\画像\表示設定\表示設定.png"
+        appPath3W = GetExeAppPath() & "/System/画像/表示設定/表示設定.png"
 
 
         Dim image3_W As System.Drawing.Image
@@ -517,7 +517,7 @@ Public Class 設定取説
 
 
         Dim appPath3W As String
-        appPath3W = GetExeAppPath() & "\System\画像\表示設定\表示設定　変数と表示Ｗ.png"
+        appPath3W = GetExeAppPath() & "/System/画像/表示設定/表示設定　変数と表示Ｗ.png"
 
 
         Dim image3_W As System.Drawing.Image
@@ -553,7 +553,7 @@ Public Class 設定取説
 
 
         Dim appPath3W As String
-        appPath3W = GetExeAppPath() & "\System\画像\表示設定\表示設定　変数分割数倍率Ｗ.png"
+        appPath3W = GetExeAppPath() & "/System/画像/表示設定/表示設定　変数分割数倍率Ｗ.png"
 
 
         Dim image3_W As System.Drawing.Image

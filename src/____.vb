@@ -139,7 +139,7 @@ Partial Public Class 図解析図
             ' A disposed window is replaced by a new one with fresh blank canvases, so anything
             ' drawn on the old window is gone.
             If _instance Is Nothing OrElse _instance.IsDisposed Then
-                _instance = New 図解析図()
+                _instance = My.Forms.図解析図
                 ' The new window opens inside MDIParent1.
                 _instance.MdiParent = MDIParent1
 

@@ -15,7 +15,7 @@ Public Class 設定歯車設定
         Get
 
             If _instance Is Nothing OrElse _instance.IsDisposed Then
-                _instance = New 設定歯車設定()
+                _instance = My.Forms.設定歯車設定
                 _instance.MdiParent = MDIParent1
                 Dim Version As Single = 22.0
                 _instance.Text = "設定歯車設定 " & Version

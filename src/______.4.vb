@@ -59,7 +59,7 @@ Partial Public Class 設定表示設定
             ' A closed form is disposed, so a new one is built whenever the old one has been
             ' closed, not only on first use.
             If _instance Is Nothing OrElse _instance.IsDisposed Then
-                _instance = New 設定表示設定
+                _instance = My.Forms.設定表示設定
                 _instance.MdiParent = MDIParent1
                 Dim i As Single = 24
                 ' The title becomes "設定表示設定 24".

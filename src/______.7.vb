@@ -254,7 +254,7 @@ Partial Public Class 設計基本諸元設計
     ' The picture is loaded from the System\画像\基本諸元設計(方法) folder under the path GetExeAppPath
     ' returns. Image.FromFile throws if the file is missing, after the text has already been
     ' replaced.
-    Dim DSPPath1 As String = GetExeAppPath() & "\System\画像\基本諸元設計(方法)\概要.png"
+    Dim DSPPath1 As String = GetExeAppPath() & "/System/画像/基本諸元設計(方法)/概要.png"
     Dim img1 As Image = Image.FromFile(DSPPath1)
     Instance.PictureBox2.Image = img1
   End Sub
@@ -274,7 +274,7 @@ Partial Public Class 設計基本諸元設計
     Instance.TextBox45.Text += vbCrLf & "　　　【□】条数を変更すると歯車１の正面ピッチが半分になります．これに従っ"
     Instance.TextBox45.Text += vbCrLf & "　　　　　　て，歯直角ピッチも半分になり，最終的にモジュールが半分になります．"
     Instance.TextBox45.Text += vbCrLf
-    Dim DSPPath2 As String = GetExeAppPath() & "\System\画像\基本諸元設計(方法)\条数.png"
+    Dim DSPPath2 As String = GetExeAppPath() & "/System/画像/基本諸元設計(方法)/条数.png"
     Dim img2 As Image = Image.FromFile(DSPPath2)
     Instance.PictureBox2.Image = img2
   End Sub
@@ -295,7 +295,7 @@ Partial Public Class 設計基本諸元設計
     Instance.TextBox45.Text += vbCrLf & "　　　　　　方向が変化し，設計基準面の傾きが小さくなります．また，設計基準面"
     Instance.TextBox45.Text += vbCrLf & "　　　　　　の傾きが変化するのに従って設計基準点は矢印の方向に移動します．"
     Instance.TextBox45.Text += vbCrLf
-    Dim DSPPath3 As String = GetExeAppPath() & "\System\画像\基本諸元設計(方法)\条数２.png"
+    Dim DSPPath3 As String = GetExeAppPath() & "/System/画像/基本諸元設計(方法)/条数２.png"
     Dim img3 As Image = Image.FromFile(DSPPath3)
     Instance.PictureBox2.Image = img3
   End Sub
@@ -317,7 +317,7 @@ Partial Public Class 設計基本諸元設計
     Instance.TextBox45.Text += vbCrLf & "　　　　　　面の傾きが変化するが設計基準点は一定なので回転比が小さくなり"
     Instance.TextBox45.Text += vbCrLf & "　　　　　　ます．"
     Instance.TextBox45.Text += vbCrLf
-    Dim DSPPath4 As String = GetExeAppPath() & "\System\画像\基本諸元設計(方法)\条数３.png"
+    Dim DSPPath4 As String = GetExeAppPath() & "/System/画像/基本諸元設計(方法)/条数３.png"
     Dim img4 As Image = Image.FromFile(DSPPath4)
     Instance.PictureBox2.Image = img4
   End Sub
@@ -344,7 +344,7 @@ Partial Public Class 設計基本諸元設計
     Instance.TextBox45.Text += vbCrLf & "　　　　　　　③基準点の位置を変化させて，一対の歯車の大きさのバランスを最"
     Instance.TextBox45.Text += vbCrLf & "　　　　　　　　　適化します．"
     Instance.TextBox45.Text += vbCrLf
-    Dim DSPPath5 As String = GetExeAppPath() & "\System\画像\基本諸元設計(方法)\一般的方法.png"
+    Dim DSPPath5 As String = GetExeAppPath() & "/System/画像/基本諸元設計(方法)/一般的方法.png"
     Dim img5 As Image = Image.FromFile(DSPPath5)
     Instance.PictureBox2.Image = img5
   End Sub
@@ -362,7 +362,7 @@ Partial Public Class 設計基本諸元設計
     Instance.TextBox45.Text += vbCrLf & "　　　　　　　　　スをとります．"
     Instance.TextBox45.Text += vbCrLf
     ' Shows the same picture as Button21_Click.
-    Dim DSPPath6 As String = GetExeAppPath() & "\System\画像\基本諸元設計(方法)\一般的方法.png"
+    Dim DSPPath6 As String = GetExeAppPath() & "/System/画像/基本諸元設計(方法)/一般的方法.png"
     Dim img6 As Image = Image.FromFile(DSPPath6)
     Instance.PictureBox2.Image = img6
   End Sub
@@ -380,7 +380,7 @@ Partial Public Class 設計基本諸元設計
     Instance.TextBox45.Text += vbCrLf & "　　　　　　　３．次に，基準点の位置，歯直角モジュールを軸間距離の変更比率"
     Instance.TextBox45.Text += vbCrLf & "　　　　　　　　　と同じ比率で変更します．"
     Instance.TextBox45.Text += vbCrLf
-    Dim DSPPath7 As String = GetExeAppPath() & "\System\画像\基本諸元設計(方法)\スケーリング法.png"
+    Dim DSPPath7 As String = GetExeAppPath() & "/System/画像/基本諸元設計(方法)/スケーリング法.png"
     Dim img7 As Image = Image.FromFile(DSPPath7)
     Instance.PictureBox2.Image = img7
   End Sub
@@ -402,7 +402,7 @@ Partial Public Class 設計基本諸元設計
     Instance.TextBox45.Text += vbCrLf & "　　　　　　　３．この作業が終了したら，スケーリング法により軸間距離を所望の値"
     Instance.TextBox45.Text += vbCrLf & "　　　　　　　　　に戻します．"
     Instance.TextBox45.Text += vbCrLf
-    Dim DSPPath8 As String = GetExeAppPath() & "\System\画像\基本諸元設計(方法)\バランス設計方法.png"
+    Dim DSPPath8 As String = GetExeAppPath() & "/System/画像/基本諸元設計(方法)/バランス設計方法.png"
     Dim img8 As Image = Image.FromFile(DSPPath8)
     Instance.PictureBox2.Image = img8
   End Sub

@@ -89,7 +89,7 @@ Partial Public Class 設計諸元設計
             ' A new form is created only when none exists yet or the old one was closed and
             ' disposed, so the screen always reopens inside the MDI parent.
             If _instance Is Nothing OrElse _instance.IsDisposed Then
-                _instance = New 設計諸元設計()
+                _instance = My.Forms.設計諸元設計
                 _instance.MdiParent = MDIParent1
                 Dim On_edition As Single = 21
 

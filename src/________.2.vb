@@ -64,7 +64,7 @@ Partial Public Class ホームソフト解説
         ' The relative part begins with a backslash. GetExeAppPath() must therefore return a
         ' folder with no trailing separator. The file name has to match the file under the install
         ' folder exactly, including the circled numeral.
-        gg33 = GetExeAppPath() + "\System\画像\解析\歯形概論①.png"
+        gg33 = GetExeAppPath() + "/System/画像/解析/歯形概論①.png"
 
         Dim cover1 As Image
         ' Image.FromFile keeps the file open for as long as the returned Image lives, so this png
@@ -137,7 +137,7 @@ Partial Public Class ホームソフト解説
 
         Dim gg33 As String
 
-        gg33 = GetExeAppPath() + "\System\画像\解析\歯形概論②.png"
+        gg33 = GetExeAppPath() + "/System/画像/解析/歯形概論②.png"
 
         Dim cover1 As Image
         cover1 = Image.FromFile(gg33)
@@ -201,7 +201,7 @@ Partial Public Class ホームソフト解説
 
         Dim gg33 As String
 
-        gg33 = GetExeAppPath() + "\System\画像\解析\歯形概論③.png"
+        gg33 = GetExeAppPath() + "/System/画像/解析/歯形概論③.png"
 
         Dim cover1 As Image
         cover1 = Image.FromFile(gg33)
@@ -238,7 +238,7 @@ Partial Public Class ホームソフト解説
 
         Dim gg33 As String
 
-        gg33 = GetExeAppPath() + "\System\画像\解析\歯形概論④.png"
+        gg33 = GetExeAppPath() + "/System/画像/解析/歯形概論④.png"
 
         Dim cover1 As Image
         cover1 = Image.FromFile(gg33)
@@ -267,7 +267,7 @@ Partial Public Class ホームソフト解説
 
         ' Usage-note images come from a separate folder from the theory images. Both folders sit
         ' under the same System folder.
-        gg33 = GetExeAppPath() + "\System\画像\注意事項\概要.png"
+        gg33 = GetExeAppPath() + "/System/画像/注意事項/概要.png"
 
         Dim cover1 As Image
         cover1 = Image.FromFile(gg33)
@@ -323,7 +323,7 @@ Partial Public Class ホームソフト解説
 
         Dim gg33 As String
 
-        gg33 = GetExeAppPath() + "\System\画像\注意事項\案内.png"
+        gg33 = GetExeAppPath() + "/System/画像/注意事項/案内.png"
 
         Dim cover1 As Image
         cover1 = Image.FromFile(gg33)

@@ -236,7 +236,7 @@ Partial Public Class 設計基本諸元設計
             ' A closed MDI child is disposed, so a new form is created then. Show runs only on
             ' creation, and callers bring an existing form forward themselves.
             If _instance Is Nothing OrElse _instance.IsDisposed Then
-                _instance = New 設計基本諸元設計()
+                _instance = My.Forms.設計基本諸元設計
                 _instance.MdiParent = MDIParent1    'MDI枠内に変更する設定
                 Dim i As Single
                 i = 19
@@ -254,7 +254,7 @@ Partial Public Class 設計基本諸元設計
         Dim asm As System.Reflection.Assembly =
             System.Reflection.Assembly.GetEntryAssembly()
         ' GetEntryAssembly can return Nothing, e.g. when called from unmanaged code. The empty
-        ' path then makes the later "\System\..." and "\User\..." paths resolve from the current
+        ' path then makes the later "/System/..." and "\User\..." paths resolve from the current
         ' drive root.
         If asm Is Nothing Then
             Return ""
@@ -276,7 +276,7 @@ Partial Public Class 設計基本諸元設計
         Instance.TextBox45.Text += vbCrLf
 
         'ファイルを読み込む
-        Dim f As String = GetExeAppPath() & "\System\画像\基本諸元設計(方法)\概要.png"
+        Dim f As String = GetExeAppPath() & "/System/画像/基本諸元設計(方法)/概要.png"
         ' Image.FromFile keeps the PNG file open while the image is in use, and throws if the file
         ' is missing.
         Dim img = Image.FromFile(f)

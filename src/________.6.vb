@@ -43,7 +43,7 @@ Partial Public Class 設計基本諸元設計
 
         ' The path is relative to the exe folder, so the image folder must be deployed beside the
         ' executable.
-        Dim strFilePath As String = appPath & "\" & "System" & "\" & "画像" & "\" & "基本諸元設計(方法)" & "\" & "既存歯車利用方法.png"
+        Dim strFilePath As String = appPath & "/" & "System" & "/" & "画像" & "/" & "基本諸元設計(方法)" & "/" & "既存歯車利用方法.png"
         ' FromFile throws if the file is missing, and keeps the file locked while the image is in
         ' use.
         Dim img As System.Drawing.Image = System.Drawing.Image.FromFile(strFilePath)

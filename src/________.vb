@@ -13,7 +13,7 @@ Partial Public Class ホームソフト解説
             ' A closed form is disposed and cannot be shown again, so a fresh one is built in its
             ' place; a live instance is reused.
             If _instance Is Nothing OrElse _instance.IsDisposed Then
-                _instance = New ホームソフト解説()
+                _instance = My.Forms.ホームソフト解説
                 _instance.MdiParent = MDIParent1
                 Dim myver As Single
                 myver = 2
@@ -115,7 +115,7 @@ Partial Public Class ホームソフト解説
 
         ' This file name has two half-width spaces, while the other image names use one full-width
         ' space. The path must match the file on disk character for character.
-        Dim filepath As String = GetExeAppPath() & "\System\画像\解析\解析  概要.png"
+        Dim filepath As String = GetExeAppPath() & "/System/画像/解析/解析  概要.png"
         ' Image.FromFile throws FileNotFoundException when the file is missing and
         ' OutOfMemoryException when the file is not a readable image. Either one ends this handler
         ' here, so the notes panel below stays empty. The file stays open for as long as the
@@ -135,7 +135,7 @@ Partial Public Class ホームソフト解説
 
         ' This loads after the overview image and fails the same ways. If the first image fails,
         ' this line never runs.
-        Dim filepath2 As String = GetExeAppPath() & "\System\画像\注意事項\概要.png"
+        Dim filepath2 As String = GetExeAppPath() & "/System/画像/注意事項/概要.png"
         Dim img2 As System.Drawing.Image = System.Drawing.Image.FromFile(filepath2)
 
         Instance.PictureBox3.Image = img2
@@ -229,7 +229,7 @@ Partial Public Class ホームソフト解説
         Instance.TextBox77.Text &= vbNewLine
 
         ' This is the same path as in Load, including the two half-width spaces.
-        Dim filepath As String = GetExeAppPath() & "\System\画像\解析\解析  概要.png"
+        Dim filepath As String = GetExeAppPath() & "/System/画像/解析/解析  概要.png"
         Dim img As System.Drawing.Image = System.Drawing.Image.FromFile(filepath)
         Instance.PictureBox1.Image = img
     End Sub
@@ -272,7 +272,7 @@ Partial Public Class ホームソフト解説
         Instance.TextBox77.Text &= vbNewLine
 
         ' This file name uses a full-width space, unlike the overview image.
-        Dim filepath As String = GetExeAppPath() & "\System\画像\解析\解析　フォーム.png"
+        Dim filepath As String = GetExeAppPath() & "/System/画像/解析/解析　フォーム.png"
         Dim img As System.Drawing.Image = System.Drawing.Image.FromFile(filepath)
         Instance.PictureBox1.Image = img
 
@@ -324,7 +324,7 @@ Partial Public Class ホームソフト解説
         Instance.TextBox77.Text &= vbNewLine & "　　　　　　　　　　照ください．"
         Instance.TextBox77.Text &= vbNewLine
 
-        Dim filepath As String = GetExeAppPath() & "\System\画像\解析\解析　フォーム②.png"
+        Dim filepath As String = GetExeAppPath() & "/System/画像/解析/解析　フォーム②.png"
         Dim img As System.Drawing.Image = System.Drawing.Image.FromFile(filepath)
         Instance.PictureBox1.Image = img
 
