@@ -884,12 +884,15 @@ Partial Public Class 解析立体
             strFile3 = GetExeAppPath() & "/User/歯面立体データ/データ５/立体データ３.bmp"
             strFile4 = GetExeAppPath() & "/User/歯面立体データ/データ５/立体データ４.bmp"
         End If
-        ' Image.FromFile keeps the file open for as long as the image exists.
+        ' The boxes get copies and the loaded images are disposed, since Image.FromFile keeps the
+        ' file open for as long as the image exists and 歯面1立体製作 saves into the same files.
         Dim imgl As System.Drawing.Image = Image.FromFile(strFile3)
-        解析立体.Instance.PictureBox3.Image = imgl
+        解析立体.Instance.PictureBox3.Image = New Bitmap(imgl)
+        imgl.Dispose()
 
         Dim img2 As System.Drawing.Image = Image.FromFile(strFile4)
-        解析立体.Instance.PictureBox4.Image = img2
+        解析立体.Instance.PictureBox4.Image = New Bitmap(img2)
+        img2.Dispose()
 
     End Sub
 
