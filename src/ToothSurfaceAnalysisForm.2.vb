@@ -148,7 +148,7 @@ Partial Public Class ToothSurfaceAnalysisForm
         '全歯面算出表示
 
         Dim XSOSY(300) As Double
-        Dim 表示設定 = New 設定表示設定
+        Dim 表示設定 = 設定表示設定.Instance
         Dim jwsy As 設計諸元設計 = New 設計諸元設計
 
 
@@ -396,7 +396,7 @@ Partial Public Class ToothSurfaceAnalysisForm
     Sub LoadToothSurfaceFile()
         Dim ist As String
         Dim XSOSY(300) As Double
-        Dim 表示設定 = New 設定表示設定
+        Dim 表示設定 = 設定表示設定.Instance
         Dim jwsy As 設計諸元設計 = New 設計諸元設計
 
 
