@@ -12,19 +12,28 @@ Public Class 基本諸元設計Tests
     Public Sub 計算_軸間距離と回転比と基準点の位置から傾きとモジュールを解く()
         プログラム起動()
         Dim f = 設計基本諸元設計.Instance
-        f.CheckBox5.Checked = False
-        f.CheckBox4.Checked = True
-        f.TextBox3.Text = "1"   ' ウォーム条数 z1
-        f.TextBox7.Text = "25"  ' 基準点の位置 PV
-        f.TextBox25.Text = "1"  ' 前回の再設定範囲の候補（計算で消える）
-        f.Button1.PerformClick()
+        Try
+            f.CheckBox5.Checked = False
+            f.CheckBox4.Checked = True
+            f.TextBox3.Text = "1"   ' ウォーム条数 z1
+            f.TextBox7.Text = "25"  ' 基準点の位置 PV
+            f.TextBox25.Text = "1"  ' 前回の再設定範囲の候補（計算で消える）
+            f.Button1.PerformClick()
 
-        ' 50 = 25·(1 + 20·cotθ) → cotθ = 0.05
-        Dim th = Math.Atan(1 / 0.05)
-        Assert.Equal("", f.TextBox25.Text)
-        Assert.InRange(CDbl(f.TextBox6.Text), th * 180 / Math.PI - 0.01, th * 180 / Math.PI + 0.01)
-        Assert.InRange(CDbl(f.TextBox8.Text), 2 * 25 * Math.Cos(th) - 0.001, 2 * 25 * Math.Cos(th) + 0.001)
-        Assert.Equal("50", f.TextBox4.Text)
-        Assert.Equal("20", f.TextBox5.Text)
+            ' 50 = 25·(1 + 20·cotθ) → cotθ = 0.05
+            Dim th = Math.Atan(1 / 0.05)
+            Assert.Equal("", f.TextBox25.Text)
+            Assert.InRange(CDbl(f.TextBox6.Text), th * 180 / Math.PI - 0.01, th * 180 / Math.PI + 0.01)
+            Assert.InRange(CDbl(f.TextBox8.Text), 2 * 25 * Math.Cos(th) - 0.001, 2 * 25 * Math.Cos(th) + 0.001)
+            Assert.Equal("50", f.TextBox4.Text)
+            Assert.Equal("20", f.TextBox5.Text)
+        Finally
+            ' 既定の設計（モジュール指定）に戻す
+            f.CheckBox4.Checked = False
+            f.CheckBox5.Checked = True
+            f.TextBox6.Text = "85.68"
+            f.TextBox7.Text = "19.915"
+            f.TextBox8.Text = "3"
+        End Try
     End Sub
 End Class
