@@ -88,11 +88,10 @@ Partial Public Class 解析動画
         gearKind = CInt(P3(11))
         cc8 = P3(23)
         cc9 = P3(24)
-        ' Both density factors come from P3(23): cc9 is built from the already scaled cc8, so
-        ' P3(24) has no effect. Example: P3(23) = 2 gives cc8 = 5 and cc9 = 12.5, so Tx = 500
-        ' and Ty = 625.
+        ' Each density factor is scaled by 2.5. Example: P3(23) = 2 and P3(24) = 1 give cc8 = 5
+        ' and cc9 = 2.5, so Tx = 500 and Ty = 125.
         cc8 = cc8 * 2.5
-        cc9 = cc8 * 2.5
+        cc9 = cc9 * 2.5
         '========================================================
         Dim DS(300) As Double
         DS = 設計諸元設計.Instance.諸元設計()

@@ -12,7 +12,7 @@ Partial Public Class 解析動画
     ''' method returns only after all 60 frames.
     ''' </summary>
     Public Sub 歯面1動画制作()
-        Dim 表示設定 As New 設定表示設定
+        Dim 表示設定 As 設定表示設定 = 設定表示設定.Instance
         Dim 諸元設計フォーム As 設計諸元設計
         諸元設計フォーム = New 設計諸元設計
         ' There is one name per frame. Only the name for the current frame is used when saving.

@@ -557,11 +557,13 @@ Partial Public Class 解析動画
                             Dim 再生速度 = CStr(20 * Instance.TextBox4.Text)
 
 
-                            ' Frame 1. Image.FromFile throws if the file is absent or is not a
-                            ' readable image, and nothing in this method catches it, so playback
-                            ' stops at the first such frame. If none of the five radio buttons was
-                            ' checked, the paths are still Nothing at this point.
-                            Dim myPicture As Image = Image.FromFile(filepath)
+                            ' Frame 1. Each frame is made from a copy of its file read into
+                            ' memory, so no frame file stays open and a new 動画制作 can save over
+                            ' it. Reading throws if the file is absent or is not a readable image,
+                            ' and nothing in this method catches it, so playback stops at the first
+                            ' such frame. If none of the five radio buttons was checked, the paths
+                            ' are still Nothing at this point.
+                            Dim myPicture As Image = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(filepath)))
 
                             ' Each new frame replaces the previous one in PictureBox4. After the
                             ' last pass, frame 60 stays on screen.
@@ -588,7 +590,7 @@ Partial Public Class 解析動画
                             ' Frames 2 to 60 repeat the same load, assign, DoEvents, Refresh and
                             ' Sleep steps in file-number order. These blocks fix the frame count
                             ' at 60, whatever other files are in the folder.
-                            myPicture = Image.FromFile(filepath2)
+                            myPicture = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(filepath2)))
 
                             Instance.PictureBox4.Image = myPicture
                             My.Application.DoEvents()
@@ -596,7 +598,7 @@ Partial Public Class 解析動画
                             System.Threading.Thread.Sleep(1000 / 再生速度)
 
 
-                            myPicture = Image.FromFile(filepath3)
+                            myPicture = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(filepath3)))
 
                             Instance.PictureBox4.Image = myPicture
                             My.Application.DoEvents()
@@ -604,7 +606,7 @@ Partial Public Class 解析動画
                             System.Threading.Thread.Sleep(1000 / 再生速度)
 
 
-                            myPicture = Image.FromFile(filepath4)
+                            myPicture = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(filepath4)))
 
                             Instance.PictureBox4.Image = myPicture
                             My.Application.DoEvents()
@@ -612,7 +614,7 @@ Partial Public Class 解析動画
                             System.Threading.Thread.Sleep(1000 / 再生速度)
 
 
-                            myPicture = Image.FromFile(filepath5)
+                            myPicture = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(filepath5)))
 
                             Instance.PictureBox4.Image = myPicture
                             My.Application.DoEvents()
@@ -620,7 +622,7 @@ Partial Public Class 解析動画
                             System.Threading.Thread.Sleep(1000 / 再生速度)
 
 
-                            myPicture = Image.FromFile(filepath6)
+                            myPicture = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(filepath6)))
 
                             Instance.PictureBox4.Image = myPicture
                             My.Application.DoEvents()
@@ -628,29 +630,14 @@ Partial Public Class 解析動画
                             System.Threading.Thread.Sleep(1000 / 再生速度)
 
 
-                            myPicture = Image.FromFile(filepath7)
+                            myPicture = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(filepath7)))
 
                             Instance.PictureBox4.Image = myPicture
                             My.Application.DoEvents()
                             Instance.PictureBox4.Refresh()
                             System.Threading.Thread.Sleep(1000 / 再生速度)
 
-                            myPicture = Image.FromFile(filepath8)
-
-                            Instance.PictureBox4.Image = myPicture
-                            My.Application.DoEvents()
-                            Instance.PictureBox4.Refresh()
-                            System.Threading.Thread.Sleep(1000 / 再生速度)
-
-
-                            myPicture = Image.FromFile(filepath9)
-
-                            Instance.PictureBox4.Image = myPicture
-                            My.Application.DoEvents()
-                            Instance.PictureBox4.Refresh()
-                            System.Threading.Thread.Sleep(1000 / 再生速度)
-
-                            myPicture = Image.FromFile(filepath10)
+                            myPicture = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(filepath8)))
 
                             Instance.PictureBox4.Image = myPicture
                             My.Application.DoEvents()
@@ -658,7 +645,14 @@ Partial Public Class 解析動画
                             System.Threading.Thread.Sleep(1000 / 再生速度)
 
 
-                            myPicture = Image.FromFile(filepath11)
+                            myPicture = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(filepath9)))
+
+                            Instance.PictureBox4.Image = myPicture
+                            My.Application.DoEvents()
+                            Instance.PictureBox4.Refresh()
+                            System.Threading.Thread.Sleep(1000 / 再生速度)
+
+                            myPicture = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(filepath10)))
 
                             Instance.PictureBox4.Image = myPicture
                             My.Application.DoEvents()
@@ -666,7 +660,7 @@ Partial Public Class 解析動画
                             System.Threading.Thread.Sleep(1000 / 再生速度)
 
 
-                            myPicture = Image.FromFile(filepath12)
+                            myPicture = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(filepath11)))
 
                             Instance.PictureBox4.Image = myPicture
                             My.Application.DoEvents()
@@ -674,7 +668,7 @@ Partial Public Class 解析動画
                             System.Threading.Thread.Sleep(1000 / 再生速度)
 
 
-                            myPicture = Image.FromFile(filepath13)
+                            myPicture = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(filepath12)))
 
                             Instance.PictureBox4.Image = myPicture
                             My.Application.DoEvents()
@@ -682,7 +676,7 @@ Partial Public Class 解析動画
                             System.Threading.Thread.Sleep(1000 / 再生速度)
 
 
-                            myPicture = Image.FromFile(filepath14)
+                            myPicture = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(filepath13)))
 
                             Instance.PictureBox4.Image = myPicture
                             My.Application.DoEvents()
@@ -690,7 +684,7 @@ Partial Public Class 解析動画
                             System.Threading.Thread.Sleep(1000 / 再生速度)
 
 
-                            myPicture = Image.FromFile(filepath15)
+                            myPicture = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(filepath14)))
 
                             Instance.PictureBox4.Image = myPicture
                             My.Application.DoEvents()
@@ -698,14 +692,7 @@ Partial Public Class 解析動画
                             System.Threading.Thread.Sleep(1000 / 再生速度)
 
 
-                            myPicture = Image.FromFile(filepath16)
-
-                            Instance.PictureBox4.Image = myPicture
-                            My.Application.DoEvents()
-                            Instance.PictureBox4.Refresh()
-                            System.Threading.Thread.Sleep(1000 / 再生速度)
-
-                            myPicture = Image.FromFile(filepath17)
+                            myPicture = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(filepath15)))
 
                             Instance.PictureBox4.Image = myPicture
                             My.Application.DoEvents()
@@ -713,7 +700,14 @@ Partial Public Class 解析動画
                             System.Threading.Thread.Sleep(1000 / 再生速度)
 
 
-                            myPicture = Image.FromFile(filepath18)
+                            myPicture = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(filepath16)))
+
+                            Instance.PictureBox4.Image = myPicture
+                            My.Application.DoEvents()
+                            Instance.PictureBox4.Refresh()
+                            System.Threading.Thread.Sleep(1000 / 再生速度)
+
+                            myPicture = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(filepath17)))
 
                             Instance.PictureBox4.Image = myPicture
                             My.Application.DoEvents()
@@ -721,7 +715,7 @@ Partial Public Class 解析動画
                             System.Threading.Thread.Sleep(1000 / 再生速度)
 
 
-                            myPicture = Image.FromFile(filepath19)
+                            myPicture = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(filepath18)))
 
                             Instance.PictureBox4.Image = myPicture
                             My.Application.DoEvents()
@@ -729,7 +723,7 @@ Partial Public Class 解析動画
                             System.Threading.Thread.Sleep(1000 / 再生速度)
 
 
-                            myPicture = Image.FromFile(filepath20)
+                            myPicture = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(filepath19)))
 
                             Instance.PictureBox4.Image = myPicture
                             My.Application.DoEvents()
@@ -737,7 +731,7 @@ Partial Public Class 解析動画
                             System.Threading.Thread.Sleep(1000 / 再生速度)
 
 
-                            myPicture = Image.FromFile(filepath21)
+                            myPicture = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(filepath20)))
 
                             Instance.PictureBox4.Image = myPicture
                             My.Application.DoEvents()
@@ -745,7 +739,7 @@ Partial Public Class 解析動画
                             System.Threading.Thread.Sleep(1000 / 再生速度)
 
 
-                            myPicture = Image.FromFile(filepath22)
+                            myPicture = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(filepath21)))
 
                             Instance.PictureBox4.Image = myPicture
                             My.Application.DoEvents()
@@ -753,14 +747,7 @@ Partial Public Class 解析動画
                             System.Threading.Thread.Sleep(1000 / 再生速度)
 
 
-                            myPicture = Image.FromFile(filepath23)
-
-                            Instance.PictureBox4.Image = myPicture
-                            My.Application.DoEvents()
-                            Instance.PictureBox4.Refresh()
-                            System.Threading.Thread.Sleep(1000 / 再生速度)
-
-                            myPicture = Image.FromFile(filepath24)
+                            myPicture = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(filepath22)))
 
                             Instance.PictureBox4.Image = myPicture
                             My.Application.DoEvents()
@@ -768,7 +755,14 @@ Partial Public Class 解析動画
                             System.Threading.Thread.Sleep(1000 / 再生速度)
 
 
-                            myPicture = Image.FromFile(filepath25)
+                            myPicture = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(filepath23)))
+
+                            Instance.PictureBox4.Image = myPicture
+                            My.Application.DoEvents()
+                            Instance.PictureBox4.Refresh()
+                            System.Threading.Thread.Sleep(1000 / 再生速度)
+
+                            myPicture = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(filepath24)))
 
                             Instance.PictureBox4.Image = myPicture
                             My.Application.DoEvents()
@@ -776,7 +770,7 @@ Partial Public Class 解析動画
                             System.Threading.Thread.Sleep(1000 / 再生速度)
 
 
-                            myPicture = Image.FromFile(filepath26)
+                            myPicture = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(filepath25)))
 
                             Instance.PictureBox4.Image = myPicture
                             My.Application.DoEvents()
@@ -784,7 +778,7 @@ Partial Public Class 解析動画
                             System.Threading.Thread.Sleep(1000 / 再生速度)
 
 
-                            myPicture = Image.FromFile(filepath27)
+                            myPicture = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(filepath26)))
 
                             Instance.PictureBox4.Image = myPicture
                             My.Application.DoEvents()
@@ -792,7 +786,7 @@ Partial Public Class 解析動画
                             System.Threading.Thread.Sleep(1000 / 再生速度)
 
 
-                            myPicture = Image.FromFile(filepath28)
+                            myPicture = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(filepath27)))
 
                             Instance.PictureBox4.Image = myPicture
                             My.Application.DoEvents()
@@ -800,14 +794,7 @@ Partial Public Class 解析動画
                             System.Threading.Thread.Sleep(1000 / 再生速度)
 
 
-                            myPicture = Image.FromFile(filepath29)
-
-                            Instance.PictureBox4.Image = myPicture
-                            My.Application.DoEvents()
-                            Instance.PictureBox4.Refresh()
-                            System.Threading.Thread.Sleep(1000 / 再生速度)
-
-                            myPicture = Image.FromFile(filepath30)
+                            myPicture = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(filepath28)))
 
                             Instance.PictureBox4.Image = myPicture
                             My.Application.DoEvents()
@@ -815,7 +802,14 @@ Partial Public Class 解析動画
                             System.Threading.Thread.Sleep(1000 / 再生速度)
 
 
-                            myPicture = Image.FromFile(filepath31)
+                            myPicture = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(filepath29)))
+
+                            Instance.PictureBox4.Image = myPicture
+                            My.Application.DoEvents()
+                            Instance.PictureBox4.Refresh()
+                            System.Threading.Thread.Sleep(1000 / 再生速度)
+
+                            myPicture = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(filepath30)))
 
                             Instance.PictureBox4.Image = myPicture
                             My.Application.DoEvents()
@@ -823,7 +817,7 @@ Partial Public Class 解析動画
                             System.Threading.Thread.Sleep(1000 / 再生速度)
 
 
-                            myPicture = Image.FromFile(filepath32)
+                            myPicture = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(filepath31)))
 
                             Instance.PictureBox4.Image = myPicture
                             My.Application.DoEvents()
@@ -831,7 +825,7 @@ Partial Public Class 解析動画
                             System.Threading.Thread.Sleep(1000 / 再生速度)
 
 
-                            myPicture = Image.FromFile(filepath33)
+                            myPicture = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(filepath32)))
 
                             Instance.PictureBox4.Image = myPicture
                             My.Application.DoEvents()
@@ -839,7 +833,7 @@ Partial Public Class 解析動画
                             System.Threading.Thread.Sleep(1000 / 再生速度)
 
 
-                            myPicture = Image.FromFile(filepath34)
+                            myPicture = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(filepath33)))
 
                             Instance.PictureBox4.Image = myPicture
                             My.Application.DoEvents()
@@ -847,14 +841,7 @@ Partial Public Class 解析動画
                             System.Threading.Thread.Sleep(1000 / 再生速度)
 
 
-                            myPicture = Image.FromFile(filepath35)
-
-                            Instance.PictureBox4.Image = myPicture
-                            My.Application.DoEvents()
-                            Instance.PictureBox4.Refresh()
-                            System.Threading.Thread.Sleep(1000 / 再生速度)
-
-                            myPicture = Image.FromFile(filepath36)
+                            myPicture = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(filepath34)))
 
                             Instance.PictureBox4.Image = myPicture
                             My.Application.DoEvents()
@@ -862,7 +849,14 @@ Partial Public Class 解析動画
                             System.Threading.Thread.Sleep(1000 / 再生速度)
 
 
-                            myPicture = Image.FromFile(filepath37)
+                            myPicture = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(filepath35)))
+
+                            Instance.PictureBox4.Image = myPicture
+                            My.Application.DoEvents()
+                            Instance.PictureBox4.Refresh()
+                            System.Threading.Thread.Sleep(1000 / 再生速度)
+
+                            myPicture = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(filepath36)))
 
                             Instance.PictureBox4.Image = myPicture
                             My.Application.DoEvents()
@@ -870,7 +864,7 @@ Partial Public Class 解析動画
                             System.Threading.Thread.Sleep(1000 / 再生速度)
 
 
-                            myPicture = Image.FromFile(filepath38)
+                            myPicture = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(filepath37)))
 
                             Instance.PictureBox4.Image = myPicture
                             My.Application.DoEvents()
@@ -878,147 +872,155 @@ Partial Public Class 解析動画
                             System.Threading.Thread.Sleep(1000 / 再生速度)
 
 
-                            myPicture = Image.FromFile(filepath39)
+                            myPicture = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(filepath38)))
 
                             Instance.PictureBox4.Image = myPicture
                             My.Application.DoEvents()
                             Instance.PictureBox4.Refresh()
                             System.Threading.Thread.Sleep(1000 / 再生速度)
 
-                            myPicture = Image.FromFile(filepath40)
+
+                            myPicture = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(filepath39)))
 
                             Instance.PictureBox4.Image = myPicture
                             My.Application.DoEvents()
                             Instance.PictureBox4.Refresh()
                             System.Threading.Thread.Sleep(1000 / 再生速度)
 
-                            myPicture = Image.FromFile(filepath41)
+                            myPicture = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(filepath40)))
 
                             Instance.PictureBox4.Image = myPicture
                             My.Application.DoEvents()
                             Instance.PictureBox4.Refresh()
                             System.Threading.Thread.Sleep(1000 / 再生速度)
 
-                            myPicture = Image.FromFile(filepath42)
+                            myPicture = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(filepath41)))
 
                             Instance.PictureBox4.Image = myPicture
                             My.Application.DoEvents()
                             Instance.PictureBox4.Refresh()
                             System.Threading.Thread.Sleep(1000 / 再生速度)
 
-                            myPicture = Image.FromFile(filepath43)
+                            myPicture = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(filepath42)))
 
                             Instance.PictureBox4.Image = myPicture
                             My.Application.DoEvents()
                             Instance.PictureBox4.Refresh()
                             System.Threading.Thread.Sleep(1000 / 再生速度)
 
-                            myPicture = Image.FromFile(filepath44)
+                            myPicture = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(filepath43)))
 
                             Instance.PictureBox4.Image = myPicture
                             My.Application.DoEvents()
                             Instance.PictureBox4.Refresh()
                             System.Threading.Thread.Sleep(1000 / 再生速度)
 
-                            myPicture = Image.FromFile(filepath45)
+                            myPicture = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(filepath44)))
 
                             Instance.PictureBox4.Image = myPicture
                             My.Application.DoEvents()
                             Instance.PictureBox4.Refresh()
                             System.Threading.Thread.Sleep(1000 / 再生速度)
 
-                            myPicture = Image.FromFile(filepath46)
+                            myPicture = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(filepath45)))
 
                             Instance.PictureBox4.Image = myPicture
                             My.Application.DoEvents()
                             Instance.PictureBox4.Refresh()
                             System.Threading.Thread.Sleep(1000 / 再生速度)
 
-                            myPicture = Image.FromFile(filepath47)
+                            myPicture = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(filepath46)))
 
                             Instance.PictureBox4.Image = myPicture
                             My.Application.DoEvents()
                             Instance.PictureBox4.Refresh()
                             System.Threading.Thread.Sleep(1000 / 再生速度)
 
-                            myPicture = Image.FromFile(filepath48)
+                            myPicture = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(filepath47)))
 
                             Instance.PictureBox4.Image = myPicture
                             My.Application.DoEvents()
                             Instance.PictureBox4.Refresh()
                             System.Threading.Thread.Sleep(1000 / 再生速度)
 
-                            myPicture = Image.FromFile(filepath49)
+                            myPicture = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(filepath48)))
 
                             Instance.PictureBox4.Image = myPicture
                             My.Application.DoEvents()
                             Instance.PictureBox4.Refresh()
                             System.Threading.Thread.Sleep(1000 / 再生速度)
 
-                            myPicture = Image.FromFile(filepath50)
+                            myPicture = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(filepath49)))
 
                             Instance.PictureBox4.Image = myPicture
                             My.Application.DoEvents()
                             Instance.PictureBox4.Refresh()
                             System.Threading.Thread.Sleep(1000 / 再生速度)
 
-                            myPicture = Image.FromFile(filepath51)
+                            myPicture = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(filepath50)))
 
                             Instance.PictureBox4.Image = myPicture
                             My.Application.DoEvents()
                             Instance.PictureBox4.Refresh()
                             System.Threading.Thread.Sleep(1000 / 再生速度)
 
-                            myPicture = Image.FromFile(filepath52)
+                            myPicture = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(filepath51)))
 
                             Instance.PictureBox4.Image = myPicture
                             My.Application.DoEvents()
                             Instance.PictureBox4.Refresh()
                             System.Threading.Thread.Sleep(1000 / 再生速度)
 
-                            myPicture = Image.FromFile(filepath53)
+                            myPicture = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(filepath52)))
 
                             Instance.PictureBox4.Image = myPicture
                             My.Application.DoEvents()
                             Instance.PictureBox4.Refresh()
                             System.Threading.Thread.Sleep(1000 / 再生速度)
 
-                            myPicture = Image.FromFile(filepath54)
+                            myPicture = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(filepath53)))
 
                             Instance.PictureBox4.Image = myPicture
                             My.Application.DoEvents()
                             Instance.PictureBox4.Refresh()
                             System.Threading.Thread.Sleep(1000 / 再生速度)
 
-                            myPicture = Image.FromFile(filepath55)
+                            myPicture = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(filepath54)))
 
                             Instance.PictureBox4.Image = myPicture
                             My.Application.DoEvents()
                             Instance.PictureBox4.Refresh()
                             System.Threading.Thread.Sleep(1000 / 再生速度)
 
-                            myPicture = Image.FromFile(filepath56)
+                            myPicture = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(filepath55)))
 
                             Instance.PictureBox4.Image = myPicture
                             My.Application.DoEvents()
                             Instance.PictureBox4.Refresh()
                             System.Threading.Thread.Sleep(1000 / 再生速度)
 
-                            myPicture = Image.FromFile(filepath57)
+                            myPicture = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(filepath56)))
 
                             Instance.PictureBox4.Image = myPicture
                             My.Application.DoEvents()
                             Instance.PictureBox4.Refresh()
                             System.Threading.Thread.Sleep(1000 / 再生速度)
 
-                            myPicture = Image.FromFile(filepath58)
+                            myPicture = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(filepath57)))
 
                             Instance.PictureBox4.Image = myPicture
                             My.Application.DoEvents()
                             Instance.PictureBox4.Refresh()
                             System.Threading.Thread.Sleep(1000 / 再生速度)
 
-                            myPicture = Image.FromFile(filepath59)
+                            myPicture = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(filepath58)))
+
+                            Instance.PictureBox4.Image = myPicture
+                            My.Application.DoEvents()
+                            Instance.PictureBox4.Refresh()
+                            System.Threading.Thread.Sleep(1000 / 再生速度)
+
+                            myPicture = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(filepath59)))
 
                             Instance.PictureBox4.Image = myPicture
                             My.Application.DoEvents()
@@ -1027,7 +1029,7 @@ Partial Public Class 解析動画
 
                             ' Last frame of a pass. The next pass starts again at frame 1 with no
                             ' pause beyond this frame's Sleep.
-                            myPicture = Image.FromFile(filepath60)
+                            myPicture = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(filepath60)))
 
                             Instance.PictureBox4.Image = myPicture
                             My.Application.DoEvents()
