@@ -155,7 +155,7 @@ Partial Public Class ToothFlankAnalysisForm
     ''' in percent after each tooth.
     ''' </summary>
     Sub 全歯面1表示()
-        Dim leadma1ini As New 設定表示設定
+        Dim leadma1ini As 設定表示設定 = 設定表示設定.Instance
         Dim syogen As New 設計諸元設計
         '歯形U
         Dim XKAMEN(300) As Double            '計算前データの議長
@@ -439,7 +439,7 @@ Partial Public Class ToothFlankAnalysisForm
     ''' </summary>
     Sub 歯面1入力()
 
-        Dim leadma1ini As New 設定表示設定
+        Dim leadma1ini As 設定表示設定 = 設定表示設定.Instance
         Dim syogen As New 設計諸元設計
         Dim XKAMEN(300) As Double
         Dim TH2 As Double            '左ねじり

@@ -309,15 +309,15 @@ Partial Public Class ToothFlankAnalysisForm
             ElseIf 設定歯車設定.Instance.RadioButton35.Checked = True Then
                 捩れ方向 = -1
             End If
-            ' Without the start correction, 始点直径Θ0 stays 0, so TextBox12 is set to 0 for the
-            ' all-flanks run.
+            ' Without the start correction, 始点直径Θ0 stays 0, so TextBox12 is the user's start
+            ' angle for the all-flanks run.
             If 始点補正 = 1 Then
                 始点直径差 = 設計諸元設計.Instance.TextBox14.Text - 中心距離
                 始点直径ΘMZ0_1 = 始点直径差 * Math.Tan(tu)
                 始点直径ΘA0 = (始点直径ΘMZ0_1) / Math.Cos(二面角) / 中心距離
                 始点直径Θ0 = 180 * 始点直径ΘA0 / PI
             End If
-            全体回転数 = 始点直径Θ0
+            全体回転数 = 始点直径Θ0 + Old始点角度
             設定表示設定.Instance.TextBox12.Text = 全体回転数
             If 始点補正 = 1 Then
                 設定表示設定.Instance.RadioButton22.Checked = True
@@ -341,7 +341,7 @@ Partial Public Class ToothFlankAnalysisForm
                 ΘA = 頂 / 中心距離
                 全体回転数2 = 180 * ΘA / PI
                 ' Without the start correction, 始点直径ΘMZ0 stays 0, so only 歯幅ΘY contributes to
-                ' the start angle.
+                ' 始点直径Θ0.
                 If 始点補正 = 1 Then
                     始点直径差 = 設計諸元設計.Instance.TextBox14.Text - 中心距離
                     始点直径ΘMZ0 = 始点直径差 * Math.Tan(tu)
@@ -352,7 +352,8 @@ Partial Public Class ToothFlankAnalysisForm
                 始点直径Θ0 = 180 * 始点直径ΘA0 / PI
                 全体回転数 = -360 * ((PI) / ねじれｒ手前 / 2) / PI + _
                  始点直径Θ0 + _
-                  全体回転数2
+                  全体回転数2 + _
+                   捩れ方向 * Old始点角度
                 設定表示設定.Instance.TextBox12.Text = 全体回転数 'Theta表示
 
                 設定歯車設定.Instance.RadioButton35.Checked = True
