@@ -210,13 +210,14 @@ Public Class 解析立体Ｂ
 
                     If YY11 = YYP Then GoTo Jump51
 
-                    ' The radial window runs from the root radius, widened as in 歯面１立体データ,
-                    ' to the tip radius; the axial window from PF12 to PF11.
+                    ' The radial window runs from the root radius, widened as in 歯面１立体データ
+                    ' about the wheel's reference radius (設計基本諸元設計 TextBox4 - TextBox7), to the
+                    ' tip radius; the axial window from PF12 to PF11.
                     d0Prev = d0
                     dPF0YHPrev = dPF0YH
                     rootSave = rootR
                     ftSave = ft
-                    ft = CDbl(設計基本諸元設計.Instance.TextBox7.Text)
+                    ft = CDbl(設計基本諸元設計.Instance.TextBox4.Text) - CDbl(設計基本諸元設計.Instance.TextBox7.Text)
                     rootR = Sqrt(rootR ^ 2 + ((ft - rootR) / Tan(pai / 2 - zp01)) ^ 2)
                     d0 = 0
                     dPF0YH = 0
