@@ -319,7 +319,6 @@ Public Class 解析接触面等
 
         会 = 会線諸元()
         For 面 = 1 To 2
-            接触面線画(会, 面の点(会線点(会, 会(36)), 面), 面の点(会線点(会, 会(37)), 面), 4)
             For 歯車 = 1 To 2
                 If 歯車 = 1 Then
                     色 = 1
@@ -349,6 +348,8 @@ Public Class 解析接触面等
                     前2 = 端2
                 Next
             Next
+            ' The 会線 goes last, so the contact lines don't hide it.
+            接触面線画(会, 面の点(会線点(会, 会(36)), 面), 面の点(会線点(会, 会(37)), 面), 4)
         Next
     End Sub
 
