@@ -183,38 +183,38 @@ Partial Public Class ToothFlankAnalysisForm
         End If
 
         If 出力先.Count > 0 Then
-            歯面１行出力(出力先, lineNo, 0, "")
-            歯面１行出力(出力先, lineNo, 0, "●【歯面１データ】")
-            歯面１行出力(出力先, lineNo, 0, "")
+            歯面行出力(出力先, lineNo, 0, "")
+            歯面行出力(出力先, lineNo, 0, "●【歯面１データ】")
+            歯面行出力(出力先, lineNo, 0, "")
             If UI = 1 And UV = 1 Then
-                歯面１行出力(出力先, lineNo, 0, "　　　　右ねじれ　　右歯面")
+                歯面行出力(出力先, lineNo, 0, "　　　　右ねじれ　　右歯面")
             End If
             If UI = 1 And UV = -1 Then
-                歯面１行出力(出力先, lineNo, 0, "　　　　右ねじれ　　左歯面")
+                歯面行出力(出力先, lineNo, 0, "　　　　右ねじれ　　左歯面")
             End If
             If UI = 2 And UV = 1 Then
-                歯面１行出力(出力先, lineNo, 0, "　　　　左ねじれ　　右歯面")
+                歯面行出力(出力先, lineNo, 0, "　　　　左ねじれ　　右歯面")
             End If
             If UI = 2 And UV = -1 Then
-                歯面１行出力(出力先, lineNo, 0, "　　　　左ねじれ　　左歯面")
+                歯面行出力(出力先, lineNo, 0, "　　　　左ねじれ　　左歯面")
             End If
-            歯面１行出力(出力先, lineNo, 0, surfaceLabel)
-            歯面１行出力(出力先, lineNo, 0, "")
-            歯面１行出力(出力先, lineNo, 0, "　　　　　　歯車の種類＝", "ウォーム")
-            歯面１行出力(出力先, lineNo, 0, "　　　　　　ピッチ円直径（mm）＝", pitchRadius * 2)
-            歯面１行出力(出力先, lineNo, 0, "　　　　　　歯幅（mm）＝", faceWidth)
-            歯面１行出力(出力先, lineNo, 0, "　　　　　　条数＝", threadCount)
-            歯面１行出力(出力先, lineNo, 0, "　　　　　　進み角（度）＝", (pi / 2 - Math.Abs(helixAngle)) * 180 / pi)
+            歯面行出力(出力先, lineNo, 0, surfaceLabel)
+            歯面行出力(出力先, lineNo, 0, "")
+            歯面行出力(出力先, lineNo, 0, "　　　　　　歯車の種類＝", "ウォーム")
+            歯面行出力(出力先, lineNo, 0, "　　　　　　ピッチ円直径（mm）＝", pitchRadius * 2)
+            歯面行出力(出力先, lineNo, 0, "　　　　　　歯幅（mm）＝", faceWidth)
+            歯面行出力(出力先, lineNo, 0, "　　　　　　条数＝", threadCount)
+            歯面行出力(出力先, lineNo, 0, "　　　　　　進み角（度）＝", (pi / 2 - Math.Abs(helixAngle)) * 180 / pi)
             ' A left flank is shown as pi minus the angle, as in 歯面１動画データ.
             If UV = -1 Then
-                歯面１行出力(出力先, lineNo, 0, "　　　　　　歯直角圧力角（度）＝", (pi - normalPressureAngle) * 180 / pi)
+                歯面行出力(出力先, lineNo, 0, "　　　　　　歯直角圧力角（度）＝", (pi - normalPressureAngle) * 180 / pi)
             Else
-                歯面１行出力(出力先, lineNo, 0, "　　　　　　歯直角圧力角（度）＝", normalPressureAngle * 180 / pi)
+                歯面行出力(出力先, lineNo, 0, "　　　　　　歯直角圧力角（度）＝", normalPressureAngle * 180 / pi)
             End If
-            歯面１行出力(出力先, lineNo, 0, "　　　　　　歯直角モジュール（mm）＝", normalModule)
-            歯面１行出力(出力先, lineNo, 0, "　　　　　　座標系＝", "歯車１の静止座標系（X，Y，Z）mm")
-            歯面１行出力(出力先, lineNo, 0, "　　　　　　出力データ（X1，Y1，Z1）＝", "（X，Y，Z）")
-            歯面１行出力(出力先, lineNo, 0, "")
+            歯面行出力(出力先, lineNo, 0, "　　　　　　歯直角モジュール（mm）＝", normalModule)
+            歯面行出力(出力先, lineNo, 0, "　　　　　　座標系＝", "歯車１の静止座標系（X，Y，Z）mm")
+            歯面行出力(出力先, lineNo, 0, "　　　　　　出力データ（X1，Y1，Z1）＝", "（X，Y，Z）")
+            歯面行出力(出力先, lineNo, 0, "")
         End If
 
         Select Case cc3
@@ -272,9 +272,9 @@ Partial Public Class ToothFlankAnalysisForm
                     curveNo = curveNo + 1
                     pointNo = 0
                     If 出力先.Count > 0 Then
-                        歯面１行出力(出力先, lineNo, 0, "")
-                        歯面１行出力(出力先, lineNo, 0, curveHeading, curveNo)
-                        歯面１行出力(出力先, lineNo, 0, "")
+                        歯面行出力(出力先, lineNo, 0, "")
+                        歯面行出力(出力先, lineNo, 0, curveHeading, curveNo)
+                        歯面行出力(出力先, lineNo, 0, "")
                     End If
 
                     For innerValue = innerStart To innerEnd + innerStep * 0.001 Step innerStep
@@ -440,11 +440,11 @@ Partial Public Class ToothFlankAnalysisForm
                         If 出力先.Count > 0 Then
                             pointNo = pointNo + 1
                             If pointNo = 1 Then
-                                歯面１行出力(出力先, lineNo, 11, curveLabel, curveNo, "曲線上の点No.=", pointNo,
+                                歯面行出力(出力先, lineNo, 11, curveLabel, curveNo, "曲線上の点No.=", pointNo,
                                     "X1＝", Cx, "Y1＝", Cy, "Z1＝", Cz, "X13＝", Ex, "Y13＝", Ey, "Z13＝", Ez)
                                 pointNo = pointNo + 1
                             End If
-                            歯面１行出力(出力先, lineNo, 1, curveLabel, curveNo, "曲線上の点No.=", pointNo,
+                            歯面行出力(出力先, lineNo, 1, curveLabel, curveNo, "曲線上の点No.=", pointNo,
                                 "X1＝", Ax, "Y1＝", Ay, "Z1＝", Az, "X13＝", Dx, "Y13＝", Dy, "Z13＝", Dz)
                         End If
                     Next
@@ -490,9 +490,9 @@ Partial Public Class ToothFlankAnalysisForm
                     curveNo = curveNo + 1
                     pointNo = 0
                     If 出力先.Count > 0 Then
-                        歯面１行出力(出力先, lineNo, 0, "")
-                        歯面１行出力(出力先, lineNo, 0, curveHeading, curveNo)
-                        歯面１行出力(出力先, lineNo, 0, "")
+                        歯面行出力(出力先, lineNo, 0, "")
+                        歯面行出力(出力先, lineNo, 0, curveHeading, curveNo)
+                        歯面行出力(出力先, lineNo, 0, "")
                     End If
 
                     For sweepValue = sweepStart To sweepEnd + sweepStep * 0.001 Step sweepStep
@@ -571,11 +571,11 @@ Partial Public Class ToothFlankAnalysisForm
                         If 出力先.Count > 0 Then
                             pointNo = pointNo + 1
                             If pointNo = 1 Then
-                                歯面１行出力(出力先, lineNo, 11, curveLabel, curveNo, "曲線上の点No.=", pointNo,
+                                歯面行出力(出力先, lineNo, 11, curveLabel, curveNo, "曲線上の点No.=", pointNo,
                                     "X1＝", Px, "Y1＝", Py, "Z1＝", Pz)
                                 pointNo = pointNo + 1
                             End If
-                            歯面１行出力(出力先, lineNo, 1, curveLabel, curveNo, "曲線上の点No.=", pointNo,
+                            歯面行出力(出力先, lineNo, 1, curveLabel, curveNo, "曲線上の点No.=", pointNo,
                                 "X1＝", Qx, "Y1＝", Qy, "Z1＝", Qz)
                         End If
                     Next
@@ -604,19 +604,26 @@ Partial Public Class ToothFlankAnalysisForm
     End Sub
 
     ''' <summary>
-    ''' Appends one 50-field Shift_JIS row to each file: the next row number, "D=", the row code,
-    ''' then the given fields; the rest are empty.
+    ''' One row of the flank data files: row number, "D=", the row code, then the given fields,
+    ''' padded with empty fields to 50 in all, as the readers take fields 0 to 49 of every row.
     ''' </summary>
-    Private Sub 歯面１行出力(ByVal 出力先 As List(Of String), ByRef lineNo As Double, ByVal code As Double, ByVal ParamArray 項目() As Object)
-        lineNo = lineNo + 1
-        Dim buf(49) As String
-        buf(0) = lineNo
-        buf(1) = "D="
-        buf(2) = code
-        For k As Integer = 0 To 項目.Length - 1
-            buf(k + 3) = 項目(k)
+    Friend Shared Function 歯面データ行(ByVal 番号 As Double, ByVal 区分 As Double, ByVal ParamArray 項目() As Object) As String
+        Dim 欄(49) As String
+        欄(0) = 番号
+        欄(1) = "D="
+        欄(2) = 区分
+        For i As Integer = 0 To 項目.Length - 1
+            欄(3 + i) = 項目(i)
         Next
-        Dim SCh As String = String.Join(",", buf)
+        Return String.Join(",", 欄)
+    End Function
+
+    ''' <summary>
+    ''' Appends the next row (歯面データ行) to each file, in Shift_JIS.
+    ''' </summary>
+    Friend Shared Sub 歯面行出力(ByVal 出力先 As List(Of String), ByRef lineNo As Double, ByVal code As Double, ByVal ParamArray 項目() As Object)
+        lineNo = lineNo + 1
+        Dim SCh As String = 歯面データ行(lineNo, code, 項目)
         For Each FN As String In 出力先
             Dim sw As New StreamWriter(FN, True, Encoding.GetEncoding("Shift_JIS"))
             sw.WriteLine(SCh)

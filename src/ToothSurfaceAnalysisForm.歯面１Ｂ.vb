@@ -182,39 +182,39 @@ Partial Public Class ToothSurfaceAnalysisForm
         End If
 
         If 出力先.Count > 0 Then
-            歯面２行出力(出力先, lineNo, 0, "")
-            歯面２行出力(出力先, lineNo, 0, "●【歯面２データ】")
-            歯面２行出力(出力先, lineNo, 0, "")
+            ToothFlankAnalysisForm.歯面行出力(出力先, lineNo, 0, "")
+            ToothFlankAnalysisForm.歯面行出力(出力先, lineNo, 0, "●【歯面２データ】")
+            ToothFlankAnalysisForm.歯面行出力(出力先, lineNo, 0, "")
             If UI = 1 And UV = 1 Then
-                歯面２行出力(出力先, lineNo, 0, "　　　　右ねじれ　　右歯面")
+                ToothFlankAnalysisForm.歯面行出力(出力先, lineNo, 0, "　　　　右ねじれ　　右歯面")
             End If
             If UI = 1 And UV = -1 Then
-                歯面２行出力(出力先, lineNo, 0, "　　　　右ねじれ　　左歯面")
+                ToothFlankAnalysisForm.歯面行出力(出力先, lineNo, 0, "　　　　右ねじれ　　左歯面")
             End If
             If UI = 2 And UV = 1 Then
-                歯面２行出力(出力先, lineNo, 0, "　　　　左ねじれ　　右歯面")
+                ToothFlankAnalysisForm.歯面行出力(出力先, lineNo, 0, "　　　　左ねじれ　　右歯面")
             End If
             If UI = 2 And UV = -1 Then
-                歯面２行出力(出力先, lineNo, 0, "　　　　左ねじれ　　左歯面")
+                ToothFlankAnalysisForm.歯面行出力(出力先, lineNo, 0, "　　　　左ねじれ　　左歯面")
             End If
-            歯面２行出力(出力先, lineNo, 0, surfaceLabel)
-            歯面２行出力(出力先, lineNo, 0, "")
-            歯面２行出力(出力先, lineNo, 0, "　　　　　　歯車の種類＝", "ホイール")
-            歯面２行出力(出力先, lineNo, 0, "　　　　　　ピッチ円直径（mm）＝", pitchRadius * 2)
-            歯面２行出力(出力先, lineNo, 0, "　　　　　　歯幅（mm）＝", faceWidth)
-            歯面２行出力(出力先, lineNo, 0, "　　　　　　歯数＝", teeth)
+            ToothFlankAnalysisForm.歯面行出力(出力先, lineNo, 0, surfaceLabel)
+            ToothFlankAnalysisForm.歯面行出力(出力先, lineNo, 0, "")
+            ToothFlankAnalysisForm.歯面行出力(出力先, lineNo, 0, "　　　　　　歯車の種類＝", "ホイール")
+            ToothFlankAnalysisForm.歯面行出力(出力先, lineNo, 0, "　　　　　　ピッチ円直径（mm）＝", pitchRadius * 2)
+            ToothFlankAnalysisForm.歯面行出力(出力先, lineNo, 0, "　　　　　　歯幅（mm）＝", faceWidth)
+            ToothFlankAnalysisForm.歯面行出力(出力先, lineNo, 0, "　　　　　　歯数＝", teeth)
             ' The wheel's helix angle is slot 14 itself (the worm's lead angle is its complement).
-            歯面２行出力(出力先, lineNo, 0, "　　　　　　ねじれ角（度）＝", Math.Abs(helixAngle) * 180 / pi)
+            ToothFlankAnalysisForm.歯面行出力(出力先, lineNo, 0, "　　　　　　ねじれ角（度）＝", Math.Abs(helixAngle) * 180 / pi)
             ' A left flank is shown as pi minus the angle, as in 歯面１動画データ.
             If UV = -1 Then
-                歯面２行出力(出力先, lineNo, 0, "　　　　　　歯直角圧力角（度）＝", (pi - normalPressureAngle) * 180 / pi)
+                ToothFlankAnalysisForm.歯面行出力(出力先, lineNo, 0, "　　　　　　歯直角圧力角（度）＝", (pi - normalPressureAngle) * 180 / pi)
             Else
-                歯面２行出力(出力先, lineNo, 0, "　　　　　　歯直角圧力角（度）＝", normalPressureAngle * 180 / pi)
+                ToothFlankAnalysisForm.歯面行出力(出力先, lineNo, 0, "　　　　　　歯直角圧力角（度）＝", normalPressureAngle * 180 / pi)
             End If
-            歯面２行出力(出力先, lineNo, 0, "　　　　　　歯直角モジュール（mm）＝", normalModule)
-            歯面２行出力(出力先, lineNo, 0, "　　　　　　座標系＝", "歯車２の静止座標系（X，Y，Z）mm")
-            歯面２行出力(出力先, lineNo, 0, "　　　　　　出力データ（X1，Y1，Z1）＝", "（X，Y，Z）")
-            歯面２行出力(出力先, lineNo, 0, "")
+            ToothFlankAnalysisForm.歯面行出力(出力先, lineNo, 0, "　　　　　　歯直角モジュール（mm）＝", normalModule)
+            ToothFlankAnalysisForm.歯面行出力(出力先, lineNo, 0, "　　　　　　座標系＝", "歯車２の静止座標系（X，Y，Z）mm")
+            ToothFlankAnalysisForm.歯面行出力(出力先, lineNo, 0, "　　　　　　出力データ（X1，Y1，Z1）＝", "（X，Y，Z）")
+            ToothFlankAnalysisForm.歯面行出力(出力先, lineNo, 0, "")
         End If
 
         Select Case cc3
@@ -271,9 +271,9 @@ Partial Public Class ToothSurfaceAnalysisForm
                     curveNo = curveNo + 1
                     pointNo = 0
                     If 出力先.Count > 0 Then
-                        歯面２行出力(出力先, lineNo, 0, "")
-                        歯面２行出力(出力先, lineNo, 0, curveHeading, curveNo)
-                        歯面２行出力(出力先, lineNo, 0, "")
+                        ToothFlankAnalysisForm.歯面行出力(出力先, lineNo, 0, "")
+                        ToothFlankAnalysisForm.歯面行出力(出力先, lineNo, 0, curveHeading, curveNo)
+                        ToothFlankAnalysisForm.歯面行出力(出力先, lineNo, 0, "")
                     End If
 
                     For innerValue = innerStart To innerEnd + innerStep * 0.001 Step innerStep
@@ -414,11 +414,11 @@ Partial Public Class ToothSurfaceAnalysisForm
                         If 出力先.Count > 0 Then
                             pointNo = pointNo + 1
                             If pointNo = 1 Then
-                                歯面２行出力(出力先, lineNo, 11, curveLabel, curveNo, "曲線上の点No.=", pointNo,
+                                ToothFlankAnalysisForm.歯面行出力(出力先, lineNo, 11, curveLabel, curveNo, "曲線上の点No.=", pointNo,
                                     "X1＝", Cx, "Y1＝", Cy, "Z1＝", Cz, "X13＝", Ex, "Y13＝", Ey, "Z13＝", Ez)
                                 pointNo = pointNo + 1
                             End If
-                            歯面２行出力(出力先, lineNo, 1, curveLabel, curveNo, "曲線上の点No.=", pointNo,
+                            ToothFlankAnalysisForm.歯面行出力(出力先, lineNo, 1, curveLabel, curveNo, "曲線上の点No.=", pointNo,
                                 "X1＝", Ax, "Y1＝", Ay, "Z1＝", Az, "X13＝", Dx, "Y13＝", Dy, "Z13＝", Dz)
                         End If
                     Next
@@ -464,9 +464,9 @@ Partial Public Class ToothSurfaceAnalysisForm
                     curveNo = curveNo + 1
                     pointNo = 0
                     If 出力先.Count > 0 Then
-                        歯面２行出力(出力先, lineNo, 0, "")
-                        歯面２行出力(出力先, lineNo, 0, curveHeading, curveNo)
-                        歯面２行出力(出力先, lineNo, 0, "")
+                        ToothFlankAnalysisForm.歯面行出力(出力先, lineNo, 0, "")
+                        ToothFlankAnalysisForm.歯面行出力(出力先, lineNo, 0, curveHeading, curveNo)
+                        ToothFlankAnalysisForm.歯面行出力(出力先, lineNo, 0, "")
                     End If
 
                     For sweepValue = sweepStart To sweepEnd + sweepStep * 0.001 Step sweepStep
@@ -543,11 +543,11 @@ Partial Public Class ToothSurfaceAnalysisForm
                         If 出力先.Count > 0 Then
                             pointNo = pointNo + 1
                             If pointNo = 1 Then
-                                歯面２行出力(出力先, lineNo, 11, curveLabel, curveNo, "曲線上の点No.=", pointNo,
+                                ToothFlankAnalysisForm.歯面行出力(出力先, lineNo, 11, curveLabel, curveNo, "曲線上の点No.=", pointNo,
                                     "X1＝", Px, "Y1＝", Py, "Z1＝", Pz)
                                 pointNo = pointNo + 1
                             End If
-                            歯面２行出力(出力先, lineNo, 1, curveLabel, curveNo, "曲線上の点No.=", pointNo,
+                            ToothFlankAnalysisForm.歯面行出力(出力先, lineNo, 1, curveLabel, curveNo, "曲線上の点No.=", pointNo,
                                 "X1＝", Qx, "Y1＝", Qy, "Z1＝", Qz)
                         End If
                     Next
@@ -573,27 +573,6 @@ Partial Public Class ToothSurfaceAnalysisForm
         If radio22On = 1 Then
             設定表示設定.Instance.RadioButton22.Checked = True
         End If
-    End Sub
-
-    ''' <summary>
-    ''' Appends one 50-field Shift_JIS row to each file: the next row number, "D=", the row code,
-    ''' then the given fields; the rest are empty.
-    ''' </summary>
-    Private Sub 歯面２行出力(ByVal 出力先 As List(Of String), ByRef lineNo As Double, ByVal code As Double, ByVal ParamArray 項目() As Object)
-        lineNo = lineNo + 1
-        Dim buf(49) As String
-        buf(0) = lineNo
-        buf(1) = "D="
-        buf(2) = code
-        For k As Integer = 0 To 項目.Length - 1
-            buf(k + 3) = 項目(k)
-        Next
-        Dim SCh As String = String.Join(",", buf)
-        For Each FN As String In 出力先
-            Dim sw As New StreamWriter(FN, True, Encoding.GetEncoding("Shift_JIS"))
-            sw.WriteLine(SCh)
-            sw.Close()
-        Next
     End Sub
 
 End Class

@@ -152,26 +152,26 @@ Public Class 解析動画Ｂ
                 If UV = -1 Then
                     normalPressureAngle = pi - normalPressureAngle
                 End If
-                lineNo = lineNo + 1 : sw.WriteLine(行(lineNo, 0, "ＷＩウォームギヤ解析ソフト"))
-                lineNo = lineNo + 1 : sw.WriteLine(行(lineNo, 0))
-                lineNo = lineNo + 1 : sw.WriteLine(行(lineNo, 0, "●【歯面２データ】"))
-                lineNo = lineNo + 1 : sw.WriteLine(行(lineNo, 0))
+                lineNo = lineNo + 1 : sw.WriteLine(ToothFlankAnalysisForm.歯面データ行(lineNo, 0, "ＷＩウォームギヤ解析ソフト"))
+                lineNo = lineNo + 1 : sw.WriteLine(ToothFlankAnalysisForm.歯面データ行(lineNo, 0))
+                lineNo = lineNo + 1 : sw.WriteLine(ToothFlankAnalysisForm.歯面データ行(lineNo, 0, "●【歯面２データ】"))
+                lineNo = lineNo + 1 : sw.WriteLine(ToothFlankAnalysisForm.歯面データ行(lineNo, 0))
                 lineNo = lineNo + 1
-                If UI = 1 And UV = 1 Then sw.WriteLine(行(lineNo, 0, "　　　　右ねじれ　　右歯面"))
-                If UI = 1 And UV = -1 Then sw.WriteLine(行(lineNo, 0, "　　　　右ねじれ　　左歯面"))
-                If UI = 2 And UV = 1 Then sw.WriteLine(行(lineNo, 0, "　　　　左ねじれ　　右歯面"))
-                If UI = 2 And UV = -1 Then sw.WriteLine(行(lineNo, 0, "　　　　左ねじれ　　左歯面"))
-                lineNo = lineNo + 1 : sw.WriteLine(行(lineNo, 0, "　　　　歯面母線の線織面　　面表示－方法１　　変数A"))
-                lineNo = lineNo + 1 : sw.WriteLine(行(lineNo, 0))
-                lineNo = lineNo + 1 : sw.WriteLine(行(lineNo, 0, "　　　　　　歯車の種類＝", "ホイール"))
-                lineNo = lineNo + 1 : sw.WriteLine(行(lineNo, 0, "　　　　　　ピッチ円直径（mm）＝", pitchRadius * 2))
-                lineNo = lineNo + 1 : sw.WriteLine(行(lineNo, 0, "　　　　　　歯幅（mm）＝", faceWidth))
-                lineNo = lineNo + 1 : sw.WriteLine(行(lineNo, 0, "　　　　　　歯数＝", threadCount))
-                lineNo = lineNo + 1 : sw.WriteLine(行(lineNo, 0, "　　　　　　歯直角圧力角（度）＝", normalPressureAngle * 180 / pi))
-                lineNo = lineNo + 1 : sw.WriteLine(行(lineNo, 0, "　　　　　　歯直角モジュール（mm）＝", normalModule))
-                lineNo = lineNo + 1 : sw.WriteLine(行(lineNo, 0, "　　　　　　座標系＝", "歯車２の静止座標系（X，Y，Z）mm"))
-                lineNo = lineNo + 1 : sw.WriteLine(行(lineNo, 0, "　　　　　　出力データ（X1，Y1，Z1）＝", "（X，Y，Z）"))
-                lineNo = lineNo + 1 : sw.WriteLine(行(lineNo, 0))
+                If UI = 1 And UV = 1 Then sw.WriteLine(ToothFlankAnalysisForm.歯面データ行(lineNo, 0, "　　　　右ねじれ　　右歯面"))
+                If UI = 1 And UV = -1 Then sw.WriteLine(ToothFlankAnalysisForm.歯面データ行(lineNo, 0, "　　　　右ねじれ　　左歯面"))
+                If UI = 2 And UV = 1 Then sw.WriteLine(ToothFlankAnalysisForm.歯面データ行(lineNo, 0, "　　　　左ねじれ　　右歯面"))
+                If UI = 2 And UV = -1 Then sw.WriteLine(ToothFlankAnalysisForm.歯面データ行(lineNo, 0, "　　　　左ねじれ　　左歯面"))
+                lineNo = lineNo + 1 : sw.WriteLine(ToothFlankAnalysisForm.歯面データ行(lineNo, 0, "　　　　歯面母線の線織面　　面表示－方法１　　変数A"))
+                lineNo = lineNo + 1 : sw.WriteLine(ToothFlankAnalysisForm.歯面データ行(lineNo, 0))
+                lineNo = lineNo + 1 : sw.WriteLine(ToothFlankAnalysisForm.歯面データ行(lineNo, 0, "　　　　　　歯車の種類＝", "ホイール"))
+                lineNo = lineNo + 1 : sw.WriteLine(ToothFlankAnalysisForm.歯面データ行(lineNo, 0, "　　　　　　ピッチ円直径（mm）＝", pitchRadius * 2))
+                lineNo = lineNo + 1 : sw.WriteLine(ToothFlankAnalysisForm.歯面データ行(lineNo, 0, "　　　　　　歯幅（mm）＝", faceWidth))
+                lineNo = lineNo + 1 : sw.WriteLine(ToothFlankAnalysisForm.歯面データ行(lineNo, 0, "　　　　　　歯数＝", threadCount))
+                lineNo = lineNo + 1 : sw.WriteLine(ToothFlankAnalysisForm.歯面データ行(lineNo, 0, "　　　　　　歯直角圧力角（度）＝", normalPressureAngle * 180 / pi))
+                lineNo = lineNo + 1 : sw.WriteLine(ToothFlankAnalysisForm.歯面データ行(lineNo, 0, "　　　　　　歯直角モジュール（mm）＝", normalModule))
+                lineNo = lineNo + 1 : sw.WriteLine(ToothFlankAnalysisForm.歯面データ行(lineNo, 0, "　　　　　　座標系＝", "歯車２の静止座標系（X，Y，Z）mm"))
+                lineNo = lineNo + 1 : sw.WriteLine(ToothFlankAnalysisForm.歯面データ行(lineNo, 0, "　　　　　　出力データ（X1，Y1，Z1）＝", "（X，Y，Z）"))
+                lineNo = lineNo + 1 : sw.WriteLine(ToothFlankAnalysisForm.歯面データ行(lineNo, 0))
         End Select
         sw.Close()
 
@@ -181,9 +181,9 @@ Public Class 解析動画Ｂ
                     curveNo = curveNo + 1
                     pointNo = 0
                     Dim SW2 As New StreamWriter(FN, True, PID)
-                    lineNo = lineNo + 1 : SW2.WriteLine(行(lineNo, 0))
-                    lineNo = lineNo + 1 : SW2.WriteLine(行(lineNo, 0, "【歯面母線No.】", curveNo))
-                    lineNo = lineNo + 1 : SW2.WriteLine(行(lineNo, 0))
+                    lineNo = lineNo + 1 : SW2.WriteLine(ToothFlankAnalysisForm.歯面データ行(lineNo, 0))
+                    lineNo = lineNo + 1 : SW2.WriteLine(ToothFlankAnalysisForm.歯面データ行(lineNo, 0, "【歯面母線No.】", curveNo))
+                    lineNo = lineNo + 1 : SW2.WriteLine(ToothFlankAnalysisForm.歯面データ行(lineNo, 0))
                     SW2.Close()
             End Select
 
@@ -308,11 +308,11 @@ Public Class 解析動画Ｂ
                         pointNo = pointNo + 1
                         If pointNo = 1 Then
                             lineNo = lineNo + 1
-                            SW1.WriteLine(行(lineNo, 11, curveLabel, curveNo, "曲線上の点No.=", pointNo, "X1＝", Cx, "Y1＝", Cy, "Z1＝", Cz, "X13＝", Ex, "Y13＝", Ey, "Z13＝", Ez))
+                            SW1.WriteLine(ToothFlankAnalysisForm.歯面データ行(lineNo, 11, curveLabel, curveNo, "曲線上の点No.=", pointNo, "X1＝", Cx, "Y1＝", Cy, "Z1＝", Cz, "X13＝", Ex, "Y13＝", Ey, "Z13＝", Ez))
                             pointNo = pointNo + 1
                         End If
                         lineNo = lineNo + 1
-                        SW1.WriteLine(行(lineNo, 1, curveLabel, curveNo, "曲線上の点No.=", pointNo, "X1＝", Ax, "Y1＝", Ay, "Z1＝", Az, "X13＝", Dx, "Y13＝", Dy, "Z13＝", Dz))
+                        SW1.WriteLine(ToothFlankAnalysisForm.歯面データ行(lineNo, 1, curveLabel, curveNo, "曲線上の点No.=", pointNo, "X1＝", Ax, "Y1＝", Ay, "Z1＝", Az, "X13＝", Dx, "Y13＝", Dy, "Z13＝", Dz))
                         SW1.Close()
                 End Select
             Next
@@ -369,8 +369,8 @@ Public Class 解析動画Ｂ
                     curveNo = curveNo + 1
                     pointNo = 0
                     Dim SW3 As New StreamWriter(FN, True, PID)
-                    lineNo2 = lineNo2 + 1 : SW3.WriteLine(行(lineNo2, 0))
-                    lineNo2 = lineNo2 + 1 : SW3.WriteLine(行(lineNo2, 0))
+                    lineNo2 = lineNo2 + 1 : SW3.WriteLine(ToothFlankAnalysisForm.歯面データ行(lineNo2, 0))
+                    lineNo2 = lineNo2 + 1 : SW3.WriteLine(ToothFlankAnalysisForm.歯面データ行(lineNo2, 0))
                     SW3.Close()
             End Select
 
@@ -449,11 +449,11 @@ Public Class 解析動画Ｂ
                         pointNo = pointNo + 1
                         If pointNo = 1 Then
                             lineNo2 = lineNo2 + 1
-                            SW4.WriteLine(行(lineNo2, 11, curveLabel2, curveNo, "曲線上の点No.=", pointNo, "X1＝", Px, "Y1＝", Py, "Z1＝", Pz))
+                            SW4.WriteLine(ToothFlankAnalysisForm.歯面データ行(lineNo2, 11, curveLabel2, curveNo, "曲線上の点No.=", pointNo, "X1＝", Px, "Y1＝", Py, "Z1＝", Pz))
                             pointNo = pointNo + 1
                         End If
                         lineNo2 = lineNo2 + 1
-                        SW4.WriteLine(行(lineNo2, 1, curveLabel2, curveNo, "曲線上の点No.=", pointNo, "X1＝", Qx, "Y1＝", Qy, "Z1＝", Qz))
+                        SW4.WriteLine(ToothFlankAnalysisForm.歯面データ行(lineNo2, 1, curveLabel2, curveNo, "曲線上の点No.=", pointNo, "X1＝", Qx, "Y1＝", Qy, "Z1＝", Qz))
                         SW4.Close()
                 End Select
             Next
@@ -463,9 +463,9 @@ Public Class 解析動画Ｂ
         Select Case outputMode
             Case 1, 40
                 Dim SW5 As New StreamWriter(FN, True, PID)
-                lineNo2 = lineNo2 + 1 : SW5.WriteLine(行(lineNo2, 0))
-                lineNo2 = lineNo2 + 1 : SW5.WriteLine(行(lineNo2, 9, "●終了"))
-                lineNo2 = lineNo2 + 1 : SW5.WriteLine(行(lineNo2, 0))
+                lineNo2 = lineNo2 + 1 : SW5.WriteLine(ToothFlankAnalysisForm.歯面データ行(lineNo2, 0))
+                lineNo2 = lineNo2 + 1 : SW5.WriteLine(ToothFlankAnalysisForm.歯面データ行(lineNo2, 9, "●終了"))
+                lineNo2 = lineNo2 + 1 : SW5.WriteLine(ToothFlankAnalysisForm.歯面データ行(lineNo2, 0))
                 SW5.Close()
         End Select
 
@@ -480,21 +480,6 @@ Public Class 解析動画Ｂ
         If wasRadio16 = -1 Then 設定表示設定.Instance.RadioButton16.Checked = True
         If radio22On = 1 Then 設定表示設定.Instance.RadioButton22.Checked = True
     End Sub
-
-    ''' <summary>
-    ''' One data row: row number, "D=", the row code, then the given fields, padded with empty
-    ''' fields to 50 in all, as 動画再生 reads fields 0 to 49 of every row.
-    ''' </summary>
-    Private Function 行(ByVal 番号 As Double, ByVal 区分 As Double, ByVal ParamArray 項目() As Object) As String
-        Dim 欄(49) As String
-        欄(0) = 番号
-        欄(1) = "D="
-        欄(2) = 区分
-        For i As Integer = 0 To 項目.Length - 1
-            欄(3 + i) = 項目(i)
-        Next
-        Return String.Join(",", 欄)
-    End Function
 
     ''' <summary>
     ''' Draws one wheel segment into 解析動画.Instance.PictureBox4. The points (slots 0-2 and 3-5,

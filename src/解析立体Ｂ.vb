@@ -145,29 +145,29 @@ Public Class 解析立体Ｂ
             sw = New StreamWriter(filename1, False, enc1)
             If cc = 42 Then
                 lineNo = 0
-                lineNo = lineNo + 1 : sw.WriteLine(データ行(lineNo, 0, "ＷＩウォームギヤ解析ソフト"))
-                lineNo = lineNo + 1 : sw.WriteLine(データ行(lineNo, 0))
-                lineNo = lineNo + 1 : sw.WriteLine(データ行(lineNo, 0, "●【歯面２データ】"))
-                lineNo = lineNo + 1 : sw.WriteLine(データ行(lineNo, 0))
+                lineNo = lineNo + 1 : sw.WriteLine(ToothFlankAnalysisForm.歯面データ行(lineNo, 0, "ＷＩウォームギヤ解析ソフト"))
+                lineNo = lineNo + 1 : sw.WriteLine(ToothFlankAnalysisForm.歯面データ行(lineNo, 0))
+                lineNo = lineNo + 1 : sw.WriteLine(ToothFlankAnalysisForm.歯面データ行(lineNo, 0, "●【歯面２データ】"))
+                lineNo = lineNo + 1 : sw.WriteLine(ToothFlankAnalysisForm.歯面データ行(lineNo, 0))
                 lineNo = lineNo + 1
-                If dc = 1 And da = 1 Then sw.WriteLine(データ行(lineNo, 0, "　　　　右ねじれ　　右歯面"))
-                If dc = 1 And da = -1 Then sw.WriteLine(データ行(lineNo, 0, "　　　　右ねじれ　　左歯面"))
-                If dc = 2 And da = 1 Then sw.WriteLine(データ行(lineNo, 0, "　　　　左ねじれ　　右歯面"))
-                If dc = 2 And da = -1 Then sw.WriteLine(データ行(lineNo, 0, "　　　　左ねじれ　　左歯面"))
-                lineNo = lineNo + 1 : sw.WriteLine(データ行(lineNo, 0, "　　　　歯面母線の線織面　　面表示－方法１　　変数A"))
-                lineNo = lineNo + 1 : sw.WriteLine(データ行(lineNo, 0))
-                lineNo = lineNo + 1 : sw.WriteLine(データ行(lineNo, 0, "　　　　　　歯車の種類＝", "ホイール"))
-                lineNo = lineNo + 1 : sw.WriteLine(データ行(lineNo, 0, "　　　　　　ピッチ円直径（mm）＝", CStr(ft * 2)))
-                lineNo = lineNo + 1 : sw.WriteLine(データ行(lineNo, 0, "　　　　　　歯幅（mm）＝", CStr(ab)))
-                lineNo = lineNo + 1 : sw.WriteLine(データ行(lineNo, 0, "　　　　　　歯数＝", CStr(ca)))
-                lineNo = lineNo + 1 : sw.WriteLine(データ行(lineNo, 0, "　　　　　　進み角（度）＝", CStr((pai / 2 - Abs(ig)) * 180 / pai)))
+                If dc = 1 And da = 1 Then sw.WriteLine(ToothFlankAnalysisForm.歯面データ行(lineNo, 0, "　　　　右ねじれ　　右歯面"))
+                If dc = 1 And da = -1 Then sw.WriteLine(ToothFlankAnalysisForm.歯面データ行(lineNo, 0, "　　　　右ねじれ　　左歯面"))
+                If dc = 2 And da = 1 Then sw.WriteLine(ToothFlankAnalysisForm.歯面データ行(lineNo, 0, "　　　　左ねじれ　　右歯面"))
+                If dc = 2 And da = -1 Then sw.WriteLine(ToothFlankAnalysisForm.歯面データ行(lineNo, 0, "　　　　左ねじれ　　左歯面"))
+                lineNo = lineNo + 1 : sw.WriteLine(ToothFlankAnalysisForm.歯面データ行(lineNo, 0, "　　　　歯面母線の線織面　　面表示－方法１　　変数A"))
+                lineNo = lineNo + 1 : sw.WriteLine(ToothFlankAnalysisForm.歯面データ行(lineNo, 0))
+                lineNo = lineNo + 1 : sw.WriteLine(ToothFlankAnalysisForm.歯面データ行(lineNo, 0, "　　　　　　歯車の種類＝", "ホイール"))
+                lineNo = lineNo + 1 : sw.WriteLine(ToothFlankAnalysisForm.歯面データ行(lineNo, 0, "　　　　　　ピッチ円直径（mm）＝", CStr(ft * 2)))
+                lineNo = lineNo + 1 : sw.WriteLine(ToothFlankAnalysisForm.歯面データ行(lineNo, 0, "　　　　　　歯幅（mm）＝", CStr(ab)))
+                lineNo = lineNo + 1 : sw.WriteLine(ToothFlankAnalysisForm.歯面データ行(lineNo, 0, "　　　　　　歯数＝", CStr(ca)))
+                lineNo = lineNo + 1 : sw.WriteLine(ToothFlankAnalysisForm.歯面データ行(lineNo, 0, "　　　　　　進み角（度）＝", CStr((pai / 2 - Abs(ig)) * 180 / pai)))
                 ' As in 歯面１立体データ, b is flipped for a left flank on every pass.
                 If da = -1 Then b = pai - b
-                lineNo = lineNo + 1 : sw.WriteLine(データ行(lineNo, 0, "　　　　　　歯直角圧力角（度）＝", CStr(b * 180 / pai)))
-                lineNo = lineNo + 1 : sw.WriteLine(データ行(lineNo, 0, "　　　　　　歯直角モジュール（mm）＝", CStr(modn)))
-                lineNo = lineNo + 1 : sw.WriteLine(データ行(lineNo, 0, "　　　　　　座標系＝", "歯車２の静止座標系（X，Y，Z）mm"))
-                lineNo = lineNo + 1 : sw.WriteLine(データ行(lineNo, 0, "　　　　　　出力データ（X2，Y2，Z2）＝", "（X，Y，Z）"))
-                lineNo = lineNo + 1 : sw.WriteLine(データ行(lineNo, 0))
+                lineNo = lineNo + 1 : sw.WriteLine(ToothFlankAnalysisForm.歯面データ行(lineNo, 0, "　　　　　　歯直角圧力角（度）＝", CStr(b * 180 / pai)))
+                lineNo = lineNo + 1 : sw.WriteLine(ToothFlankAnalysisForm.歯面データ行(lineNo, 0, "　　　　　　歯直角モジュール（mm）＝", CStr(modn)))
+                lineNo = lineNo + 1 : sw.WriteLine(ToothFlankAnalysisForm.歯面データ行(lineNo, 0, "　　　　　　座標系＝", "歯車２の静止座標系（X，Y，Z）mm"))
+                lineNo = lineNo + 1 : sw.WriteLine(ToothFlankAnalysisForm.歯面データ行(lineNo, 0, "　　　　　　出力データ（X2，Y2，Z2）＝", "（X，Y，Z）"))
+                lineNo = lineNo + 1 : sw.WriteLine(ToothFlankAnalysisForm.歯面データ行(lineNo, 0))
             End If
             sw.Close()
             calcBase(1) = b
@@ -177,9 +177,9 @@ Public Class 解析立体Ｂ
                     sw = New StreamWriter(filename1, True, enc1)
                     curveNo = curveNo + 1
                     pointNo = 0
-                    lineNo = lineNo + 1 : sw.WriteLine(データ行(lineNo, 0))
-                    lineNo = lineNo + 1 : sw.WriteLine(データ行(lineNo, 0, "【歯面母線No.】", CStr(curveNo)))
-                    lineNo = lineNo + 1 : sw.WriteLine(データ行(lineNo, 0))
+                    lineNo = lineNo + 1 : sw.WriteLine(ToothFlankAnalysisForm.歯面データ行(lineNo, 0))
+                    lineNo = lineNo + 1 : sw.WriteLine(ToothFlankAnalysisForm.歯面データ行(lineNo, 0, "【歯面母線No.】", CStr(curveNo)))
+                    lineNo = lineNo + 1 : sw.WriteLine(ToothFlankAnalysisForm.歯面データ行(lineNo, 0))
                     sw.Close()
                 End If
 
@@ -260,12 +260,12 @@ Public Class 解析立体Ｂ
                         pointNo = pointNo + 1
                         If pointNo = 1 Then
                             lineNo = lineNo + 1
-                            sw.WriteLine(データ行(lineNo, 11, "歯面母線No.=", CStr(curveNo), "曲線上の点No.=", CStr(pointNo),
+                            sw.WriteLine(ToothFlankAnalysisForm.歯面データ行(lineNo, 11, "歯面母線No.=", CStr(curveNo), "曲線上の点No.=", CStr(pointNo),
                                 "X2＝", CStr(XAB), "Y2＝", CStr(YAB), "Z2＝", CStr(ZAB), "X23＝", CStr(XBC), "Y23＝", CStr(YBC), "Z23＝", CStr(ZBC)))
                             pointNo = pointNo + 1
                         End If
                         lineNo = lineNo + 1
-                        sw.WriteLine(データ行(lineNo, 1, "歯面母線No.=", CStr(curveNo), "曲線上の点No.=", CStr(pointNo),
+                        sw.WriteLine(ToothFlankAnalysisForm.歯面データ行(lineNo, 1, "歯面母線No.=", CStr(curveNo), "曲線上の点No.=", CStr(pointNo),
                             "X2＝", CStr(XCD), "Y2＝", CStr(YCD), "Z2＝", CStr(ZCD), "X23＝", CStr(XAD), "Y23＝", CStr(YAD), "Z23＝", CStr(ZAD)))
                         sw.Close()
                     End If
@@ -329,9 +329,9 @@ Jump51:
                     sw = New StreamWriter(filename1, True, enc1)
                     curveNo2 = curveNo2 + 1
                     pointNo2 = 0
-                    lineNo = lineNo + 1 : sw.WriteLine(データ行(lineNo, 0))
+                    lineNo = lineNo + 1 : sw.WriteLine(ToothFlankAnalysisForm.歯面データ行(lineNo, 0))
                     lineNo = lineNo + 1
-                    lineNo = lineNo + 1 : sw.WriteLine(データ行(lineNo, 0))
+                    lineNo = lineNo + 1 : sw.WriteLine(ToothFlankAnalysisForm.歯面データ行(lineNo, 0))
                     sw.Close()
                 End If
 
@@ -371,12 +371,12 @@ Jump51:
                         pointNo2 = pointNo2 + 1
                         If pointNo2 = 1 Then
                             lineNo = lineNo + 1
-                            sw.WriteLine(データ行(lineNo, 11, sd2, CStr(curveNo2), "曲線上の点No.=", CStr(pointNo2),
+                            sw.WriteLine(ToothFlankAnalysisForm.歯面データ行(lineNo, 11, sd2, CStr(curveNo2), "曲線上の点No.=", CStr(pointNo2),
                                 "X2＝", CStr(XPrev2), "Y2＝", CStr(YPrev2), "Z2＝", CStr(ZPrev2)))
                             pointNo2 = pointNo2 + 1
                         End If
                         lineNo = lineNo + 1
-                        sw.WriteLine(データ行(lineNo, 1, sd2, CStr(curveNo2), "曲線上の点No.=", CStr(pointNo2),
+                        sw.WriteLine(ToothFlankAnalysisForm.歯面データ行(lineNo, 1, sd2, CStr(curveNo2), "曲線上の点No.=", CStr(pointNo2),
                             "X2＝", CStr(XCur2), "Y2＝", CStr(YCur2), "Z2＝", CStr(ZCur2)))
                         sw.Close()
                     End If
@@ -388,9 +388,9 @@ Jump52:
 
             If cc = 42 Then
                 sw = New StreamWriter(filename1, True, enc1)
-                lineNo = lineNo + 1 : sw.WriteLine(データ行(lineNo, 0))
-                lineNo = lineNo + 1 : sw.WriteLine(データ行(lineNo, 9, "●終了"))
-                lineNo = lineNo + 1 : sw.WriteLine(データ行(lineNo, 0))
+                lineNo = lineNo + 1 : sw.WriteLine(ToothFlankAnalysisForm.歯面データ行(lineNo, 0))
+                lineNo = lineNo + 1 : sw.WriteLine(ToothFlankAnalysisForm.歯面データ行(lineNo, 9, "●終了"))
+                lineNo = lineNo + 1 : sw.WriteLine(ToothFlankAnalysisForm.歯面データ行(lineNo, 0))
                 sw.Close()
             End If
 
@@ -421,21 +421,6 @@ Jump52:
         If DetailSettingsForm.Instance.RadioButton8.Checked = True Then filename1 = 解析立体.GetExeAppPath() & "\User\歯面立体データ\データ４\" & 名前
         If DetailSettingsForm.Instance.RadioButton7.Checked = True Then filename1 = 解析立体.GetExeAppPath() & "\User\歯面立体データ\データ５\" & 名前
         Return filename1
-    End Function
-
-    ''' <summary>
-    ''' One row of the data files: row number, "D=", the row code, then the given fields, with empty
-    ''' fields up to 50 in all.
-    ''' </summary>
-    Private Function データ行(ByVal lineNo As Double, ByVal code As Integer, ByVal ParamArray fields() As String) As String
-        Dim row(49) As String
-        row(0) = CStr(lineNo)
-        row(1) = "D="
-        row(2) = CStr(code)
-        For i As Integer = 3 To 49
-            If i - 3 < fields.Length Then row(i) = fields(i - 3) Else row(i) = ""
-        Next
-        Return String.Join(",", row)
     End Function
 
     ''' <summary>
