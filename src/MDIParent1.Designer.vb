@@ -347,6 +347,7 @@ Partial Class MDIParent1
         Me.Controls.Add(Me.StatusStrip)
         Me.Cursor = System.Windows.Forms.Cursors.Default
         Me.IsMdiContainer = True
+        Me.MainMenuStrip = Me.MenuStrip
         Me.Name = "MDIParent1"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.Manual
         Me.Text = "Screw gear"
