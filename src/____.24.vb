@@ -1143,12 +1143,10 @@ Public Class 設計諸元表示
         丸め値 = ウォーム基礎ねじれ角
         丸め値 *= 丸め倍率
         丸め整数 = Int(丸め値)
-        ' γb1 = 90 − βb1 is taken from the signed, rounded angle before the Math.Abs below.
-        ' For a negative βb1, the shown γb1 exceeds 90.
         If 丸め値 - 丸め整数 > 0.5 Then 丸め整数 += 1
         丸め値 = 丸め整数 / 丸め倍率
         ウォーム基礎ねじれ角 = 丸め値
-        ウォーム基礎進み角 = 90 - ウォーム基礎ねじれ角
+        ウォーム基礎進み角 = 90 - Math.Abs(ウォーム基礎ねじれ角)
         ホイール基礎平面角 = ホイール基礎平面角rad * (180 / 円周率)
         丸め値 = ホイール基礎平面角
         丸め値 *= 丸め倍率
