@@ -585,6 +585,11 @@ Partial Public Class ToothFlankAnalysisForm
                 Next
 
         End Select
+        ' 図解析図.Refresh does not repaint the picture boxes inside the group boxes under Mono.
+        図解析図.Instance.PictureBox1.Refresh()
+        図解析図.Instance.PictureBox2.Refresh()
+        図解析図.Instance.PictureBox3.Refresh()
+        図解析図.Instance.PictureBox4.Refresh()
 
         DetailSettingsForm.Instance.TextBox13.Text = lineNo
 
