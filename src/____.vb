@@ -122,7 +122,7 @@ Partial Public Class 図解析図
     ''' <summary>
     ''' Default page settings handed to PrintDocument2 before each preview.
     ''' </summary>
-    Private PageSetting As System.Drawing.Printing.PageSettings
+    Private PageSetting As New System.Drawing.Printing.PageSettings
 
     ''' <summary>
     ''' Shared single window; every caller goes through Instance, so all handlers act on the same
@@ -647,6 +647,12 @@ Partial Public Class 図解析図
         PrintDocument2.DefaultPageSettings = PageSetting
         PrintPreviewDialog2.Document = PrintDocument2
         PrintPreviewDialog2.ShowDialog()
+    End Sub
+
+    ' Mono leaves the preview's print controller on the document, so a later 印刷 would print
+    ' nothing; the standard controller sends it to the printer again.
+    Private Sub PrintPreviewDialog2_FormClosed(sender As Object, e As FormClosedEventArgs) Handles PrintPreviewDialog2.FormClosed
+        PrintDocument2.PrintController = New Printing.StandardPrintController()
     End Sub
     ''' <summary>
     ''' Copy buttons put the canvas of one view on the clipboard. True keeps the data on the

@@ -76,7 +76,7 @@ Partial Public Class 設計諸元設計
     ''' report before each print or preview.
     ''' </summary>
     Private StrPrint As String
-    Private PageSetting As System.Drawing.Printing.PageSettings   'ページ設定項目(1)
+    Private PageSetting As New System.Drawing.Printing.PageSettings   'ページ設定項目(1)
 
     Public Sub New()
         'デザイナでフォームを作成する場合、この呼び出しは 
@@ -257,6 +257,12 @@ Partial Public Class 設計諸元設計
         'プレビューダイアログを表示する
         PrintPreviewDialog4.ShowDialog()
 
+    End Sub
+
+    ' Mono leaves the preview's print controller on the document, so a later 印刷 would print
+    ' nothing; the standard controller sends it to the printer again.
+    Private Sub PrintPreviewDialog4_FormClosed(sender As Object, e As FormClosedEventArgs) Handles PrintPreviewDialog4.FormClosed
+        PrintDocument4.PrintController = New Printing.StandardPrintController()
     End Sub
 
     Private Sub Button7_Click(sender As Object, e As EventArgs) Handles Button7.Click

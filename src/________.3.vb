@@ -221,7 +221,7 @@ Partial Public Class 設計基本諸元設計
 
     Private Shared _instance As 設計基本諸元設計
     Private StrPrint As String
-    Private PageSetting As System.Drawing.Printing.PageSettings   'ページ設定項目(1)
+    Private PageSetting As New System.Drawing.Printing.PageSettings   'ページ設定項目(1)
 
     Public Sub New()
         'デザイナでフォームを作成する場合、この呼び出しは 
@@ -566,6 +566,12 @@ Partial Public Class 設計基本諸元設計
         StrPrint = Instance.TextBox77.Text
         PrintPreviewDialog1.Document = PrintDocument1
         PrintPreviewDialog1.ShowDialog()
+    End Sub
+
+    ' Mono leaves the preview's print controller on the document, so a later 印刷 would print
+    ' nothing; the standard controller sends it to the printer again.
+    Private Sub PrintPreviewDialog1_FormClosed(sender As Object, e As FormClosedEventArgs) Handles PrintPreviewDialog1.FormClosed
+        PrintDocument1.PrintController = New Printing.StandardPrintController()
     End Sub
 
     'クリップボードに保存(テキストのみ)

@@ -104,6 +104,12 @@ Public Class 図特性図
         PrintPreviewDialog1.ShowDialog()
     End Sub
 
+    ' Mono leaves the preview's print controller on the document, so a later 印刷 would print
+    ' nothing; the standard controller sends it to the printer again.
+    Private Sub PrintPreviewDialog1_FormClosed(sender As Object, e As FormClosedEventArgs) Handles PrintPreviewDialog1.FormClosed
+        PrintDocument1.PrintController = New Printing.StandardPrintController()
+    End Sub
+
     ''' <summary>
     ''' Draws the view named in TextBox4 into the same 364 x 301 box at (100, 100) as 図解析図.
     ''' </summary>
