@@ -833,10 +833,9 @@ Partial Public Class 設計諸元設計
         Gamma_b1dg = Kari3
 
         ' Gamma_b2dg is 90 minus the already rounded Gamma_b1dg, so it keeps three decimals
-        ' without a rounding step of its own. It is computed from the signed value, before the
-        ' Math.Abs pass below.
+        ' without a rounding step of its own.
         Gamma_b2d = Pai / 2 - Gamma_b1d
-        Gamma_b2dg = 90 - Gamma_b1dg
+        Gamma_b2dg = 90 - Math.Abs(Gamma_b1dg)
         Kx1pr = Kx1p
         Kari3 = Kx1pr
         Kari3 = Kari3 * Kari1
