@@ -44,16 +44,15 @@ Public Class 歯面データTests
 
     ' 図解析図の 20 の図（歯車２は AnalysisDrawingFormB が PictureBox9–12, 17–20 に描く）の，白でない画素．
     Private Shared Function 図() As List(Of Boolean())
-        Dim 結果 As New List(Of Boolean())
-        For i = 1 To 20
-            Dim b As Bitmap = CType(図解析図.Instance.Controls.Find("PictureBox" & i, True)(0), PictureBox).Image
-            Dim 領域 = b.LockBits(New Rectangle(0, 0, b.Width, b.Height), ImageLockMode.ReadOnly, PixelFormat.Format32bppArgb)
-            Dim 色(b.Width * b.Height - 1) As Integer
-            Marshal.Copy(領域.Scan0, 色, 0, 色.Length)
-            b.UnlockBits(領域)
-            結果.Add(色.Select(Function(c) c <> Color.White.ToArgb()).ToArray())
-        Next
-        Return 結果
+        Return Enumerable.Range(1, 20).Select(Function(i) 画素(CType(図解析図.Instance.Controls.Find("PictureBox" & i, True)(0), PictureBox).Image)).ToList()
+    End Function
+
+    Private Shared Function 画素(b As Bitmap) As Boolean()
+        Dim 領域 = b.LockBits(New Rectangle(0, 0, b.Width, b.Height), ImageLockMode.ReadOnly, PixelFormat.Format32bppArgb)
+        Dim 色(b.Width * b.Height - 1) As Integer
+        Marshal.Copy(領域.Scan0, 色, 0, 色.Length)
+        b.UnlockBits(領域)
+        Return 色.Select(Function(c) c <> Color.White.ToArgb()).ToArray()
     End Function
 
     ' データ行（コード 11 は曲線の始点，1 はそれに続く点）の X, Y, Z（欄 8, 10, 12）．
@@ -88,8 +87,18 @@ Public Class 歯面データTests
 
                 ホ.RadioButton15.Checked = True
                 ホ.Button18.PerformClick()  ' 画面クリア
+                ' 解析図タブの四つの図（PictureBox1–4）が最後に画面へ描いた絵（Paint の時の Image）．
+                Dim 見える As New Dictionary(Of Integer, Boolean())
+                Dim 記録 As PaintEventHandler = Sub(s, e) 見える(CInt(CType(s, Control).Name.Substring(10))) = 画素(CType(s, PictureBox).Image)
+                Dim 四図 = Enumerable.Range(1, 4).Select(Function(i) CType(図解析図.Instance.Controls.Find("PictureBox" & i, True)(0), PictureBox)).ToList()
+                四図.ForEach(Sub(p) AddHandler p.Paint, 記録)
                 解析GO(名)
+                四図.ForEach(Sub(p) RemoveHandler p.Paint, 記録)
                 Dim 出力図 = 図()
+                ' 出力の終わりに，四つの図はどれも新しい歯面を画面に見せている．
+                For i = 1 To 4
+                    Assert.True(見える.ContainsKey(i) AndAlso 見える(i).SequenceEqual(出力図(i - 1)), "PictureBox" & i)
+                Next
                 Assert.Equal(名, 詳細.TextBox14.Text)
                 Dim 行 = File.ReadAllLines(名, SJIS)
                 ' 行は 50 欄，1 から続く行番号，"D="，コード．終わりはコード 9 の行と前後の空行．

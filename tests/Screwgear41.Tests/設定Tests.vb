@@ -3,7 +3,7 @@ Imports System.Windows.Forms
 Imports Xunit
 
 ''' <summary>
-''' ホームの 解析ＧＯ が設定窓（HomeDetailSettingsForm，設定表示設定）の値を使うこと．
+''' ホームの 解析ＧＯ が設定窓（HomeDetailSettingsForm，設定表示設定，設定歯車設定）の値を使うこと．
 ''' </summary>
 Public Class 設定Tests
 
@@ -74,6 +74,32 @@ Public Class 設定Tests
         Finally
             表示.TextBox2.Text = 元
             各種コーション表示.Instance.Hide()
+        End Try
+    End Sub
+
+    ' 諸量（RB35）の 量 の報告と 歯面（RB5）の図説明: ウォームの基礎円筒上のねじれ角 βb1 と進み角
+    ' γb1 = 90° − βb1 は大きさで示し，左ねじれ（設定歯車設定 RB55）でも右ねじれ（RB56）と同じ値になる．
+    <Fact>
+    Public Sub 諸量と歯面_左ねじれでも基礎円筒上の進み角は90度からねじれ角を引いた値()
+        プログラム起動()
+        Dim ホ = ホーム.Instance
+        Dim 歯車 = 設定歯車設定.Instance
+        Try
+            For Each 解析 In {(ホ.RadioButton35, 設計諸元設計.Instance.TextBox76), (ホ.RadioButton5, 図解析図.Instance.TextBox2)}
+                Dim 値 = Function(名 As String) CDbl(System.Text.RegularExpressions.Regex.Match(解析.Item2.Text, 名 & "\s*=\s*(\S+)").Groups(1).Value)
+                解析.Item1.Checked = True
+                歯車.RadioButton56.Checked = True
+                ホ.Button2.PerformClick()
+                Dim 右 = {値("βｂ1"), 値("γｂ1")}
+                歯車.RadioButton55.Checked = True
+                ホ.Button2.PerformClick()
+                Assert.Equal(右, {値("βｂ1"), 値("γｂ1")})
+                Assert.InRange(右(0), 0.001, 89.999)
+                Assert.Equal(90 - 右(0), 右(1), 3)
+            Next
+        Finally
+            歯車.RadioButton56.Checked = True
+            ホ.RadioButton25.Checked = True
         End Try
     End Sub
 End Class

@@ -56,6 +56,21 @@ Public Class 起動画面Tests
         Assert.NotNull(図取説.Instance.PictureBox3.Image)
     End Sub
 
+    ' ウィンドウ メニューは開いている子窓を並べる（窓の一覧は MainMenuStrip にだけ付く）．
+    <Fact>
+    Public Sub ウィンドウメニュー_開いている窓を並べる()
+        プログラム起動()
+        Dim メニュー = My.Forms.MDIParent1.WindowsMenu
+        メニュー.ShowDropDown()
+        Try
+            Dim 項目 = メニュー.DropDownItems.Cast(Of ToolStripItem)().Select(Function(i) i.Text).ToList()
+            Assert.Contains(項目, Function(t) t.EndsWith(ホーム.Instance.Text))
+            Assert.Contains(項目, Function(t) t.EndsWith(図解析図.Instance.Text))
+        Finally
+            メニュー.HideDropDown()
+        End Try
+    End Sub
+
     ' 話題ボタンは説明文を入れ，System/画像/… の図を読む（ファイルが無ければ Image.FromFile が投げる）．
     ' HomeManualForm の「歯幅と外形」（外形タブの Button1）は配線し直したボタン．
     <Fact>
