@@ -88,16 +88,16 @@ Public Class 歯面データTests
                 ホ.RadioButton15.Checked = True
                 ホ.Button18.PerformClick()  ' 画面クリア
                 ' 解析図タブの四つの図（PictureBox1–4）が最後に画面へ描いた絵（Paint の時の Image）．
-                Dim 見える As New Dictionary(Of Integer, Boolean())
-                Dim 記録 As PaintEventHandler = Sub(s, e) 見える(CInt(CType(s, Control).Name.Substring(10))) = 画素(CType(s, PictureBox).Image)
+                Dim 見える As New Dictionary(Of Object, Boolean())
+                Dim 記録 As PaintEventHandler = Sub(s, e) 見える(s) = 画素(CType(s, PictureBox).Image)
                 Dim 四図 = Enumerable.Range(1, 4).Select(Function(i) CType(図解析図.Instance.Controls.Find("PictureBox" & i, True)(0), PictureBox)).ToList()
                 四図.ForEach(Sub(p) AddHandler p.Paint, 記録)
                 解析GO(名)
                 四図.ForEach(Sub(p) RemoveHandler p.Paint, 記録)
                 Dim 出力図 = 図()
                 ' 出力の終わりに，四つの図はどれも新しい歯面を画面に見せている．
-                For i = 1 To 4
-                    Assert.True(見える.ContainsKey(i) AndAlso 見える(i).SequenceEqual(出力図(i - 1)), "PictureBox" & i)
+                For i = 0 To 3
+                    Assert.True(見える.ContainsKey(四図(i)) AndAlso 見える(四図(i)).SequenceEqual(出力図(i)), 四図(i).Name)
                 Next
                 Assert.Equal(名, 詳細.TextBox14.Text)
                 Dim 行 = File.ReadAllLines(名, SJIS)
