@@ -16,7 +16,8 @@ Public Class 印刷Tests
         プログラム起動()
         Dim z = 図解析図.Instance
         Dim 出力先 = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
-        Dim 前 = If(Directory.Exists(出力先), Directory.GetFiles(出力先).Length, 0)
+        ' CUPS-PDF は同じ名前のファイルを上書きすることがあるので，数ではなく時刻で新しい PDF を見る．
+        Dim 始め = Date.Now
         Dim 頁 = 0
         Dim 数える As PrintPageEventHandler = Sub(s, e) 頁 += 1
         ' プレビュー窓と，出るなら注意の箱（どちらもモーダル）を，一秒ごとに閉じる．
@@ -30,7 +31,7 @@ Public Class 印刷Tests
             z.Button11.PerformClick()
             Assert.Equal(2, 頁)
             Dim 待ち = Stopwatch.StartNew()
-            Do Until Directory.Exists(出力先) AndAlso Directory.GetFiles(出力先).Length > 前
+            Do Until Directory.Exists(出力先) AndAlso Directory.GetFiles(出力先, "*.pdf").Any(Function(f) File.GetLastWriteTime(f) >= 始め)
                 Assert.True(待ち.Elapsed.TotalSeconds < 30, "プリンタが頁を受けない")
                 Threading.Thread.Sleep(200)
             Loop
