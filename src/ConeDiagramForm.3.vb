@@ -599,6 +599,7 @@ Partial Public Class AnalysisDrawingFormB
         g7.Dispose()
         g12.Dispose()
         g17.Dispose()
+        myFont.Dispose()
 
     End Sub
 
