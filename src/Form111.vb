@@ -249,6 +249,7 @@ Partial Public Class 解析立体
         gra2.DrawLine(Pens.Blue, X3, Y3, X33, Y33)
         IIs = IIs / 拡大率
 
+        gra.Dispose()
         gra2.Dispose()
 
     End Sub
