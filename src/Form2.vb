@@ -342,144 +342,153 @@ Public Class ホーム
         Dim g0 As Graphics = Graphics.FromImage(bmp0)
         g0.FillRectangle(Brushes.White, g0.VisibleClipBounds)
         g0.Dispose()
-        図解析図.Instance.PictureBox1.Image = bmp0
+        画像差替え(図解析図.Instance.PictureBox1, bmp0)
         Dim bmp1 As New Bitmap(図解析図.Instance.PictureBox2.Width, 図解析図.Instance.PictureBox2.Height)
         Dim g1 As Graphics = Graphics.FromImage(bmp1)
         g1.FillRectangle(Brushes.White, g1.VisibleClipBounds)
         g1.Dispose()
-        図解析図.Instance.PictureBox2.Image = bmp1
+        画像差替え(図解析図.Instance.PictureBox2, bmp1)
         Dim bmp2 As New Bitmap(図解析図.Instance.PictureBox3.Width, 図解析図.Instance.PictureBox3.Height)
         Dim g2 As Graphics = Graphics.FromImage(bmp2)
         g2.FillRectangle(Brushes.White, g2.VisibleClipBounds)
         g2.Dispose()
-        図解析図.Instance.PictureBox3.Image = bmp2
+        画像差替え(図解析図.Instance.PictureBox3, bmp2)
         Dim bmp3 As New Bitmap(図解析図.Instance.PictureBox4.Width, 図解析図.Instance.PictureBox4.Height)
         Dim g3 As Graphics = Graphics.FromImage(bmp3)
         g3.FillRectangle(Brushes.White, g3.VisibleClipBounds)
         g3.Dispose()
-        図解析図.Instance.PictureBox4.Image = bmp3
+        画像差替え(図解析図.Instance.PictureBox4, bmp3)
         Dim bmp4 As New Bitmap(図解析図.Instance.PictureBox5.Width, 図解析図.Instance.PictureBox5.Height)
         Dim g4 As Graphics = Graphics.FromImage(bmp4)
         g4.FillRectangle(Brushes.White, g4.VisibleClipBounds)
         g4.Dispose()
-        図解析図.Instance.PictureBox5.Image = bmp4
+        画像差替え(図解析図.Instance.PictureBox5, bmp4)
         Dim bmp5 As New Bitmap(図解析図.Instance.PictureBox6.Width, 図解析図.Instance.PictureBox6.Height)
         Dim g5 As Graphics = Graphics.FromImage(bmp5)
         g5.FillRectangle(Brushes.White, g5.VisibleClipBounds)
         g5.Dispose()
-        図解析図.Instance.PictureBox6.Image = bmp5
+        画像差替え(図解析図.Instance.PictureBox6, bmp5)
         Dim bmp6 As New Bitmap(図解析図.Instance.PictureBox7.Width, 図解析図.Instance.PictureBox7.Height)
         Dim g6 As Graphics = Graphics.FromImage(bmp6)
         g6.FillRectangle(Brushes.White, g6.VisibleClipBounds)
         g6.Dispose()
-        図解析図.Instance.PictureBox7.Image = bmp6
+        画像差替え(図解析図.Instance.PictureBox7, bmp6)
         Dim bmp7 As New Bitmap(図解析図.Instance.PictureBox8.Width, 図解析図.Instance.PictureBox8.Height)
         Dim g7 As Graphics = Graphics.FromImage(bmp7)
         g7.FillRectangle(Brushes.White, g7.VisibleClipBounds)
         g7.Dispose()
-        図解析図.Instance.PictureBox8.Image = bmp7
+        画像差替え(図解析図.Instance.PictureBox8, bmp7)
         Dim bmp8 As New Bitmap(図解析図.Instance.PictureBox9.Width, 図解析図.Instance.PictureBox9.Height)
         Dim g8 As Graphics = Graphics.FromImage(bmp8)
         g8.FillRectangle(Brushes.White, g8.VisibleClipBounds)
         g8.Dispose()
-        図解析図.Instance.PictureBox9.Image = bmp8
+        画像差替え(図解析図.Instance.PictureBox9, bmp8)
         Dim bmp9 As New Bitmap(図解析図.Instance.PictureBox10.Width, 図解析図.Instance.PictureBox10.Height)
         Dim g9 As Graphics = Graphics.FromImage(bmp9)
         g9.FillRectangle(Brushes.White, g9.VisibleClipBounds)
         g9.Dispose()
-        図解析図.Instance.PictureBox10.Image = bmp9
+        画像差替え(図解析図.Instance.PictureBox10, bmp9)
         Dim bmp10 As New Bitmap(図解析図.Instance.PictureBox11.Width, 図解析図.Instance.PictureBox11.Height)
         Dim g10 As Graphics = Graphics.FromImage(bmp10)
         g10.FillRectangle(Brushes.White, g10.VisibleClipBounds)
         g10.Dispose()
-        図解析図.Instance.PictureBox11.Image = bmp10
+        画像差替え(図解析図.Instance.PictureBox11, bmp10)
         Dim bmp11 As New Bitmap(図解析図.Instance.PictureBox12.Width, 図解析図.Instance.PictureBox12.Height)
         Dim g11 As Graphics = Graphics.FromImage(bmp11)
         g11.FillRectangle(Brushes.White, g11.VisibleClipBounds)
         g11.Dispose()
-        図解析図.Instance.PictureBox12.Image = bmp11
+        画像差替え(図解析図.Instance.PictureBox12, bmp11)
         Dim bmp12 As New Bitmap(図解析図.Instance.PictureBox13.Width, 図解析図.Instance.PictureBox13.Height)
         Dim g12 As Graphics = Graphics.FromImage(bmp12)
         g12.FillRectangle(Brushes.White, g12.VisibleClipBounds)
         g12.Dispose()
-        図解析図.Instance.PictureBox13.Image = bmp12
+        画像差替え(図解析図.Instance.PictureBox13, bmp12)
         Dim bmp13 As New Bitmap(図解析図.Instance.PictureBox14.Width, 図解析図.Instance.PictureBox14.Height)
         Dim g13 As Graphics = Graphics.FromImage(bmp13)
         g13.FillRectangle(Brushes.White, g13.VisibleClipBounds)
         g13.Dispose()
-        図解析図.Instance.PictureBox14.Image = bmp13
+        画像差替え(図解析図.Instance.PictureBox14, bmp13)
         Dim bmp14 As New Bitmap(図解析図.Instance.PictureBox15.Width, 図解析図.Instance.PictureBox15.Height)
         Dim g14 As Graphics = Graphics.FromImage(bmp14)
         g14.FillRectangle(Brushes.White, g14.VisibleClipBounds)
         g14.Dispose()
-        図解析図.Instance.PictureBox15.Image = bmp14
+        画像差替え(図解析図.Instance.PictureBox15, bmp14)
         Dim bmp15 As New Bitmap(図解析図.Instance.PictureBox16.Width, 図解析図.Instance.PictureBox16.Height)
         Dim g15 As Graphics = Graphics.FromImage(bmp15)
         g15.FillRectangle(Brushes.White, g15.VisibleClipBounds)
         g15.Dispose()
-        図解析図.Instance.PictureBox16.Image = bmp15
+        画像差替え(図解析図.Instance.PictureBox16, bmp15)
         Dim bmp16 As New Bitmap(図解析図.Instance.PictureBox17.Width, 図解析図.Instance.PictureBox17.Height)
         Dim g16 As Graphics = Graphics.FromImage(bmp16)
         g16.FillRectangle(Brushes.White, g16.VisibleClipBounds)
         g16.Dispose()
-        図解析図.Instance.PictureBox17.Image = bmp16
+        画像差替え(図解析図.Instance.PictureBox17, bmp16)
         Dim bmp17 As New Bitmap(図解析図.Instance.PictureBox18.Width, 図解析図.Instance.PictureBox18.Height)
         Dim g17 As Graphics = Graphics.FromImage(bmp17)
         g17.FillRectangle(Brushes.White, g17.VisibleClipBounds)
         g17.Dispose()
-        図解析図.Instance.PictureBox18.Image = bmp17
+        画像差替え(図解析図.Instance.PictureBox18, bmp17)
         Dim bmp18 As New Bitmap(図解析図.Instance.PictureBox19.Width, 図解析図.Instance.PictureBox19.Height)
         Dim g18 As Graphics = Graphics.FromImage(bmp18)
         g18.FillRectangle(Brushes.White, g18.VisibleClipBounds)
         g18.Dispose()
-        図解析図.Instance.PictureBox19.Image = bmp18
+        画像差替え(図解析図.Instance.PictureBox19, bmp18)
         Dim bmp19 As New Bitmap(図解析図.Instance.PictureBox20.Width, 図解析図.Instance.PictureBox20.Height)
         Dim g19 As Graphics = Graphics.FromImage(bmp19)
         g19.FillRectangle(Brushes.White, g19.VisibleClipBounds)
         g19.Dispose()
-        図解析図.Instance.PictureBox20.Image = bmp19
+        画像差替え(図解析図.Instance.PictureBox20, bmp19)
 
 
         Dim bmp20 As New Bitmap(図特性図.Instance.PictureBox1.Width, 図特性図.Instance.PictureBox1.Height)
         Dim g20 As Graphics = Graphics.FromImage(bmp20)
         g20.FillRectangle(Brushes.White, g20.VisibleClipBounds)
         g20.Dispose()
-        図特性図.Instance.PictureBox1.Image = bmp20
+        画像差替え(図特性図.Instance.PictureBox1, bmp20)
         Dim bmp21 As New Bitmap(図特性図.Instance.PictureBox2.Width, 図特性図.Instance.PictureBox2.Height)
         Dim g21 As Graphics = Graphics.FromImage(bmp21)
         g21.FillRectangle(Brushes.White, g21.VisibleClipBounds)
         g21.Dispose()
-        図特性図.Instance.PictureBox2.Image = bmp21
+        画像差替え(図特性図.Instance.PictureBox2, bmp21)
         Dim bmp22 As New Bitmap(図特性図.Instance.PictureBox3.Width, 図特性図.Instance.PictureBox3.Height)
         Dim g22 As Graphics = Graphics.FromImage(bmp22)
         g22.FillRectangle(Brushes.White, g22.VisibleClipBounds)
         g22.Dispose()
-        図特性図.Instance.PictureBox3.Image = bmp22
+        画像差替え(図特性図.Instance.PictureBox3, bmp22)
         Dim bmp23 As New Bitmap(図特性図.Instance.PictureBox4.Width, 図特性図.Instance.PictureBox4.Height)
         Dim g23 As Graphics = Graphics.FromImage(bmp23)
         g23.FillRectangle(Brushes.White, g23.VisibleClipBounds)
         g23.Dispose()
-        図特性図.Instance.PictureBox4.Image = bmp23
+        画像差替え(図特性図.Instance.PictureBox4, bmp23)
 
         Dim bmp111 As New Bitmap(解析動画.Instance.PictureBox4.Width, 解析動画.Instance.PictureBox4.Height)
         Dim g111 As Graphics = Graphics.FromImage(bmp111)
         g111.FillRectangle(Brushes.White, g111.VisibleClipBounds)
         g111.Dispose()
-        解析動画.Instance.PictureBox4.Image = bmp111
+        画像差替え(解析動画.Instance.PictureBox4, bmp111)
 
         Dim bmp222 As New Bitmap(解析立体.Instance.PictureBox3.Width, 解析立体.Instance.PictureBox3.Height)
         Dim g222 As Graphics = Graphics.FromImage(bmp222)
         g222.FillRectangle(Brushes.White, g222.VisibleClipBounds)
         g222.Dispose()
-        解析立体.Instance.PictureBox3.Image = bmp222
+        画像差替え(解析立体.Instance.PictureBox3, bmp222)
 
         Dim bmp333 As New Bitmap(解析立体.Instance.PictureBox4.Width, 解析立体.Instance.PictureBox4.Height)
         Dim g333 As Graphics = Graphics.FromImage(bmp333)
         g333.FillRectangle(Brushes.White, g333.VisibleClipBounds)
         g333.Dispose()
-        解析立体.Instance.PictureBox4.Image = bmp333
+        画像差替え(解析立体.Instance.PictureBox4, bmp333)
 
     End Function
+
+    ''' <summary>
+    ''' Sets a new image on the box and disposes the image it held before.
+    ''' </summary>
+    Private Sub 画像差替え(ByVal pb As PictureBox, ByVal bmp As Bitmap)
+        Dim old As Image = pb.Image
+        pb.Image = bmp
+        If old IsNot Nothing AndAlso old IsNot bmp Then old.Dispose()
+    End Sub
     ''' <summary>
     ''' Application.Exit closes every open form, not just this one.
     ''' </summary>
@@ -922,9 +931,9 @@ Public Class ホーム
         ND = Data(5)
 
         ' For the undercut analysis (22), the current display type and the RadioButton12 or
-        ' RadioButton16 choice are saved before RadioButton20 is forced. They are restored at the
-        ' end of the method only if the analysis path is reached. Every Exit Sub before that
-        ' leaves RadioButton20 selected.
+        ' RadioButton16 choice are saved before RadioButton20 is forced. RadioButton20 is forced
+        ' only after every factor has passed, and the saved choice is restored at the end of the
+        ' method.
         If ND = 22 Then
             If 設定表示設定.Instance.RadioButton21.Checked = True Then
                 STF = 1
@@ -940,7 +949,6 @@ Public Class ホーム
             ElseIf 設定表示設定.Instance.RadioButton16.Checked = True Then
                 NDD = 2
             End If
-            設定表示設定.Instance.RadioButton20.Checked = True
         End If
 
 
@@ -1522,6 +1530,10 @@ Public Class ホーム
 
                 End If
 
+            End If
+
+            If ND = 22 Then
+                設定表示設定.Instance.RadioButton20.Checked = True
             End If
 
             ' The animation and 3D codes (40 to 43) skip the display-type switch and the
