@@ -356,7 +356,9 @@ Partial Public Class HomeManualForm
         Dim PATH15 As String = GetExeAppPath() & "/" & "System" & "/画像/外形/" & "外形　概要.png"
         Dim IMG15 As Image
         IMG15 = Image.FromFile(PATH15)
+        Dim OLD15 As Image = HomeManualForm.Instance.PictureBox4b.Image
         HomeManualForm.Instance.PictureBox4b.Image = IMG15
+        If OLD15 IsNot Nothing Then OLD15.Dispose()
     End Sub
 
 
@@ -384,7 +386,9 @@ Partial Public Class HomeManualForm
         Dim PATH1 As String = GetExeAppPath() & "/" & "System" & "/画像/外形/" & "設定.png"
         Dim IMG1 As Image
         IMG1 = Image.FromFile(PATH1)
+        Dim OLD1 As Image = HomeManualForm.Instance.PictureBox4b.Image
         HomeManualForm.Instance.PictureBox4b.Image = IMG1
+        If OLD1 IsNot Nothing Then OLD1.Dispose()
 
 
 
