@@ -57,7 +57,9 @@ Partial Public Class HomeManualForm2
         ' set above is already in place by then, but the picture does not change. GDI+ keeps the
         ' file open for as long as the Image is alive.
         Dim Img As Image = Image.FromFile(Path)
+        Dim OldImg As Image = Instance.PictureBox3.Image
         Instance.PictureBox3.Image = Img
+        If OldImg IsNot Nothing Then OldImg.Dispose()
 
     End Sub
 #End Region
