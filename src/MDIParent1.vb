@@ -203,6 +203,7 @@ Public Class MDIParent1
             Dim enc As System.Text.Encoding = System.Text.Encoding.GetEncoding("Shift_JIS")
             ' Shift-JIS matches the encoding that Save As writes.
             Dim sr As New System.IO.StreamReader(OpenFileName, enc)
+            Try
 
             CellCheck = CellCheck + 1
             StrLine = sr.ReadLine() '今回の行
@@ -396,8 +397,10 @@ Public Class MDIParent1
 
             設計基本諸元設計.Instance.TextBox17.Text = Ar3
 
-            ' The reader is released only here, after all values have been copied into the boxes.
-            sr.Close()
+            ' The reader is released here, after all values have been copied into the boxes, or when reading fails.
+            Finally
+                sr.Close()
+            End Try
 
             各種コーション表示.Show()
             各種コーション表示.Label1.Visible = False
