@@ -460,27 +460,27 @@ Partial Public Class 設計各種
         t1 = t2 / ミリか
         歯面基本2b = t1
 
-        t1 = 歯面a1
+        t1 = 歯面a1b
         t1 = t1 * ミリか : t2 = Int(t1)
         If t1 - t2 > 0.5 Then t2 = t2 + 1
         t1 = t2 / ミリか
-        歯面a1 = t1
-        t1 = 歯面a2
+        歯面a1b = t1
+        t1 = 歯面a2b
         t1 = t1 * ミリか : t2 = Int(t1)
         If t1 - t2 > 0.5 Then t2 = t2 + 1
         t1 = t2 / ミリか
-        歯面a2 = t1
+        歯面a2b = t1
 
-        t1 = 歯面b1
+        t1 = 歯面b1b
         t1 = t1 * ミリか : t2 = Int(t1)
         If t1 - t2 > 0.5 Then t2 = t2 + 1
         t1 = t2 / ミリか
-        歯面b1 = t1
-        t1 = 歯面b2
+        歯面b1b = t1
+        t1 = 歯面b2b
         t1 = t1 * ミリか : t2 = Int(t1)
         If t1 - t2 > 0.5 Then t2 = t2 + 1
         t1 = t2 / ミリか
-        歯面b2 = t1
+        歯面b2b = t1
 
         t1 = 基本3
         t1 = t1 * ミリか : t2 = Int(t1)
