@@ -32,7 +32,9 @@ Partial Public Class ホームソフト解説
         ' Image.FromFile keeps the file locked while the image exists, and throws if the file is
         ' missing or is not a valid image.
         Dim mimgs As Image = Image.FromFile(注意事項)
+        Dim oldImg As Image = Instance.PictureBox3.Image
         Instance.PictureBox3.Image = mimgs
+        If oldImg IsNot Nothing Then oldImg.Dispose()
     End Sub
 
 End Class
