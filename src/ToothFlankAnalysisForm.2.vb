@@ -250,7 +250,7 @@ Partial Public Class ToothFlankAnalysisForm
         For nagedashi As Double = 1 To SBW
             ' The file is reopened for each tooth, so every tooth redraws the full trace set at
             ' its own angle.
-            Dim sr As New System.IO.StreamReader(degfile, enc)
+            Using sr As New System.IO.StreamReader(degfile, enc)
             Dim line2 As String
             Dim zz As Double
 
@@ -403,6 +403,7 @@ Partial Public Class ToothFlankAnalysisForm
                 End If
             End While
             sr.Close()
+            End Using
             図解析図.Instance.Refresh()
             Dim NOW3 As Double
             NOW3 = 100 * nagedashi / SBW   'パーセント換算
@@ -538,7 +539,7 @@ Partial Public Class ToothFlankAnalysisForm
             Dim enc = System.Text.Encoding.GetEncoding("Shift_JIS")
             F2 = leadma1ini.TextBox12.Text
             SL = leadma1ini.TextBox11.Text
-            Dim sr As New System.IO.StreamReader(file, enc)
+            Using sr As New System.IO.StreamReader(file, enc)
             Dim item2 As String
             Dim line2 As String
             Dim X4 As Double
@@ -655,6 +656,7 @@ Partial Public Class ToothFlankAnalysisForm
 
             End While
             sr.Close()
+            End Using
             図解析図.Instance.PictureBox1.Refresh()
             図解析図.Instance.PictureBox2.Refresh()
 
