@@ -227,6 +227,7 @@ Partial Public Class ToothSurfaceAnalysisForm
             ' on the unrotated position.
             Thdm = -2 * pai - (ci - 1) * 2 * pai / Math.Abs(m0)
             Dim Zpchk As String, Zryi As Double
+            Try
             Do While wdd.Peek() > -1
 
                 'データ抽出
@@ -361,7 +362,9 @@ Partial Public Class ToothSurfaceAnalysisForm
 
                 End If
             Loop
-            wdd.Close()
+            Finally
+                wdd.Close()
+            End Try
             '進捗の表示
             Za4 = 100.0 * ci / w
             unitx = 1.0
@@ -473,6 +476,7 @@ Partial Public Class ToothSurfaceAnalysisForm
             TS2 = 表示設定.TextBox11.Text
 
             Dim sr As New System.IO.StreamReader(fname, sCode1)
+            Try
 
             Dim Zs As String, Zk As String, Zv As String, Zp2 As String, Zo As String, Zu As String, Zj As String, Za2 As String, Zp4 As String, Zp5 As String, Zp6 As String, Zchk As Double, Zpn1 As String, Zf2 As String, Zf3 As String, Thdm As String
             Dim Zk2 As String, Zky2 As String, Zty2 As String, str As String(), Zpn10 As String, Zpyk As String, Zpts As String, Zpnn1 As String, Zpnn2 As String, zpnn3 As String
@@ -574,7 +578,9 @@ Partial Public Class ToothSurfaceAnalysisForm
                 End If
             Loop
 
-            sr.Close()
+            Finally
+                sr.Close()
+            End Try
             図解析図.Instance.PictureBox1.Refresh()
             図解析図.Instance.PictureBox2.Refresh()
             図解析図.Instance.PictureBox3.Refresh()
