@@ -271,8 +271,7 @@ Partial Public Class ToothSurfaceAnalysisForm
 
                 DATEN1.InitialDirectory = initial_dir
                 DATEN1.Filter = "テキスト ファイル (*.txt)|*.txt|すべてのファイル (*.*)|*.*"
-                ' Cancel leaves the method here, after the radio button and checkbox changes above
-                ' and before they are restored at the end.
+                ' Cancel puts back the direction buttons swapped above and leaves the method here.
                 If DATEN1.ShowDialog(Me) = System.Windows.Forms.DialogResult.OK Then
                     Dim filename As String = DATEN1.FileName
 
@@ -281,6 +280,8 @@ Partial Public Class ToothSurfaceAnalysisForm
                     CType(DetailSettingsForm.Instance, DetailSettingsForm).TextBox14.Text = filename2
 
                 Else
+                    If rb55_on = 1 And rb36_on = 1 Then CType(設定歯車設定.Instance, 設定歯車設定).RadioButton36.Checked = True
+                    If rb55_on = 1 And rb35_on = 1 Then CType(設定歯車設定.Instance, 設定歯車設定).RadioButton35.Checked = True
                     Exit Sub
                 End If
 
