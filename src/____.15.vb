@@ -33,6 +33,7 @@ Partial Public Class 解析立体
         Dim ss As String
         Dim sd1, sd2 As String
         Dim PF, lineNo As Double
+        Dim lineNoEnd(2) As Double
         Dim ff, ff2 As Integer
         Dim Lg1, Lg2, Lgd, YL, Lg, Lgg, KK, YYP, PP, kakudod As Double
         Dim LgPos, YY11, YCurve, ZCurve, dYCurve, dZCurve As Double
@@ -166,6 +167,7 @@ Partial Public Class 解析立体
         HomeDetailSettingsForm.Instance.RadioButton8.Checked = True
         cg = 1
         設定表示設定.Instance.RadioButton16.Checked = True
+        If da = -1 Then b = pai - b
 
         Select Case cf
             Case 1, 4
@@ -211,11 +213,10 @@ Partial Public Class 解析立体
                             Lgg = Range64
                             ' KK is the step of the outer variable and also the spacing
                             ' between neighbouring curves. Example: Lg = -10, Lgg = 10 and m =
-                            ' 1 give Lgd = 50 and KK = 0.4, so 51 curves. The loop end Lgg *
-                            ' 1.001 leaves room for rounding in the repeated additions only
-                            ' when Lgg is positive; for a negative Lgg the factor moves the
-                            ' end further down. Lgd and YL divide the spans, so m and n must
-                            ' be nonzero.
+                            ' 1 give Lgd = 50 and KK = 0.4, so 51 curves. The loop end lies
+                            ' 0.1 % of Abs(Lgg) beyond Lgg in the step direction, leaving
+                            ' room for rounding in the repeated additions. Lgd and YL divide
+                            ' the spans, so m and n must be nonzero.
                             KK = (Lgg - Lg) / Lgd
                             Select Case cf
                                 Case 1
@@ -493,13 +494,10 @@ Partial Public Class 解析立体
                             ss = String.Join(",", strArray18)
                             xxx.WriteLine(ss)
 
-                            ' This flip sits inside the cc = 42 branch and inside the ff loop.
-                            ' b therefore changes only when the file is written, and each ff
-                            ' pass flips it again: the first pass computes with π − b, the
-                            ' second with b. The current b reaches 歯面計算 through calcIn(1).
+                            ' For da = -1, b already holds π − b here, set once before both
+                            ' ff passes. The current b reaches 歯面計算 through calcIn(1).
                             ' Example: b = 0.35 becomes 2.7916 rad, written as about 159.95
                             ' degrees.
-                            If da = -1 Then b = pai - b
 
                             lineNo = lineNo + 1
                             Dim strArray19() As String = {
@@ -565,7 +563,7 @@ Partial Public Class 解析立体
                     '**************************************************
                     '歯面１データの計算
                     '**************************************************
-                    For LgPos = Lg To Lgg * 1.001 Step KK
+                    For LgPos = Lg To Lgg + Abs(Lgg) * 0.001 * Sign(KK) Step KK
                         Select Case cc
                             Case 42
                                 Dim xxx2 As System.IO.StreamWriter = New System.IO.StreamWriter(filename1, True, enc1)
@@ -792,11 +790,9 @@ Partial Public Class 解析立体
                             ZAD = xph3
 
                             ' The first point of each curve has no predecessor on that curve,
-                            ' so it is not tested, drawn or written. d0 and dPF0YH are not
-                            ' updated for it either, so the second point's d0Prev and
-                            ' dPF0YHPrev come from the last evaluated point of the preceding
-                            ' curve.
-                            If YY11 = YYP Then GoTo Jump51
+                            ' so it is not drawn or written. d0 and dPF0YH are still
+                            ' evaluated for it below, so the second point's d0Prev and
+                            ' dPF0YHPrev describe the first point of the same curve.
 
                             '表示面の判断とファイル出力
                             d0Prev = d0
@@ -862,6 +858,8 @@ Partial Public Class 解析立体
                                 tipR = tipSave
                                 rootR = rootSave
                             End If
+
+                            If YY11 = YYP Then GoTo Jump51
 
                             ' A segment is dropped when either end lies outside the radial or
                             ' axial window. Segments crossing a limit are not clipped, so the
@@ -956,6 +954,7 @@ Jump51:
 
                     ' Counters restart for the next file; lineNo restarts at 232 when the
                     ' heading is written.
+                    lineNoEnd(ff) = lineNo
                     curveNo = 0
                     pointNo = 0
                     Lg1 = Range62
@@ -966,8 +965,9 @@ Jump51:
         End Select
 
         ' Second pass: four curves, each at a fixed Y while stepping Z, appended to the same
-        ' two files after the first pass's rows. No heading is written and lineNo is not
-        ' reset, so numbering continues from the last row number used.
+        ' two files after the first pass's rows. No heading is written and lineNo is
+        ' taken back from the last row number written to the same file.
+        b = specSet(2)
         cf = 2
         HomeDetailSettingsForm.Instance.RadioButton6.Checked = True
 
@@ -989,6 +989,7 @@ Jump51:
                         If DetailSettingsForm.Instance.RadioButton7.Checked = True Then filename1 = GetExeAppPath() & "\User\歯面立体データ\データ５\原歯面２データ.txt"
                     End If
 
+                    lineNo = lineNoEnd(ff2)
                     cfSaved = cf
                     ' ZP0 selects one of four curves. Cases 1 and 2 divide the Z span into 50
                     ' × n steps, cases 3 and 4 into 1000 × n. Example: Range91 = 0, Range92 =
