@@ -181,7 +181,9 @@ Partial Public Class 解析立体
         g2.DrawString("Z,S1", font1, Brushes.Black, CSng(Z軸3X + DO_X), Z軸3Y)
         g2.DrawLine(Pens.Black, S1_3X, S1_3Y, S2_3X, S2_3Y)
         g2.DrawString("S2", font1, Brushes.Black, S2_3X, S2_3Y)
+        g1.Dispose()
         g2.Dispose()
+        font.Dispose()
         font1.Dispose()
         S = S / 倍率
     End Sub
