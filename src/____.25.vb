@@ -527,6 +527,7 @@ Partial Public Class 設計諸元設計
             half1B = faceW1 / 2
             width1Sum = half1F + half1B
             depth1 = add1 + ded1
+            pitch1R = Sqrt(posX * posX + posY * posY)
             z1Ded = posZ + ded1 * Sin(cone1Z)
             r1Ded = pitch1R - (z1Ded - posZ) / Tan(cone1Z)
             z1Add = posZ - add1 * Sin(cone1Z)
@@ -641,6 +642,7 @@ Partial Public Class 設計諸元設計
             half2B = faceW2 / 2
             width2Sum = half2F + half2B
             depth2 = add2 + ded2
+            pitch2R = Sqrt(rel2X * rel2X + rel2Y * rel2Y)
             z2Ded = rel2Z + ded2 * Sin(cone2Z)
             r2Ded = pitch2R - (z2Ded - rel2Z) / Tan(cone2Z)
             z2Add = rel2Z - add2 * Sin(cone2Z)
@@ -658,11 +660,11 @@ Partial Public Class 設計諸元設計
             r2B = pitch2R + half2B * Sin(cone2Z)
             z2F = rel2Z + (r2F - pitch2R) / Tan(cone2Z)
             z2B = rel2Z + (r2B - pitch2R) / Tan(cone2Z)
-            z2FTip = rel2Z + (r2F - pitch2R) / Tan(cone2Z) - add2 * Sin(cone2Z)
+            z2FTip = rel2Z + (r2F - pitch2R) / Tan(cone2Z) - add2F * Sin(cone2Z)
             r2FTip = r2F - (z2FTip - z2F) / Tan(cone2Z)
             z2BTip = rel2Z + (r2B - pitch2R) / Tan(cone2Z) - add2B * Sin(cone2Z)
             r2BTip = r2B - (z2BTip - z2B) / Tan(cone2Z)
-            z2FRoot = rel2Z + (r2F - pitch2R) / Tan(cone2Z) + ded2 * Sin(cone2Z)
+            z2FRoot = rel2Z + (r2F - pitch2R) / Tan(cone2Z) + ded2F * Sin(cone2Z)
             r2FRoot = r2F - (z2FRoot - z2F) / Tan(cone2Z)
             z2BRoot = rel2Z + (r2B - pitch2R) / Tan(cone2Z) + ded2B * Sin(cone2Z)
             r2BRoot = r2B - (z2BRoot - z2B) / Tan(cone2Z)
@@ -690,7 +692,7 @@ Partial Public Class 設計諸元設計
             half2B = faceW2 / 2
             width2Sum = half2F + half2B
             depth2 = add2 + ded2
-            z2FCham = -half2F
+            z2FCham = rel2Z - half2F
             z2BCham = half2B
             z2BCham = rel2Z + half2B
             ' Gear 2's chamfer starts 2m/3 below the tip radius, where gear 1's starts at
