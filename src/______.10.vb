@@ -347,7 +347,7 @@ Partial Public Class 設計諸元設計
             計算β = 最適計算β
         End If
 
-        If Math.Abs(差2) > 0.001 Then
+        If Math.Abs(最小差2) > 0.001 Then
             非収束 = 1
         End If
 
@@ -374,7 +374,7 @@ Partial Public Class 設計諸元設計
             ' when the match is within 0.001.
             For Γ = 下限Γ To 上限Γ Step 刻みΓ
 
-                Tanφ = L * Math.Tan(βb) / ((Math.Cos(Γ) + Math.Tan(βb) * Math.Sin(Γ)) * Rb)
+                Tanφ = 結果L * Math.Tan(βb) / ((Math.Cos(Γ) + Math.Tan(βb) * Math.Sin(Γ)) * Rb)
                 φ = Math.Atan(Tanφ)
 
                 ' This uses the same Asin form. When φ is 0, Sin(φ) is zero and SinZ becomes
@@ -401,13 +401,13 @@ Partial Public Class 設計諸元設計
             反復 = 反復 + 1
         Loop While 反復 <= 8
 
-        If Math.Abs(差Q2) < 0.001 Then
+        If Math.Abs(最小差Q2) < 0.001 Then
             Γ = 最適Γ
             φ = 最適角
             Z = 最適Z
         End If
 
-        If Math.Abs(差Q2) > 0.001 Then
+        If Math.Abs(最小差Q2) > 0.001 Then
             非収束 = 1
         End If
 
