@@ -14,6 +14,14 @@ Public Class 解析歯面基準
         Return System.IO.Path.GetDirectoryName(asm.Location)
     End Function
     ''' <summary>
+    ''' Parses text as a Double with the current culture, or returns 0 when it is not a number.
+    ''' </summary>
+    Private Shared Function ParseOrZero(ByVal text As String) As Double
+        Dim value As Double
+        Double.TryParse(text, value)
+        Return value
+    End Function
+    ''' <summary>
     ''' This runs each drawing routine once with RadioButton12 selected and once with RadioButton16
     ''' selected, first for 図解析図 and then for the B view. The routines read the forms while they
     ''' run, so the selection has to be set right before each call.
@@ -644,11 +652,10 @@ Public Class 解析歯面基準
             If mens = 1 Or menb = 1 Then
                 Dim gtemp As Double
                 gtemp = e
-                ' CDbl parses TextBox17 with the current culture and throws InvalidCastException
-                ' on text that is not a number. If it throws, the drawing stops here and the parts
-                ' already drawn stay drawn. The design value e is held in gtemp and put back
+                ' TextBox17 is parsed with the current culture, and text that is not a number
+                ' counts as 0. The design value e is held in gtemp and put back
                 ' afterwards, so k2(13) is still in effect after this block.
-                e = CDbl(設計諸元設計.Instance.TextBox17.Text)
+                e = ParseOrZero(設計諸元設計.Instance.TextBox17.Text)
                 e = s1 * e
                 ' When sp is 2 the shift is reversed. Example: TextBox17 = 5, s1 = 2 and sp = 2
                 ' give e = −10, so both end points drop by 10 in z.
@@ -692,7 +699,7 @@ Public Class 解析歯面基準
             If mens = 1 Or menb = 1 Then
                 Dim gtemp As Double
                 gtemp = e
-                e = CDbl(設計諸元設計.Instance.TextBox17.Text)
+                e = ParseOrZero(設計諸元設計.Instance.TextBox17.Text)
                 e = s1 * e
                 If sp = 2 Then
                     e = -e
@@ -1476,14 +1483,13 @@ Public Class 解析歯面基準
                 Dim ue2 As Double
                 gtemp = e
                 utemp = ue2
-                e = CDbl(設計諸元設計.Instance.TextBox17.Text)
+                e = ParseOrZero(設計諸元設計.Instance.TextBox17.Text)
                 e = s1 * e
-                ' Subtracting the two Text values converts both strings to Double, which needs
-                ' Option Strict Off; text that is not a number throws InvalidCastException. In
+                ' Both Text values are parsed to Double, and text that is not a number counts as 0. In
                 ' this view x moves by TextBox13 − TextBox4 and y moves by s1·TextBox17, while z
                 ' is kept. The sign does not depend on sp here. Example: 120 and 100 give ue2 =
                 ' 20.
-                ue2 = 設計諸元設計.Instance.TextBox13.Text - 設計諸元設計.Instance.TextBox4.Text
+                ue2 = ParseOrZero(設計諸元設計.Instance.TextBox13.Text) - ParseOrZero(設計諸元設計.Instance.TextBox4.Text)
                 kk1 = kk1 + ue2
                 kk2 = kk2 + e
                 kk3 = kk3
@@ -1535,9 +1541,9 @@ Public Class 解析歯面基準
                 Dim ue2 As Double
                 gtemp = e
                 utemp = ue2
-                e = CDbl(設計諸元設計.Instance.TextBox17.Text)
+                e = ParseOrZero(設計諸元設計.Instance.TextBox17.Text)
                 e = s1 * e
-                ue2 = 設計諸元設計.Instance.TextBox13.Text - 設計諸元設計.Instance.TextBox4.Text
+                ue2 = ParseOrZero(設計諸元設計.Instance.TextBox13.Text) - ParseOrZero(設計諸元設計.Instance.TextBox4.Text)
                 kk1 = kk1 + ue2
                 kk2 = kk2 + e
                 kk3 = kk3
