@@ -132,8 +132,8 @@ Partial Public Class 設計基本諸元設計
 
     ''' <summary>
     ''' Builds the set with gear 1 and gear 2 roles swapped, starting from 基本諸元. Every mirrored
-    ''' value is worked out from the originals before any are copied back. If βＰ is 0, βＰ /
-    ''' Math.Abs(βＰ) is 0/0, so the mirrored βＰ is NaN. If slot 12 is 0, 1 / 回転比 is Infinity.
+    ''' value is worked out from the originals before any are copied back. If βＰ is 0,
+    ''' Math.Sign(βＰ) is 0, so the mirrored βＰ is 0. If slot 12 is 0, 1 / 回転比 is Infinity.
     ''' </summary>
     Public Function GetMirroredSpecs() As Double()
         ' The assignment below replaces this array with the 101-element one from 基本諸元.
@@ -185,7 +185,7 @@ Partial Public Class 設計基本諸元設計
         ａ鏡 = ａ
         回転比鏡 = 1 / 回転比
         ｂ1鏡 = ｂ1 / (Math.Cos(Σ) + Math.Sin(Σ) * Math.Tan(βＰ))
-        βＰ鏡 = βＰ / Math.Abs(βＰ) * Σ - βＰ
+        βＰ鏡 = Math.Sign(βＰ) * Σ - βＰ
         βPw鏡 = βPw
         ＸＰ鏡 = -ＸＰ
         ｂ2鏡 = -ｂ2 + ａ
