@@ -43,13 +43,19 @@ Partial Public Class 設計基本諸元設計
     Dim B1, B2 As Double
     Dim a, b, c, d As Double
     Dim m1 As Double
-    ' These five boxes must already hold numbers, because CDbl raises an exception on text it
-    ' cannot convert, including an empty box.
-    M = CDbl(Instance.TextBox4.Text) 'X4代入
-    R1 = CDbl(Instance.TextBox7.Text) 'X5代入
-    R2 = CDbl(Instance.TextBox8.Text) 'X6代入
-    B1 = CDbl(Instance.TextBox11.Text) 'X9代入
-    B2 = CDbl(Instance.TextBox10.Text) 'X10代入
+    ' These five boxes must hold numbers; CDbl raises an exception on text it cannot convert,
+    ' including an empty box, and the rescale then stops with a caution.
+    Try
+      M = CDbl(Instance.TextBox4.Text) 'X4代入
+      R1 = CDbl(Instance.TextBox7.Text) 'X5代入
+      R2 = CDbl(Instance.TextBox8.Text) 'X6代入
+      B1 = CDbl(Instance.TextBox11.Text) 'X9代入
+      B2 = CDbl(Instance.TextBox10.Text) 'X10代入
+    Catch ex As InvalidCastException
+      各種コーション表示.Show()
+      各種コーション表示.Label1.Text = "各諸元を半角の数値で入力してください．"
+      Exit Sub
+    End Try
 
     ' m1 is the ratio of new to old center distance, and the same factor scales all five values so
     ' the design stays similar. Example: old 100 and new 150 give m1 = 1.5, so 40 in TextBox7
@@ -181,9 +187,9 @@ Partial Public Class 設計基本諸元設計
       Exit Sub
     End If
     度 = Int(d変換)
-    a = (d変換 - 度) * 60
+    a = CDbl((CDec(d変換) - CDec(度)) * 60)
     分 = Int(a)
-    b = (a - 分) * 60
+    b = CDbl((CDec(a) - CDec(分)) * 60)
     秒 = Int(b)
 
     Instance.TextBox48.Text = CStr(度)
