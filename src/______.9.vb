@@ -646,6 +646,7 @@ Partial Public Class 設計諸元設計
             o30 = o30
             o31 = o31
             c36 = o30 + o31
+            Y40 = Math.Sqrt(k28 * k28 + l28 * l28)
             B35 = m28 + o31 * Math.Sin(AV52)
             B29 = Y40 - (B35 - m28) / Math.Tan(AV52)
             m34 = m28 - o30 * Math.Sin(AV52)
@@ -828,6 +829,7 @@ Partial Public Class 設計諸元設計
             q30 = q30
             q31 = q31
             c36_2 = q30 + q31
+            Y40_2 = Math.Sqrt(CX16 * CX16 + CX17 * CX17)
             B35_2 = CX18 + q31 * Math.Sin(AV56)
             B29_2 = Y40_2 - (B35_2 - CX18) / Math.Tan(AV56)
             m34_2 = CX18 - q30 * Math.Sin(AV56)
