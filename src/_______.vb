@@ -111,6 +111,7 @@ Public Class 解析データ変換
                 Dim 書出ファイル名 As String = .TextBox11.Text
             End With
             sr = New System.IO.StreamReader(strFilePath, enc)
+            Try
             'SaveFileDialogクラスのインスタンスを作成
             Dim saveFileDialog1 As New SaveFileDialog()
             'デフォルトの検索フォルダを指定する
@@ -418,6 +419,9 @@ Public Class 解析データ変換
                 図解析図.Instance.PictureBox4.Refresh()
 
             End If
+            Finally
+                sr.Close()
+            End Try
         End If
 
     End Sub
@@ -503,6 +507,7 @@ Public Class 解析データ変換
                 Dim 書出ファイル名 As String = .TextBox11.Text
             End With
             sr = New System.IO.StreamReader(strFilePath, enc)
+            Try
             'SaveFileDialogクラスのインスタンスを作成
             Dim saveFileDialog1 As New SaveFileDialog()
             'デフォルトの検索フォルダを指定する
@@ -784,6 +789,9 @@ Public Class 解析データ変換
                 図解析図.Instance.PictureBox4.Refresh()
 
             End If
+            Finally
+                sr.Close()
+            End Try
         End If
 
 
