@@ -238,8 +238,8 @@ Partial Public Class 設計基本諸元設計
 
                                 ' From this field on, an out-of-range entry is only cleared with a
                                 ' caution, and no hint box is filled. The gear 1 face width from
-                                ' TextBox11 is accepted from 0.001 to 2000 inclusive.
-                                If (中心間距離8 < 0.001) Then
+                                ' TextBox11 is accepted from 0.01 to 2000 inclusive.
+                                If (中心間距離8 < begin9) Then
                                     設計基本諸元設計.Instance.Show()
                                     設計基本諸元設計.Instance.TextBox11.Text = "" '多字データ消去
                                     各種コーション表示.Show()
