@@ -47,7 +47,9 @@ Partial Public Class 設計基本諸元設計
         ' FromFile throws if the file is missing, and keeps the file locked while the image is in
         ' use.
         Dim img As System.Drawing.Image = System.Drawing.Image.FromFile(strFilePath)
+        Dim oldImg As System.Drawing.Image = Instance.PictureBox2.Image
         Instance.PictureBox2.Image = img
+        If oldImg IsNot Nothing Then oldImg.Dispose()
 
 
     End Sub
