@@ -2318,7 +2318,7 @@ Partial Public Class 設計基本諸元設計
             Beta2 = Math.Atan(-Ac / Math.Sqrt(-Ac * Ac + 1)) + 2 * Math.Atan(1)
             Beta = Beta
             Beta2Do = ((180) / (PI)) * Beta2
-            If Beta2Do < 60 Then
+            If Double.IsNaN(Beta2Do) OrElse Beta2Do < 60 Then
                 GoTo 助理B
             End If
             If 89.5 < Beta2Do Then
