@@ -93,4 +93,25 @@ Public Class 切り下げTests
             各種コーション表示.Instance.Hide()
         End Try
     End Sub
+
+    ' 特性図の倍率（図特性図 TextBox5，1～10）が範囲外なら 解析ＧＯ は断り，利用者の選んだ表示タイプは
+    ' そのまま残る．
+    <Fact>
+    Public Sub 切り下げ_倍率が範囲外で断ったときは表示タイプを変えない()
+        プログラム起動()
+        Dim ホ = ホーム.Instance
+        Dim 元 = 状態(ホ, 設定表示設定.Instance, 図特性図.Instance)
+        Try
+            ホ.RadioButton8.Checked = True
+            設定表示設定.Instance.RadioButton22.Checked = True
+            図特性図.Instance.TextBox5.Text = "20"
+            ホ.Button2.PerformClick()
+
+            Assert.Equal("", 図特性図.Instance.TextBox5.Text)
+            Assert.True(設定表示設定.Instance.RadioButton22.Checked)
+        Finally
+            戻す(元)
+            各種コーション表示.Instance.Hide()
+        End Try
+    End Sub
 End Class
