@@ -142,6 +142,31 @@ Public Class 歯面データTests
         End Try
     End Sub
 
+    ' 左ねじれの歯車２では 歯面１Ｂ が右歯面・左歯面の選択を入れ替えて計算する．データ出力の保存先の
+    ' 選択を取り消しても，その選択は元に戻る．
+    <Fact>
+    Public Sub データ出力_取り消しても歯面の選択は元のまま()
+        プログラム起動()
+        Dim ホ = ホーム.Instance
+        Dim 詳細 = DetailSettingsForm.Instance
+        Dim 歯 = 設定歯車設定.Instance
+        Dim 元 = ホ.Panel2.Controls.OfType(Of RadioButton)().First(Function(r) r.Checked)
+        Dim 元出力 = 詳細.RadioButton2.Checked, 元ねじれ = 歯.RadioButton55.Checked, 元歯面 = 歯.RadioButton36.Checked
+        Try
+            詳細.RadioButton1.Checked = True
+            歯.RadioButton55.Checked = True
+            歯.RadioButton36.Checked = True
+            ホ.RadioButton15.Checked = True
+            解析GO()
+            Assert.True(歯.RadioButton36.Checked)
+        Finally
+            元.Checked = True
+            If 元出力 Then 詳細.RadioButton2.Checked = True Else 詳細.RadioButton1.Checked = True
+            If 元ねじれ Then 歯.RadioButton55.Checked = True Else 歯.RadioButton56.Checked = True
+            If 元歯面 Then 歯.RadioButton36.Checked = True Else 歯.RadioButton35.Checked = True
+        End Try
+    End Sub
+
     ' ＤＸＦ変換（歯面１）はデータ出力のファイルを読み，コード 1 の行ごとに，その点と一つ前の点
     ' （コード 11 か 1 の行）を結ぶ LINE（始点 10/20/30，終点 11/21/31）を書き，ENDSEC, EOF で閉じる．
     <Fact>
