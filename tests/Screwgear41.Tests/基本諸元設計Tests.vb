@@ -36,4 +36,20 @@ Public Class 基本諸元設計Tests
             f.TextBox8.Text = "3"
         End Try
     End Sub
+
+    ' 設計補助（TabPage4）の 変換→（Button20）は小数の角度を度・分・秒に直す: 10.35° = 10°21′0″．
+    <Fact>
+    Public Sub 設計補助_小数の角度を度分秒に直す()
+        プログラム起動()
+        Dim f = 設計基本諸元設計.Instance
+        Dim 元 = f.TabControl1.SelectedTab
+        Try
+            f.TabControl1.SelectedTab = f.TabPage4
+            f.TextBox36.Text = "10.35"
+            f.Button20.PerformClick()
+            Assert.Equal({"10", "21", "0"}, {f.TextBox48.Text, f.TextBox50.Text, f.TextBox51.Text})
+        Finally
+            f.TabControl1.SelectedTab = 元
+        End Try
+    End Sub
 End Class
