@@ -52,4 +52,29 @@ Public Class 基本諸元設計Tests
             f.TabControl1.SelectedTab = 元
         End Try
     End Sub
+
+    ' 設計補助 の 軸間距離の再設定（ＧＯ Button26）は設計の欄を同じ比で変える．計算で範囲外の欄が
+    ' 消された後など，欄が空なら注意を出し，どの欄も変えない．
+    <Fact>
+    Public Sub 設計補助_再設定は空の欄があれば注意を出し何も変えない()
+        プログラム起動()
+        Dim f = 設計基本諸元設計.Instance
+        Dim 元 = f.TabControl1.SelectedTab
+        Dim 欄 = {f.TextBox4, f.TextBox7, f.TextBox8, f.TextBox11, f.TextBox10}
+        Dim 値 = 欄.Select(Function(t) t.Text).ToArray()
+        Try
+            f.TabControl1.SelectedTab = f.TabPage4
+            f.TextBox8.Text = ""
+            f.TextBox35.Text = "60"
+            f.Button26.PerformClick()
+            Assert.True(各種コーション表示.Instance.Visible)
+            Assert.Equal({値(0), 値(1), "", 値(3), 値(4)}, 欄.Select(Function(t) t.Text).ToArray())
+        Finally
+            For i = 0 To 4
+                欄(i).Text = 値(i)
+            Next
+            f.TabControl1.SelectedTab = 元
+            各種コーション表示.Instance.Hide()
+        End Try
+    End Sub
 End Class
