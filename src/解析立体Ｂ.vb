@@ -31,6 +31,7 @@ Public Class 解析立体Ｂ
         Dim filename1 As String = Nothing
         Dim sd2 As String = Nothing
         Dim PF, lineNo As Double
+        Dim lineNoEnd(2) As Double
         Dim ff, ff2 As Integer
         Dim Lg, Lgg, KK, YYP, PP, kakudod, LgPos, YY11 As Double
         Dim XAB, YAB, ZAB, XBC, YBC, ZBC, XCD, YCD, ZCD, XAD, YAD, ZAD As Double
@@ -120,6 +121,8 @@ Public Class 解析立体Ｂ
         HomeDetailSettingsForm.Instance.RadioButton8.Checked = True
         設定表示設定.Instance.RadioButton16.Checked = True
         calcBase(44) = cf
+        ' As in 歯面１立体データ, b is flipped once for a left flank, before both passes.
+        If da = -1 Then b = pai - b
 
         For ff = 1 To 2
             filename1 = データファイル(ff, filename1)
@@ -161,8 +164,6 @@ Public Class 解析立体Ｂ
                 lineNo = lineNo + 1 : sw.WriteLine(ToothFlankAnalysisForm.歯面データ行(lineNo, 0, "　　　　　　歯幅（mm）＝", CStr(ab)))
                 lineNo = lineNo + 1 : sw.WriteLine(ToothFlankAnalysisForm.歯面データ行(lineNo, 0, "　　　　　　歯数＝", CStr(ca)))
                 lineNo = lineNo + 1 : sw.WriteLine(ToothFlankAnalysisForm.歯面データ行(lineNo, 0, "　　　　　　進み角（度）＝", CStr((pai / 2 - Abs(ig)) * 180 / pai)))
-                ' As in 歯面１立体データ, b is flipped for a left flank on every pass.
-                If da = -1 Then b = pai - b
                 lineNo = lineNo + 1 : sw.WriteLine(ToothFlankAnalysisForm.歯面データ行(lineNo, 0, "　　　　　　歯直角圧力角（度）＝", CStr(b * 180 / pai)))
                 lineNo = lineNo + 1 : sw.WriteLine(ToothFlankAnalysisForm.歯面データ行(lineNo, 0, "　　　　　　歯直角モジュール（mm）＝", CStr(modn)))
                 lineNo = lineNo + 1 : sw.WriteLine(ToothFlankAnalysisForm.歯面データ行(lineNo, 0, "　　　　　　座標系＝", "歯車２の静止座標系（X，Y，Z）mm"))
@@ -172,7 +173,7 @@ Public Class 解析立体Ｂ
             sw.Close()
             calcBase(1) = b
 
-            For LgPos = Lg To Lgg * 1.001 Step KK
+            For LgPos = Lg To Lgg + Abs(Lgg) * 0.001 * Sign(KK) Step KK
                 If cc = 42 Then
                     sw = New StreamWriter(filename1, True, enc1)
                     curveNo = curveNo + 1
@@ -208,8 +209,6 @@ Public Class 解析立体Ｂ
                     YAD = calcIn2(25) * Sin(phiRot) + calcIn2(26) * Cos(phiRot)
                     ZAD = calcIn2(27)
 
-                    If YY11 = YYP Then GoTo Jump51
-
                     ' The radial window runs from the root radius, widened as in 歯面１立体データ
                     ' about the wheel's reference radius (設計基本諸元設計 TextBox4 - TextBox7), to the
                     ' tip radius; the axial window from PF12 to PF11.
@@ -228,6 +227,7 @@ Public Class 解析立体Ｂ
                     rootR = rootSave
                     ft = ftSave
 
+                    If YY11 = YYP Then GoTo Jump51
                     If d0 = 1 Or d0Prev = 1 Or d0 = 3 Or d0Prev = 3 Then GoTo Jump51
                     If dPF0YH = 1 Or dPF0YHPrev = 1 Or dPF0YH = 3 Or dPF0YHPrev = 3 Then GoTo Jump51
                     If surfSign > 0 And calcIn(28) < 0 Then GoTo Jump51
@@ -274,6 +274,7 @@ Jump51:
                 解析立体.Instance.Refresh()
             Next LgPos
 
+            lineNoEnd(ff) = lineNo
             curveNo = 0
             pointNo = 0
             Lg1 = Range62
@@ -282,7 +283,7 @@ Jump51:
         Next ff
 
         ' Second pass: four curves at a fixed Y (cf = 2), appended to the same two files, then the
-        ' end rows. Row numbers continue from the first pass.
+        ' end rows. Row numbers continue from the first pass of the same file.
         cf = 2
         HomeDetailSettingsForm.Instance.RadioButton6.Checked = True
         calcBase(44) = cf
@@ -290,6 +291,7 @@ Jump51:
 
         For ff2 = 1 To 2
             filename1 = データファイル(ff2, filename1)
+            lineNo = lineNoEnd(ff2)
 
             For ZP0 = 1 To 4
                 Select Case ZP0
