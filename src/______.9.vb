@@ -848,13 +848,13 @@ Partial Public Class 設計諸元設計
             g33_2 = Y40_2 + m33_2 * Math.Sin(AV56)
             Z28_2 = CX18 + (C35_2 - Y40_2) / Math.Tan(AV56)
             b28_2 = CX18 + (g33_2 - Y40_2) / Math.Tan(AV56)
-            Z29_2 = CX18 + (C35_2 - Y40_2) / Math.Tan(AV56) - q30 * Math.Sin(AV56)
+            Z29_2 = CX18 + (C35_2 - Y40_2) / Math.Tan(AV56) - c29_2 * Math.Sin(AV56)
             ' BP3 and BQ3 are replaced here and in the flat branch in the same way, so the
             ' correction-block values reach only q30 and q31.
             BP3 = C35_2 - (Z29_2 - Z28_2) / Math.Tan(AV56)
             a28_2 = CX18 + (g33_2 - Y40_2) / Math.Tan(AV56) - c30_2 * Math.Sin(AV56)
             g28_2 = g33_2 - (a28_2 - b28_2) / Math.Tan(AV56)
-            Z30_2 = CX18 + (C35_2 - Y40_2) / Math.Tan(AV56) + q31 * Math.Sin(AV56)
+            Z30_2 = CX18 + (C35_2 - Y40_2) / Math.Tan(AV56) + c32_2 * Math.Sin(AV56)
             BQ3 = C35_2 - (Z30_2 - Z28_2) / Math.Tan(AV56)
             b30_2 = CX18 + (g33_2 - Y40_2) / Math.Tan(AV56) + c33_2 * Math.Sin(AV56)
             AD2_2 = g33_2 - (b30_2 - b28_2) / Math.Tan(AV56)
@@ -906,7 +906,7 @@ Partial Public Class 設計諸元設計
             q31 = q31
             c36_2 = q30 + q31
 
-            C90_2 = -m32_2
+            C90_2 = CX18 - m32_2
             B89_2 = m33_2
             B89_2 = CX18 + m33_2
             ' The second gear uses 2/3 of c14 where the first used 1/10.
