@@ -547,10 +547,10 @@ Partial Public Class 解析動画
                         TR.Close()
                 End Select
 
-                ' The 1.001 factor lets the last outer value be reached despite rounding in
-                ' the accumulated step when outerEnd is positive. Example: end 2, step 0.004,
-                ' limit 2.002, so 2.0 is included.
-                For outerValue = outerStart To outerEnd * 1.001 Step outerStep
+                ' The limit lies 0.1 % of Abs(outerEnd) beyond outerEnd in the step direction,
+                ' so the last outer value is reached despite rounding in the accumulated step.
+                ' Example: end 2, step 0.004, limit 2.002, so 2.0 is included.
+                For outerValue = outerStart To outerEnd + Math.Abs(outerEnd) * 0.001 * Math.Sign(outerStep) Step outerStep
 
                     Select Case outputMode
                         Case 1, 40
@@ -778,11 +778,6 @@ Partial Public Class 解析動画
                         Dy = XP2 * Math.Sin(rotation) + YP2 * Math.Cos(rotation)
                         Dz = ZP2
 
-                        ' The first inner point has no partner on this curve, because C still
-                        ' holds the last point of the previous curve. It only seeds A and D.
-                        If innerValue = innerStart Then
-                            Continue For
-                        End If
                         '======================================================
 
                         prevRadialFlag = radialFlag
@@ -866,6 +861,12 @@ Partial Public Class 解析動画
                             rootRadius = savedRootRadius
                         End If
 
+                        ' The first inner point has no partner on this curve, because C still
+                        ' holds the last point of the previous curve. It only seeds A and D and
+                        ' the flags that the second point's segment is tested with.
+                        If innerValue = innerStart Then
+                            Continue For
+                        End If
                         If radialFlag = 1 Then
                             Continue For
                         End If
