@@ -175,7 +175,7 @@ Public Class 解析動画Ｂ
         End Select
         sw.Close()
 
-        For outerValue = outerStart To outerEnd * 1.001 Step outerStep
+        For outerValue = outerStart To outerEnd + Math.Abs(outerEnd) * 0.001 * Math.Sign(outerStep) Step outerStep
             Select Case outputMode
                 Case 1, 40
                     curveNo = curveNo + 1
@@ -243,9 +243,6 @@ Public Class 解析動画Ｂ
                 Dx = XP2
                 Dy = YP2
                 Dz = ZP2
-                If innerValue = innerStart Then
-                    Continue For
-                End If
 
                 ' The same band as the worm's: from the widened root radius up to the tip radius,
                 ' and between the two axial bounds. The wheel's reference radius is the centre
@@ -265,6 +262,9 @@ Public Class 解析動画Ｂ
                 If zBoundB < FF10 Then axialFlag = 3
                 rootRadius = savedRootRadius
                 pitchRadius = savedPitchRadius
+                If innerValue = innerStart Then
+                    Continue For
+                End If
                 If radialFlag <> 0 Or prevRadialFlag <> 0 Or axialFlag <> 0 Or prevAxialFlag <> 0 Then
                     Continue For
                 End If
