@@ -356,10 +356,6 @@ Partial Public Class ToothSurfaceAnalysisForm
                         Dy = XP2 * Math.Sin(rotation) + YP2 * Math.Cos(rotation)
                         Dz = ZP2
 
-                        If innerValue = innerStart Then
-                            Continue For
-                        End If
-
                         ' A segment is kept only when both ends lie between the root and tip radii
                         ' and within the face width, and the current point is on the flank's side.
                         prevRadialFlag = radialFlag
@@ -378,6 +374,9 @@ Partial Public Class ToothSurfaceAnalysisForm
                         End If
                         If zBoundB < FF10 Then
                             axialFlag = 3
+                        End If
+                        If innerValue = innerStart Then
+                            Continue For
                         End If
                         If radialFlag <> 0 Or prevRadialFlag <> 0 Or axialFlag <> 0 Or prevAxialFlag <> 0 Then
                             Continue For
