@@ -55,34 +55,34 @@ Partial Public Class ToothSurfaceAnalysisForm
         Dim rb22_on As Double, rb35_on As Double, rb36_on As Double, rb55_on As Double
         Dim initial_dir As String
 
-        CType(図解析図.Instance, 図解析図).TextBox15.Text = 0
-        CType(図解析図.Instance, 図解析図).Refresh()
+        図解析図.Instance.TextBox15.Text = 0
+        図解析図.Instance.Refresh()
 
         ' The three flags are snapshots taken before either change below. The second test
         ' therefore reads the entry state of RadioButton35, not the value just set, and cannot
         ' undo the first swap. The entry state is put back near the end.
-        If CType(設定歯車設定.Instance, 設定歯車設定).RadioButton55.Checked = True Then
+        If 設定歯車設定.Instance.RadioButton55.Checked = True Then
             rb55_on = 1
         End If
-        If CType(設定歯車設定.Instance, 設定歯車設定).RadioButton36.Checked = True Then
+        If 設定歯車設定.Instance.RadioButton36.Checked = True Then
             rb36_on = 1
         End If
-        If CType(設定歯車設定.Instance, 設定歯車設定).RadioButton35.Checked = True Then
+        If 設定歯車設定.Instance.RadioButton35.Checked = True Then
             rb35_on = 1
         End If
         If rb55_on = 1 And rb36_on = 1 Then
-            CType(設定歯車設定.Instance, 設定歯車設定).RadioButton35.Checked = True
+            設定歯車設定.Instance.RadioButton35.Checked = True
         End If
         If rb55_on = 1 And rb35_on = 1 Then
-            CType(設定歯車設定.Instance, 設定歯車設定).RadioButton36.Checked = True
+            設定歯車設定.Instance.RadioButton36.Checked = True
         End If
         ' While working, RadioButton20 is checked. RadioButton22 is checked again only around each
         ' 歯面１Ｂ call and at the end, and only if it was on at entry.
-        If CType(設定表示設定.Instance, 設定表示設定).RadioButton22.Checked = True Then
+        If 設定表示設定.Instance.RadioButton22.Checked = True Then
             rb22_on = 1
         End If
-        If CType(設定表示設定.Instance, 設定表示設定).RadioButton22.Checked = True Then
-            CType(設定表示設定.Instance, 設定表示設定).RadioButton20.Checked = True
+        If 設定表示設定.Instance.RadioButton22.Checked = True Then
+            設定表示設定.Instance.RadioButton20.Checked = True
         End If
 
         Dim kyocyo() As Double
@@ -106,7 +106,7 @@ Partial Public Class ToothSurfaceAnalysisForm
         ' needs index 41 (cyo_button); likewise index 24 of gearsetteing and index 92 of kyocyo,
         ' or an IndexOutOfRangeException follows.
         ReDim kaisekidata_allz1720(60)
-        kaisekidata_allz1720 = CType(ホーム.Instance, ホーム).解析設定()
+        kaisekidata_allz1720 = ホーム.Instance.解析設定()
 
         r = kaisekidata_allz1720(5)
         s11 = kaisekidata_allz1720(30)
@@ -125,13 +125,13 @@ Partial Public Class ToothSurfaceAnalysisForm
         m0 = kaisekidata_allz1720(37)
         shinha = kaisekidata_allz1720(25)
         ' These Text-to-Double conversions throw InvalidCastException on non-numeric input.
-        p = CType(DetailSettingsFormII.Instance, DetailSettingsFormII).TextBox3.Text
-        q = CType(DetailSettingsFormII.Instance, DetailSettingsFormII).TextBox2.Text
-        pikin_tooth_max = CType(DetailSettingsFormII.Instance, DetailSettingsFormII).TextBox4.Text
-        y = CType(DetailSettingsFormII.Instance, DetailSettingsFormII).TextBox5.Text
+        p = DetailSettingsFormII.Instance.TextBox3.Text
+        q = DetailSettingsFormII.Instance.TextBox2.Text
+        pikin_tooth_max = DetailSettingsFormII.Instance.TextBox4.Text
+        y = DetailSettingsFormII.Instance.TextBox5.Text
 
         ReDim gearsetteing(60)
-        gearsetteing = CType(設定歯車設定.Instance, 設定歯車設定).歯車設定()
+        gearsetteing = 設定歯車設定.Instance.歯車設定()
 
         haguruma01 = gearsetteing(1)
         haguruma11 = gearsetteing(11)
@@ -145,7 +145,7 @@ Partial Public Class ToothSurfaceAnalysisForm
         pikin_kaisu = gearsetteing(24)
 
         ReDim kyocyo(300)
-        kyocyo = CType(設計諸元設計.Instance, 設計諸元設計).ComputeGearDesignResults()
+        kyocyo = 設計諸元設計.Instance.ComputeGearDesignResults()
 
         K = kyocyo(11)
         pie = kyocyo(1)
@@ -230,18 +230,18 @@ Partial Public Class ToothSurfaceAnalysisForm
 
         ' Forces the single-flank path (i = 1) and checks RadioButton1. The user's i is kept in
         ' old_r and restored after drawing.
-        If CType(設定表示設定.Instance, 設定表示設定).RadioButton23.Checked = True Then
+        If 設定表示設定.Instance.RadioButton23.Checked = True Then
             old_r = i
-            CType(HomeDetailSettingsForm.Instance, HomeDetailSettingsForm).RadioButton1.Checked = True
+            HomeDetailSettingsForm.Instance.RadioButton1.Checked = True
             i = 1
         End If
 
 
         ' set_middle records that CheckBox30 was on, so it can be turned back on after drawing.
-        If CType(設定表示設定.Instance, 設定表示設定).RadioButton23.Checked = True And CType(HomeDetailSettingsForm.Instance, HomeDetailSettingsForm).CheckBox30.Checked = True Then
+        If 設定表示設定.Instance.RadioButton23.Checked = True And HomeDetailSettingsForm.Instance.CheckBox30.Checked = True Then
             set_middle = 1
 
-            CType(HomeDetailSettingsForm.Instance, HomeDetailSettingsForm).CheckBox30.Checked = False
+            HomeDetailSettingsForm.Instance.CheckBox30.Checked = False
         End If
 
 
@@ -253,7 +253,7 @@ Partial Public Class ToothSurfaceAnalysisForm
                 ' If neither button group is checked, initial_dir stays Nothing and the dialog
                 ' picks its own start folder. If RadioButton17 and 11 or 12 are both checked, the
                 ' later assignment wins.
-                If CType(DetailSettingsForm.Instance, DetailSettingsForm).RadioButton17.Checked = True Then
+                If DetailSettingsForm.Instance.RadioButton17.Checked = True Then
 
 
                     initial_dir = GetExeAppPath() & "\User\歯面２外形データ"
@@ -261,8 +261,8 @@ Partial Public Class ToothSurfaceAnalysisForm
 
                 End If
 
-                If CType(DetailSettingsForm.Instance, DetailSettingsForm).RadioButton12.Checked = True _
-                Or CType(DetailSettingsForm.Instance, DetailSettingsForm).RadioButton11.Checked = True Then
+                If DetailSettingsForm.Instance.RadioButton12.Checked = True _
+                Or DetailSettingsForm.Instance.RadioButton11.Checked = True Then
 
 
                     initial_dir = GetExeAppPath() & "\User\歯面２織面データ"
@@ -277,11 +277,11 @@ Partial Public Class ToothSurfaceAnalysisForm
 
                     filename2 = filename
 
-                    CType(DetailSettingsForm.Instance, DetailSettingsForm).TextBox14.Text = filename2
+                    DetailSettingsForm.Instance.TextBox14.Text = filename2
 
                 Else
-                    If rb55_on = 1 And rb36_on = 1 Then CType(設定歯車設定.Instance, 設定歯車設定).RadioButton36.Checked = True
-                    If rb55_on = 1 And rb35_on = 1 Then CType(設定歯車設定.Instance, 設定歯車設定).RadioButton35.Checked = True
+                    If rb55_on = 1 And rb36_on = 1 Then 設定歯車設定.Instance.RadioButton36.Checked = True
+                    If rb55_on = 1 And rb35_on = 1 Then 設定歯車設定.Instance.RadioButton35.Checked = True
                     Exit Sub
                 End If
 
@@ -436,23 +436,23 @@ Partial Public Class ToothSurfaceAnalysisForm
         ' The row counter is kept in TextBox13 and read back at the end, so the closing rows
         ' continue from whatever count that box holds then. If neither header was written, it
         ' holds 0.
-        CType(DetailSettingsForm.Instance, DetailSettingsForm).TextBox13.Text = deta_ou
+        DetailSettingsForm.Instance.TextBox13.Text = deta_ou
 
         Select Case i
 
 
             Case 1
 
-                gearnametexthougen = CType(設定表示設定.Instance, 設定表示設定).TextBox12.Text
-                gearnametextshiki1 = CType(設定表示設定.Instance, 設定表示設定).TextBox11.Text
+                gearnametexthougen = 設定表示設定.Instance.TextBox12.Text
+                gearnametextshiki1 = 設定表示設定.Instance.TextBox11.Text
 
                 ' If neither direction button is checked, o keeps gearsetteing(12), and neither
                 ' direction is re-checked afterwards.
-                If CType(設定歯車設定.Instance, 設定歯車設定).RadioButton36.Checked = True Then
+                If 設定歯車設定.Instance.RadioButton36.Checked = True Then
 
                     o = 1
 
-                ElseIf CType(設定歯車設定.Instance, 設定歯車設定).RadioButton35.Checked = True Then
+                ElseIf 設定歯車設定.Instance.RadioButton35.Checked = True Then
                     o = -1
 
                 End If
@@ -465,7 +465,7 @@ Partial Public Class ToothSurfaceAnalysisForm
                     ' Offset angle in radians: (TextBox13 - TextBox14 - z1) * tan(remda) / cos(g)
                     ' / z1. For example, 42 - 1 - 40 = 1, with tan = 0.1 and cos = 1, gives 0.1 /
                     ' 40 = 0.0025 rad, which is 0.143 degrees after the 180 / Mitsu conversion.
-                    pickin_hougen = CType(設計諸元設計.Instance, 設計諸元設計).TextBox13.Text - CType(設計諸元設計.Instance, 設計諸元設計).TextBox14.Text - z1
+                    pickin_hougen = 設計諸元設計.Instance.TextBox13.Text - 設計諸元設計.Instance.TextBox14.Text - z1
                     pickin_yokomenkansuu = pickin_hougen * Math.Tan(remda)
 
                     pickin_kijyun = pickin_yokomenkansuu / Math.Cos(g) / z1
@@ -477,11 +477,11 @@ Partial Public Class ToothSurfaceAnalysisForm
 
                 ' TextBox12 temporarily holds the computed angle for 歯面１Ｂ; the user's text is put
                 ' back after drawing.
-                CType(設定表示設定.Instance, 設定表示設定).TextBox12.Text = bunsi
+                設定表示設定.Instance.TextBox12.Text = bunsi
 
                 If rb22_on = 1 Then
 
-                    CType(設定表示設定.Instance, 設定表示設定).RadioButton22.Checked = True
+                    設定表示設定.Instance.RadioButton22.Checked = True
 
                 End If
 
@@ -504,32 +504,32 @@ Partial Public Class ToothSurfaceAnalysisForm
 
                 If rb22_on = 1 Then
 
-                    CType(設定表示設定.Instance, 設定表示設定).RadioButton20.Checked = True
+                    設定表示設定.Instance.RadioButton20.Checked = True
 
                 End If
 
-                CType(設定表示設定.Instance, 設定表示設定).TextBox12.Text = gearnametexthougen
-                CType(設定表示設定.Instance, 設定表示設定).TextBox11.Text = gearnametextshiki1
+                設定表示設定.Instance.TextBox12.Text = gearnametexthougen
+                設定表示設定.Instance.TextBox11.Text = gearnametextshiki1
 
                 If o = 1 Then
 
-                    CType(設定歯車設定.Instance, 設定歯車設定).RadioButton36.Checked = True
+                    設定歯車設定.Instance.RadioButton36.Checked = True
 
                 ElseIf o = -1 Then
 
-                    CType(設定歯車設定.Instance, 設定歯車設定).RadioButton35.Checked = True
+                    設定歯車設定.Instance.RadioButton35.Checked = True
 
                 End If
             Case 2, 3, 4
 
-                gearnametexthougen = CType(設定表示設定.Instance, 設定表示設定).TextBox12.Text
-                gearnametextshiki1 = CType(設定表示設定.Instance, 設定表示設定).TextBox11.Text
+                gearnametexthougen = 設定表示設定.Instance.TextBox12.Text
+                gearnametextshiki1 = 設定表示設定.Instance.TextBox11.Text
 
-                If CType(設定歯車設定.Instance, 設定歯車設定).RadioButton36.Checked = True Then
+                If 設定歯車設定.Instance.RadioButton36.Checked = True Then
 
                     o = 1
 
-                ElseIf CType(設定歯車設定.Instance, 設定歯車設定).RadioButton35.Checked = True Then
+                ElseIf 設定歯車設定.Instance.RadioButton35.Checked = True Then
                     o = -1
 
                 End If
@@ -537,7 +537,7 @@ Partial Public Class ToothSurfaceAnalysisForm
 
                 If rb22_on = 1 Then
 
-                    pickin_hougen = CType(設計諸元設計.Instance, 設計諸元設計).TextBox13.Text - CType(設計諸元設計.Instance, 設計諸元設計).TextBox14.Text - z1
+                    pickin_hougen = 設計諸元設計.Instance.TextBox13.Text - 設計諸元設計.Instance.TextBox14.Text - z1
                     pickin_yokomenkansuu = pickin_hougen * Math.Tan(remda)
 
                     pickin_kijyun = pickin_yokomenkansuu / Math.Cos(g) / z1
@@ -550,11 +550,11 @@ Partial Public Class ToothSurfaceAnalysisForm
                 ' TextBox12 value.
                 bunsi = hougen180 + gearnametexthougen
 
-                CType(設定表示設定.Instance, 設定表示設定).TextBox12.Text = bunsi
+                設定表示設定.Instance.TextBox12.Text = bunsi
 
                 If rb22_on = 1 Then
 
-                    CType(設定表示設定.Instance, 設定表示設定).RadioButton22.Checked = True
+                    設定表示設定.Instance.RadioButton22.Checked = True
 
                 End If
 
@@ -576,7 +576,7 @@ Partial Public Class ToothSurfaceAnalysisForm
 
                 If rb22_on = 1 Then
 
-                    CType(設定表示設定.Instance, 設定表示設定).RadioButton20.Checked = True
+                    設定表示設定.Instance.RadioButton20.Checked = True
 
                 End If
 
@@ -594,7 +594,7 @@ Partial Public Class ToothSurfaceAnalysisForm
 
                     If rb22_on = 1 Then
 
-                        pickin_hougen = CType(設計諸元設計.Instance, 設計諸元設計).TextBox13.Text - CType(設計諸元設計.Instance, 設計諸元設計).TextBox14.Text - z1
+                        pickin_hougen = 設計諸元設計.Instance.TextBox13.Text - 設計諸元設計.Instance.TextBox14.Text - z1
                         pickin_hougenX = pickin_hougen * Math.Tan(remda)
 
                     End If
@@ -610,14 +610,14 @@ Partial Public Class ToothSurfaceAnalysisForm
                     ' lr1 = 40 gives -4.5. lr1 is |kyocyo(3)|; if it is 0, the Double division
                     ' gives -Infinity rather than an error.
                     bunsi = -360 * (Mitsu / lr1 / 2) / Mitsu + hougen180 + kinkaiX180 + o * gearnametexthougen
-                    CType(設定表示設定.Instance, 設定表示設定).TextBox12.Text = bunsi
+                    設定表示設定.Instance.TextBox12.Text = bunsi
                     ' The other flank is drawn with the opposite direction button (35 while o is
                     ' 1); 36 is put back right after drawing.
-                    CType(設定歯車設定.Instance, 設定歯車設定).RadioButton35.Checked = True
+                    設定歯車設定.Instance.RadioButton35.Checked = True
 
                     If rb22_on = 1 Then
 
-                        CType(設定表示設定.Instance, 設定表示設定).RadioButton22.Checked = True
+                        設定表示設定.Instance.RadioButton22.Checked = True
 
                     End If
 
@@ -638,12 +638,12 @@ Partial Public Class ToothSurfaceAnalysisForm
 
                     If rb22_on = 1 Then
 
-                        CType(設定表示設定.Instance, 設定表示設定).RadioButton20.Checked = True
+                        設定表示設定.Instance.RadioButton20.Checked = True
 
                     End If
 
 
-                    CType(設定歯車設定.Instance, 設定歯車設定).RadioButton36.Checked = True
+                    設定歯車設定.Instance.RadioButton36.Checked = True
 
 
                 End If
@@ -659,7 +659,7 @@ Partial Public Class ToothSurfaceAnalysisForm
 
                     If rb22_on = 1 Then
 
-                        pickin_hougen = CType(設計諸元設計.Instance, 設計諸元設計).TextBox13.Text - CType(設計諸元設計.Instance, 設計諸元設計).TextBox14.Text - z1
+                        pickin_hougen = 設計諸元設計.Instance.TextBox13.Text - 設計諸元設計.Instance.TextBox14.Text - z1
                         pickin_hougenX = pickin_hougen * Math.Tan(remda)
 
                     End If
@@ -675,15 +675,15 @@ Partial Public Class ToothSurfaceAnalysisForm
                     bunsi = -360 * (Mitsu / lr1 / 2) / Mitsu + o * hougen180 + kinkaiX180 + o * gearnametexthougen
                     bunsi = -bunsi
 
-                    CType(設定表示設定.Instance, 設定表示設定).TextBox12.Text = bunsi
+                    設定表示設定.Instance.TextBox12.Text = bunsi
 
-                    CType(設定歯車設定.Instance, 設定歯車設定).RadioButton36.Checked = True
+                    設定歯車設定.Instance.RadioButton36.Checked = True
 
 
                     If rb22_on = 1 Then
 
 
-                        CType(設定表示設定.Instance, 設定表示設定).RadioButton22.Checked = True
+                        設定表示設定.Instance.RadioButton22.Checked = True
 
                     End If
 
@@ -704,27 +704,27 @@ Partial Public Class ToothSurfaceAnalysisForm
 
                     If rb22_on = 1 Then
 
-                        CType(設定表示設定.Instance, 設定表示設定).RadioButton20.Checked = True
+                        設定表示設定.Instance.RadioButton20.Checked = True
 
                     End If
 
 
-                    CType(設定歯車設定.Instance, 設定歯車設定).RadioButton35.Checked = True
+                    設定歯車設定.Instance.RadioButton35.Checked = True
 
 
                 End If
 
                 ' Puts back the user's angle and formula texts and the direction matching o.
-                CType(設定表示設定.Instance, 設定表示設定).TextBox12.Text = gearnametexthougen
-                CType(設定表示設定.Instance, 設定表示設定).TextBox11.Text = gearnametextshiki1
+                設定表示設定.Instance.TextBox12.Text = gearnametexthougen
+                設定表示設定.Instance.TextBox11.Text = gearnametextshiki1
 
                 If o = 1 Then
 
-                    CType(設定歯車設定.Instance, 設定歯車設定).RadioButton36.Checked = True
+                    設定歯車設定.Instance.RadioButton36.Checked = True
 
                 ElseIf o = -1 Then
 
-                    CType(設定歯車設定.Instance, 設定歯車設定).RadioButton35.Checked = True
+                    設定歯車設定.Instance.RadioButton35.Checked = True
 
                 End If
 
@@ -733,35 +733,35 @@ Partial Public Class ToothSurfaceAnalysisForm
         ' Puts back the direction that was checked at entry when RadioButton55 was on. This
         ' overrides the o-based restore done inside the Select above.
         If rb55_on = 1 And rb36_on = 1 Then
-            CType(設定歯車設定.Instance, 設定歯車設定).RadioButton36.Checked = True
+            設定歯車設定.Instance.RadioButton36.Checked = True
         End If
         If rb55_on = 1 And rb35_on = 1 Then
-            CType(設定歯車設定.Instance, 設定歯車設定).RadioButton35.Checked = True
+            設定歯車設定.Instance.RadioButton35.Checked = True
         End If
         If rb22_on = 1 Then
-            CType(設定表示設定.Instance, 設定表示設定).RadioButton22.Checked = True
+            設定表示設定.Instance.RadioButton22.Checked = True
         End If
 
         ' Restores i from old_r and re-checks the matching button: 1 maps to RadioButton1, 3 to
         ' RadioButton2, 2 to RadioButton3. Any other saved value leaves RadioButton1 checked from
         ' the start of the method.
-        If CType(設定表示設定.Instance, 設定表示設定).RadioButton23.Checked = True Then
+        If 設定表示設定.Instance.RadioButton23.Checked = True Then
             i = old_r
             If i = 1 Then
-                CType(HomeDetailSettingsForm.Instance, HomeDetailSettingsForm).RadioButton1.Checked = True
+                HomeDetailSettingsForm.Instance.RadioButton1.Checked = True
             ElseIf i = 3 Then
-                CType(HomeDetailSettingsForm.Instance, HomeDetailSettingsForm).RadioButton2.Checked = True
+                HomeDetailSettingsForm.Instance.RadioButton2.Checked = True
             ElseIf i = 2 Then
-                CType(HomeDetailSettingsForm.Instance, HomeDetailSettingsForm).RadioButton3.Checked = True
+                HomeDetailSettingsForm.Instance.RadioButton3.Checked = True
             End If
         End If
 
-        If CType(設定表示設定.Instance, 設定表示設定).RadioButton23.Checked = True And set_middle = 1 Then
-            CType(HomeDetailSettingsForm.Instance, HomeDetailSettingsForm).CheckBox30.Checked = True
+        If 設定表示設定.Instance.RadioButton23.Checked = True And set_middle = 1 Then
+            HomeDetailSettingsForm.Instance.CheckBox30.Checked = True
         End If
 
         ' The Text-to-Double conversion throws if TextBox13 does not hold a number.
-        deta_ou = CType(DetailSettingsForm.Instance, DetailSettingsForm).TextBox13.Text
+        deta_ou = DetailSettingsForm.Instance.TextBox13.Text
 
         Select Case r
             Case 1, 34
@@ -1146,7 +1146,7 @@ Partial Public Class ToothSurfaceAnalysisForm
 
                 ' The full two-flank view is shown only for i of 2 or 4 and only when CheckBox32
                 ' is on.
-                If CType(HomeDetailSettingsForm.Instance, HomeDetailSettingsForm).CheckBox32.Checked = True Then
+                If HomeDetailSettingsForm.Instance.CheckBox32.Checked = True Then
 
                     全歯面2表示()
 
