@@ -169,9 +169,9 @@ Partial Public Class AnalysisDrawingFormB
         SX = CType(図解析図.Instance.TextBox5.Text, Double)
 
         '寸法
-        A1 = CType(SX, Double) * A1
+        A1 = SX * A1
         Dim DD As Double
-        DD = A1 / CType(SX, Double)
+        DD = A1 / SX
         Q4 = 50
         DD = DD * L8 / Q4
         '軸方向
@@ -205,7 +205,7 @@ Partial Public Class AnalysisDrawingFormB
 
         ' This puts A1 back to its unzoomed value before the radial zoom is applied. Without it,
         ' the radial views would be scaled by SX times BD.
-        A1 = A1 / CType(SX, Double)
+        A1 = A1 / SX
         '半径方向
         If F5 = 40 Then  '切り替えが４０の場合
         Else
@@ -233,9 +233,9 @@ Partial Public Class AnalysisDrawingFormB
             Y = X
             Dim BD As Double
             BD = CType(図解析図.Instance.TextBox9.Text, Double)
-            A1 = CType(BD, Double) * A1
+            A1 = BD * A1
 
-            DD = A1 / CType(BD, Double)
+            DD = A1 / BD
             Q4 = 50
             DD = DD * L8 / Q4
             If CType(NM, Double) = 0 Or CType(NM, Double) = 1 Then
@@ -259,7 +259,7 @@ Partial Public Class AnalysisDrawingFormB
                 PIC20.DrawString([STRING], fnt, Brushes.Black, CType(X3A03, Single), CType(Y4A05 + X3, Single))
             End If
             ' Undoes the radial zoom, matching the axial step above.
-            A1 = A1 / CType(BD, Double)
+            A1 = A1 / BD
         End If
         ' The Graphics objects and the font are released here. The text stays in the images.
         PIC9.Dispose()
