@@ -487,7 +487,7 @@ Public Class ホーム
     Private Sub 画像差替え(ByVal pb As PictureBox, ByVal bmp As Bitmap)
         Dim old As Image = pb.Image
         pb.Image = bmp
-        If old IsNot Nothing AndAlso old IsNot bmp Then old.Dispose()
+        If old IsNot Nothing Then old.Dispose()
     End Sub
     ''' <summary>
     ''' Application.Exit closes every open form, not just this one.

@@ -79,9 +79,7 @@ Partial Public Class 解析動画
         Dim oldImage As System.Drawing.Image = Instance.PictureBox4.Image
         Dim myBitmap As New Bitmap(Instance.PictureBox4.Width, Instance.PictureBox4.Height)
         Instance.PictureBox4.Image = myBitmap
-        If oldImage IsNot Nothing AndAlso oldImage IsNot myBitmap Then
-            oldImage.Dispose()
-        End If
+        If oldImage IsNot Nothing Then oldImage.Dispose()
         ' ******************************************************************************************************
         ' ********************************************************************************************回転方向、表示、設定番号チェック制御
         If 設定表示設定.Instance.RadioButton20.Checked = True Then
