@@ -728,12 +728,12 @@ Partial Public Class AnalysisDrawingFormB
         ' ties going to even, and values beyond the Integer range throw OverflowException.
         Dim i0, j0, i2, j2, i21, j21, i3, j3 As Integer
         Dim K0 As Integer
+        K0 = sw02 * 2 * Gr11a
         If DZ = 40 Then GoTo 200
         ' DrawEllipse takes a bounding box, so the radius sw02*Gr11a is subtracted from the
         ' centre to get its top-left corner, and K0 is the diameter.
         i21 = PSO1X + k1 * (x2 - x1) - sw02 * Gr11a
         j21 = PSO2X - k1 * (y2 - y1) - sw02 * Gr11a
-        K0 = sw02 * 2 * Gr11a
         PB1.DrawEllipse(Pens.Black, i21, j21, K0, K0)
         '
         i2 = PSO1X + k1 * (x2 - x1) - sw02 * Gr11a

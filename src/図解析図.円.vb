@@ -243,6 +243,7 @@ Partial Public Class 図解析図
 
         ' When dxmm = 40 only the oblique ball view is drawn, and the XY, ZX, YZ, cage and
         ' reference views are skipped.
+        samposu = CInt(hankei * 2 * theta)
         If dxmm = 40 Then
         Else
             ' DrawEllipse takes the top-left corner of the bounding box, so the radius hankei *
@@ -252,7 +253,6 @@ Partial Public Class 図解析図
             ' Screen Y grows downward, so the vertical term is subtracted to draw larger values
             ' higher up.
             CY = CInt(x4 - dk * (gyy2 - gz1) - hankei * theta)
-            samposu = CInt(hankei * 2 * theta)
 
             ' CInt rounds to the nearest integer, with halves going to even. It throws when a
             ' coordinate falls outside the Integer range.
