@@ -422,12 +422,19 @@ Partial Public Class 設計基本諸元設計
 
         ' All four values are read before any box is written, otherwise the second pair would
         ' receive already-swapped text. Passing through Double also rewrites the text in
-        ' normalised form, e.g. "0.50" comes back as "0.5".
-        a1 = Instance.TextBox16.Text
-        a2 = Instance.TextBox15.Text
+        ' normalised form, e.g. "0.50" comes back as "0.5". An empty or non-numeric box stops the
+        ' swap with a caution before any box is written.
+        Try
+            a1 = Instance.TextBox16.Text
+            a2 = Instance.TextBox15.Text
 
-        b1 = Instance.TextBox38.Text
-        b2 = Instance.TextBox41.Text
+            b1 = Instance.TextBox38.Text
+            b2 = Instance.TextBox41.Text
+        Catch ex As InvalidCastException
+            各種コーション表示.Show()
+            各種コーション表示.Label1.Text = "転位係数を半角の数値で入力してください．"
+            Exit Sub
+        End Try
 
         Instance.TextBox16.Text = b1
         Instance.TextBox15.Text = b2
@@ -449,15 +456,21 @@ Partial Public Class 設計基本諸元設計
         Dim a1, a2, a3, a4 As Double
         Dim b1, b2, b3, b4 As Double
 
-        a1 = Instance.TextBox14.Text
-        a2 = Instance.TextBox13.Text
-        a3 = Instance.TextBox18.Text
-        a4 = Instance.TextBox17.Text
+        Try
+            a1 = Instance.TextBox14.Text
+            a2 = Instance.TextBox13.Text
+            a3 = Instance.TextBox18.Text
+            a4 = Instance.TextBox17.Text
 
-        b1 = Instance.TextBox39.Text
-        b2 = Instance.TextBox37.Text
-        b3 = Instance.TextBox42.Text
-        b4 = Instance.TextBox40.Text
+            b1 = Instance.TextBox39.Text
+            b2 = Instance.TextBox37.Text
+            b3 = Instance.TextBox42.Text
+            b4 = Instance.TextBox40.Text
+        Catch ex As InvalidCastException
+            各種コーション表示.Show()
+            各種コーション表示.Label1.Text = "誤差を半角の数値で入力してください．"
+            Exit Sub
+        End Try
 
         Instance.TextBox14.Text = b1
         Instance.TextBox13.Text = b2

@@ -77,4 +77,24 @@ Public Class 基本諸元設計Tests
             各種コーション表示.Instance.Hide()
         End Try
     End Sub
+
+    ' 転位係数控と入替（Button19）は，転位係数の欄が空なら注意を出し，どの欄も変えない．
+    <Fact>
+    Public Sub 転位係数控と入替は空の欄があれば注意を出し何も変えない()
+        プログラム起動()
+        Dim f = 設計基本諸元設計.Instance
+        Dim 欄 = {f.TextBox16, f.TextBox15, f.TextBox38, f.TextBox41}
+        Dim 値 = 欄.Select(Function(t) t.Text).ToArray()
+        Try
+            f.TextBox16.Text = ""
+            f.Button19.PerformClick()
+            Assert.True(各種コーション表示.Instance.Visible)
+            Assert.Equal({"", 値(1), 値(2), 値(3)}, 欄.Select(Function(t) t.Text).ToArray())
+        Finally
+            For i = 0 To 3
+                欄(i).Text = 値(i)
+            Next
+            各種コーション表示.Instance.Hide()
+        End Try
+    End Sub
 End Class
