@@ -801,11 +801,12 @@ Partial Public Class 解析動画
                         End If
                         '==========================================================
 
-                        savedRootRadius = rootRadius
-                        ' This overwrites the values saved in the RR = 4 block, so the restore
-                        ' further down puts back what pitchRadius and rootRadius held at this
-                        ' point.
-                        savedPitchRadius = pitchRadius
+                        ' With RR = 4 the values saved in that block are kept, so the restore
+                        ' further down puts back the radii from before the text-box values.
+                        If RR <> 4 Then
+                            savedRootRadius = rootRadius
+                            savedPitchRadius = pitchRadius
+                        End If
                         ' Only the band test uses this pitch radius. Both radii are put back
                         ' right after the flags are set.
                         pitchRadius = CDbl(設計基本諸元設計.Instance.TextBox7.Text)
