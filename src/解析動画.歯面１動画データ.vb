@@ -545,6 +545,8 @@ Partial Public Class 解析動画
                             "", "", "", "", "", ""})
                         TR.WriteLine(SCh)
                         TR.Close()
+                    Case Else
+                        sw.Close()
                 End Select
 
                 ' The limit lies 0.1 % of Abs(outerEnd) beyond outerEnd in the step direction,
