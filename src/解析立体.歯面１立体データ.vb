@@ -815,10 +815,12 @@ Partial Public Class 解析立体
                                 rootR = ft - dedendum
                                 設定表示設定.Instance.RadioButton23.Checked = True
                             End If
-                            ' rootSave and ftSave are taken again here, after any dispKind 4
-                            ' override, and these are the values 752 and 753 restore.
-                            rootSave = rootR
-                            ftSave = ft
+                            ' With dispKind 4 the values saved in that block are kept, so the
+                            ' restore below puts back rootR and ft from before the override.
+                            If dispKind <> 4 Then
+                                rootSave = rootR
+                                ftSave = ft
+                            End If
                             ' For this test only, ft is read from 設計基本諸元設計 and rootR is
                             ' replaced by PDT1; 752 and 753 put back the values held at 735
                             ' and 736. CDbl throws if the box does not hold a number. Example:
