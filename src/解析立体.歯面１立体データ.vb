@@ -822,8 +822,8 @@ Partial Public Class 解析立体
                                 ftSave = ft
                             End If
                             ' For this test only, ft is read from 設計基本諸元設計 and rootR is
-                            ' replaced by PDT1; 752 and 753 put back the values held at 735
-                            ' and 736. CDbl throws if the box does not hold a number. Example:
+                            ' replaced by PDT1; the restore below puts back rootSave and
+                            ' ftSave. CDbl throws if the box does not hold a number. Example:
                             ' rootR = 20, ft = 25 and zp01 = 0.35 give Fs ≈ 1.2208 and Tan(Fs)
                             ' ≈ 2.7395. PDT1 is then Sqrt(400 + 1.825²) ≈ 20.083.
                             ft = CDbl(設計基本諸元設計.Instance.TextBox7.Text)
